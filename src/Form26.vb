@@ -315,7 +315,7 @@ Public Class Form26
                     '**************************Eski ders kayitlarinin Silinmesi Sonu******************************
 
                     'eldeki degiskenler kullanilarak yeni ders icin yeni ders kayit bilgisini hazirla
-                    sabit_bilgi = Year(Now) & Month(Now) & Day(Now) & Hour(Now) & Minute(Now) & Second(Now) & Now.Millisecond
+                    sabit_bilgi = Year(Now) & Month(Now) & Microsoft.VisualBasic.Day(Now) & Hour(Now) & Minute(Now) & Second(Now) & Now.Millisecond
 
 
                     '**************************Yeni ders kayitlarinin Girilmesi Basi******************************
