@@ -20,8 +20,38 @@ Partial Class Form1
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Button13 = New System.Windows.Forms.Button()
+        Me.Button15 = New System.Windows.Forms.Button()
+        Me.Button23 = New System.Windows.Forms.Button()
         Me.Button29 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'Button13
+        '
+        Me.Button13.Location = New System.Drawing.Point(12, 150)
+        Me.Button13.Name = "Button13"
+        Me.Button13.Size = New System.Drawing.Size(300, 36)
+        Me.Button13.TabIndex = 6
+        Me.Button13.Text = "Kurs Gun ve Saatleri"
+        Me.Button13.UseVisualStyleBackColor = True
+        '
+        'Button15
+        '
+        Me.Button15.Location = New System.Drawing.Point(324, 150)
+        Me.Button15.Name = "Button15"
+        Me.Button15.Size = New System.Drawing.Size(300, 36)
+        Me.Button15.TabIndex = 7
+        Me.Button15.Text = "Dersleri Gruplandirma"
+        Me.Button15.UseVisualStyleBackColor = True
+        '
+        'Button23
+        '
+        Me.Button23.Location = New System.Drawing.Point(12, 242)
+        Me.Button23.Name = "Button23"
+        Me.Button23.Size = New System.Drawing.Size(300, 36)
+        Me.Button23.TabIndex = 10
+        Me.Button23.Text = "Tum Verileri Sil"
+        Me.Button23.UseVisualStyleBackColor = True
         '
         'Button29
         '
@@ -37,6 +67,9 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(636, 428)
+        Me.Controls.Add(Me.Button13)
+        Me.Controls.Add(Me.Button15)
+        Me.Controls.Add(Me.Button23)
         Me.Controls.Add(Me.Button29)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -46,5 +79,8 @@ Partial Class Form1
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button23 As System.Windows.Forms.Button
     Friend WithEvents Button29 As System.Windows.Forms.Button
 End Class
