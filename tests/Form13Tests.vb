@@ -1,0 +1,37 @@
+Public Class Form13Tests
+    Inherits Ortam
+
+    Private Shared Sub Tikla(ByVal form As Form13, ByVal satir As Integer, ByVal sutun As Integer)
+        form.DataGridView2.CurrentCell = form.DataGridView2.Rows(satir).Cells(sutun)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.DataGridView2, {New DataGridViewCellEventArgs(sutun, satir)})
+    End Sub
+
+    <Fact>
+    Public Sub Kapatilan_saatler_kaydedilir_ve_yeniden_acilista_gelir()
+        Dim form = Formlar.Form13
+        form.Show()
+        Assert.Equal("112", form.Label4.Text)
+        Tikla(form, 3, 1)
+        Tikla(form, 15, 6)
+        Tikla(form, 0, 0)
+        Tikla(form, 0, 0)
+        Assert.Equal("110", form.Label4.Text)
+        Yanitla(Sub() form.Button4.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
+        Assert.Equal({"1 3 110", "6 15 110"}, Sorgu("SELECT gun_no || ' ' || saat_no || ' ' || toplam FROM musait_saatler ORDER BY gun_no").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        form.Close()
+
+        form = Formlar.Form13
+        form.Show()
+        Assert.Equal("110", form.Label4.Text)
+        Assert.Equal("Dolu", form.DataGridView2.Rows(3).Cells(1).ToolTipText)
+        Assert.Equal("Dolu", form.DataGridView2.Rows(15).Cells(6).ToolTipText)
+        Assert.Equal("Bos", form.DataGridView2.Rows(0).Cells(0).ToolTipText)
+        form.Button3.PerformClick()
+        Assert.Equal("0", form.Label4.Text)
+        Assert.Equal("Dolu", form.DataGridView2.Rows(7).Cells(4).ToolTipText)
+        form.Button2.PerformClick()
+        Assert.Equal("112", form.Label4.Text)
+        Yanitla(Sub() form.Button4.PerformClick(), Cevap(DialogResult.No))
+        Assert.Equal(2L, Deger("SELECT COUNT(*) FROM musait_saatler"))
+    End Sub
+End Class
