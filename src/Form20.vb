@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports Excel = Microsoft.Office.Interop.Excel
 Imports System.Runtime.InteropServices
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
