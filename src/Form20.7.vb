@@ -271,15 +271,15 @@ Partial Public Class Form20
 
             ' These flags cover all teachers, so the column deletions below apply to the whole
             ' sheet.
-            If gk_saat = 14 Then
+            If gk_saat = 13 Then
                 pazartesierteleniyor = True
             End If
 
-            If gk_saat = 15 Then
+            If gk_saat = 14 Then
                 salierteleniyor = True
             End If
 
-            If gk_saat = 16 Then
+            If gk_saat = 15 Then
                 carsambaerteleniyor = True
             End If
 
@@ -350,8 +350,8 @@ Partial Public Class Form20
             oexcel.Columns(15).Delete()
         End If
 
-        ' After all three deletions, the template has shifted left from AY1:BO10 to this range.
-        oexcel.Range("AV1:BL10").Clear()
+        ' The deletions shift the template left from AY1:BO10 by up to three columns; this range covers it.
+        oexcel.Range("AV1:BO10").Clear()
         oexcel.Range(oexcel.Cells(1, 1), oexcel.Cells(1, 1)).Select()
 
         ExcelBekle.Visible = False
