@@ -34,6 +34,7 @@ Partial Public Class Form20
 
 
         klasik_zamanı = ""
+        dersligi = ""
         ' With no rows, or no match, an empty string is returned.
         If Ders_programiDataGridView.Rows.Count > 0 Then
             '****************kayıtlar bulunursa**************************
