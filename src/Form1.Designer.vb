@@ -22,6 +22,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.Button13 = New System.Windows.Forms.Button()
         Me.Button15 = New System.Windows.Forms.Button()
+        Me.Button20 = New System.Windows.Forms.Button()
         Me.Button23 = New System.Windows.Forms.Button()
         Me.Button29 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -43,6 +44,15 @@ Partial Class Form1
         Me.Button15.TabIndex = 7
         Me.Button15.Text = "Dersleri Gruplandirma"
         Me.Button15.UseVisualStyleBackColor = True
+        '
+        'Button20
+        '
+        Me.Button20.Location = New System.Drawing.Point(324, 196)
+        Me.Button20.Name = "Button20"
+        Me.Button20.Size = New System.Drawing.Size(300, 36)
+        Me.Button20.TabIndex = 9
+        Me.Button20.Text = "Ders Listeleri ve Ciktilar"
+        Me.Button20.UseVisualStyleBackColor = True
         '
         'Button23
         '
@@ -69,6 +79,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(636, 428)
         Me.Controls.Add(Me.Button13)
         Me.Controls.Add(Me.Button15)
+        Me.Controls.Add(Me.Button20)
         Me.Controls.Add(Me.Button23)
         Me.Controls.Add(Me.Button29)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -81,6 +92,7 @@ Partial Class Form1
     End Sub
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button23 As System.Windows.Forms.Button
     Friend WithEvents Button29 As System.Windows.Forms.Button
 End Class

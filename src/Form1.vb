@@ -8,6 +8,10 @@ Public Class Form1
         Form15.ShowDialog()
     End Sub
 
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        Form20.ShowDialog()
+    End Sub
+
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         Form23.ShowDialog()
     End Sub
