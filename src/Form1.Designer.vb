@@ -20,12 +20,22 @@ Partial Class Form1
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Button3 = New System.Windows.Forms.Button()
         Me.Button13 = New System.Windows.Forms.Button()
         Me.Button15 = New System.Windows.Forms.Button()
         Me.Button20 = New System.Windows.Forms.Button()
         Me.Button23 = New System.Windows.Forms.Button()
         Me.Button29 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(324, 12)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(300, 36)
+        Me.Button3.TabIndex = 1
+        Me.Button3.Text = "Sabit Bilgiler"
+        Me.Button3.UseVisualStyleBackColor = True
         '
         'Button13
         '
@@ -77,6 +87,7 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(636, 428)
+        Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button13)
         Me.Controls.Add(Me.Button15)
         Me.Controls.Add(Me.Button20)
@@ -90,6 +101,7 @@ Partial Class Form1
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents Button15 As System.Windows.Forms.Button
     Friend WithEvents Button20 As System.Windows.Forms.Button

@@ -1,5 +1,9 @@
 Public Class Form1
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Form3.ShowDialog()
+    End Sub
+
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Form13.ShowDialog()
     End Sub
