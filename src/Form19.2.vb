@@ -50,6 +50,25 @@ Partial Public Class Form19
 
     End Function
 
+    Public Function Lisans_Ekrani_Getir()
+
+        Panel5.Left = (ClientSize.Width - Panel5.Width) / 2
+        Panel5.Top = (ClientSize.Height - Panel5.Height) / 2
+        Panel5.BringToFront()
+        Return (1)
+
+    End Function
+
+    ''' <summary>
+    ''' This computer's code: the system's machine id where there is one, else the computer name.
+    ''' </summary>
+    Public Function HDNBUL() As String
+
+        If IO.File.Exists("/etc/machine-id") Then Return UCase(Trim(IO.File.ReadAllText("/etc/machine-id")))
+        Return UCase(Environment.MachineName)
+
+    End Function
+
     Public Function BEKLE()
 
         WebBrowser1.Tag = "Loading"
@@ -67,7 +86,7 @@ Partial Public Class Form19
         Return (aryNetworkInterface(0).GetPhysicalAddress.ToString)
 
     End Function
-    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         WebBrowser1.Tag = "Loaded"
         Application.DoEvents()
     End Sub
@@ -173,15 +192,15 @@ Partial Public Class Form19
 
     End Function
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Lisans_Ekrani_Kapat()
     End Sub
 
-    Private Sub Label61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label61.Click
         MsgBox("Okul Kodu, okulunuza verilmis olan ve sizin okulunuzu temsil eden koddur. Her okulun kendine ait bir okul kodu bulunmaktadir. Bu kodu, bagli oldugunuz Milli Egitim Mudurluklerinden ogrenebilirsiniz.", MsgBoxStyle.OkOnly, "BILGILENDIRME")
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         If Len(Trim(TextBox2.Text)) = 0 Then
             MsgBox("Okul Kodu Bilgisi Bos Birakilamaz.", MsgBoxStyle.OkOnly, "Eksik Bilgi")
@@ -540,7 +559,7 @@ Partial Public Class Form19
             Next
 
             DataGridView3.Sort(DataGridView3.Columns(4), System.ComponentModel.ListSortDirection.Descending)
-            DataGridView3.CurrentRow.Selected = False
+            If DataGridView3.CurrentRow IsNot Nothing Then DataGridView3.CurrentRow.Selected = False
 
         End If
 

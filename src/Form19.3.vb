@@ -66,7 +66,7 @@ Partial Public Class Form19
             End If
         Next
 
-        NumericUpDown1.Value = BirGruptakiOgrsinir
+        NumericUpDown1.Value = Math.Max(BirGruptakiOgrsinir, NumericUpDown1.Minimum)
 
         NumericUpDown1.Value = 200
 

@@ -58,7 +58,7 @@ Partial Public Class Form19
         ExcelBekle.Visible = False
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Dim VideoAdresi As String = "https://www.videos.example/videolar/belnodor/11_Ogrenci_Ders_Programi.mp4"
         Try
             ' Any failure to open the video is ignored.
@@ -67,11 +67,11 @@ Partial Public Class Form19
         End Try
     End Sub
 
-    Private Sub Label70_Click(sender As Object, e As EventArgs)
+    Private Sub Label70_Click(sender As Object, e As EventArgs) Handles Label70.Click
         MsgBox("          Bu Secenek Isaretli Ise, Program Oncelikle Gruplardaki Ogrenci Sayilarini Dengeli Olacak Sekilde Dagitim Yapar. Ardindan Yerlesmeyen Ogrenciler Olursa Bu Ogrencileri Tekrar Ele Alir ve Ders Cakismasi Yasamayacagi En Uygun Gruplara Tekrar Yerlestirmeye Calisir. Ancak Bu Detayli Yerlestirmede Amac Ogrenciyi Tercihine Cakisma Yasanmadan Yerlestirmek Oldugu Icin Grup Sayilarinin Arasinda Fark (Ayni Dersin Bir Grubu Diger Grubundan Daha Kalabalik) Olusabilir.")
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown1.ValueChanged
         ' Going below the limit is allowed after confirmation. On No the value is set back to the
         ' limit. That assignment fires this handler again, but the value is no longer below the
         ' limit, so no second prompt appears.
@@ -84,7 +84,7 @@ Partial Public Class Form19
         End If
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         ' With no rows there is nothing to check, so the handler leaves before the wait label is
         ' shown.
         If DataGridView5.Rows.Count = 0 Then

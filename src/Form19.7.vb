@@ -157,7 +157,7 @@ Partial Public Class Form19
     ''' Used only when the first value is numeric. For example, "9" then sorts before "10". If the
     ''' second value can't convert, Handled stays False and the grid's default comparison applies.
     ''' </summary>
-    Private Sub grupnufuslari_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs)
+    Private Sub grupnufuslari_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles grupnufuslari.SortCompare
         If IsNumeric(e.CellValue1) Then
             Try
                 Dim cell1Decimal As Decimal = CDec(e.CellValue1)
@@ -178,7 +178,7 @@ Partial Public Class Form19
     ''' <summary>
     ''' The order set here decides which alternative group transferdene tries first.
     ''' </summary>
-    Private Sub alternatifler_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs)
+    Private Sub alternatifler_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles alternatifler.SortCompare
         If IsNumeric(e.CellValue1) Then
             Try
                 Dim cell1Decimal As Decimal = CDec(e.CellValue1)

@@ -26,6 +26,8 @@ Partial Public Class Form19
     'Form override dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Mono clears the grids' selections while disposing them: no selection handler may run then.
+        kontrol = False : kontrol2 = False : kontrol3 = False
         Try
             ' Components are released only on explicit disposal.
             If disposing AndAlso components IsNot Nothing Then

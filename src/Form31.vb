@@ -1,0 +1,3 @@
+Public Class Form31
+
+End Class
