@@ -64,7 +64,7 @@ Partial Public Class Form19
     ''' </summary>
     Public Function HDNBUL() As String
 
-        If IO.File.Exists("/etc/machine-id") Then Return UCase(Trim(IO.File.ReadAllText("/etc/machine-id")))
+        If IO.File.Exists("/etc/machine-id") Then Return IO.File.ReadAllText("/etc/machine-id").Trim().ToUpper()
         Return UCase(Environment.MachineName)
 
     End Function
