@@ -4,7 +4,7 @@ Public Class Form19Tests
     ' Grade 9: Resim (1 group) and Satranc (1 group) meet on Monday hour 1, as does GRUP 2 of Futbol
     ' (2 groups; GRUP 1 is Tuesday hour 0). Ada takes all three, so Resim and Satranc clash for her;
     ' Bora, Cem and Deniz take Satranc and Futbol, so only Futbol GRUP 1 suits them. Grade 10 Dans
-    ' has no students.
+    ' has no students and heads the course lists.
     Private Sub Veri(ByVal acikSaat As Integer)
         Dim s As String = "INSERT INTO dersler VALUES ('1','Satranc','SATRANC','9',1,4,'Ali Kaya',1), ('2','Resim','RESIM','9',1,1,'Ayse Ak',1), ('3','Futbol','FUTBOL','9',1,6,'Can Er',2), ('4','Dans','DANS','10',1,0,'Dilek Su',1);" &
             "INSERT INTO ders_programi VALUES ('p1','9','Resim','RESIM','t2','Ayse Ak','GRUP 1',0,1,'-'), ('p2','9','Satranc','SATRANC','t1','Ali Kaya','GRUP 1',0,1,'-'), ('p3','9','Futbol','FUTBOL','t3','Can Er','GRUP 1',1,0,'-'), ('p4','9','Futbol','FUTBOL','t3','Can Er','GRUP 2',0,1,'-');" &
