@@ -23,6 +23,7 @@ Partial Class Form1
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button13 = New System.Windows.Forms.Button()
         Me.Button15 = New System.Windows.Forms.Button()
+        Me.Button19 = New System.Windows.Forms.Button()
         Me.Button20 = New System.Windows.Forms.Button()
         Me.Button23 = New System.Windows.Forms.Button()
         Me.Button29 = New System.Windows.Forms.Button()
@@ -54,6 +55,15 @@ Partial Class Form1
         Me.Button15.TabIndex = 7
         Me.Button15.Text = "Dersleri Gruplandirma"
         Me.Button15.UseVisualStyleBackColor = True
+        '
+        'Button19
+        '
+        Me.Button19.Location = New System.Drawing.Point(12, 196)
+        Me.Button19.Name = "Button19"
+        Me.Button19.Size = New System.Drawing.Size(300, 36)
+        Me.Button19.TabIndex = 8
+        Me.Button19.Text = "Ogrenci Ders Programi"
+        Me.Button19.UseVisualStyleBackColor = True
         '
         'Button20
         '
@@ -90,6 +100,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button13)
         Me.Controls.Add(Me.Button15)
+        Me.Controls.Add(Me.Button19)
         Me.Controls.Add(Me.Button20)
         Me.Controls.Add(Me.Button23)
         Me.Controls.Add(Me.Button29)
@@ -104,6 +115,7 @@ Partial Class Form1
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button23 As System.Windows.Forms.Button
     Friend WithEvents Button29 As System.Windows.Forms.Button

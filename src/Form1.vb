@@ -12,6 +12,10 @@ Public Class Form1
         Form15.ShowDialog()
     End Sub
 
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        Form19.ShowDialog()
+    End Sub
+
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         Form20.ShowDialog()
     End Sub
