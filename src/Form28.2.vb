@@ -91,6 +91,14 @@ Partial Public Class Form28
     End Function
 
     ''' <summary>
+    ''' Fills the dersler table that the hidden DerslerDataGridView shows.
+    ''' </summary>
+    Function Dersleri_Getir()
+        DerslerTableAdapter.Fill(Veriler_belnodorDataSet.dersler)
+        Return 1
+    End Function
+
+    ''' <summary>
     ''' Fills DataGridView2 with the students of the selected group. It fills DataGridView3 with
     ''' related groups, chosen by the radio buttons.
     ''' </summary>
