@@ -16,6 +16,7 @@ Partial Public Class Form28
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        guncelle = False ' Mono's grids clear their selection while disposed; the students must not reload then
         Try
             ' When disposing is False, the call comes from finalization. Other managed objects may
             ' already be gone then, so components is left alone.

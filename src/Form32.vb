@@ -143,11 +143,11 @@ Public Class Form32
                 secimlerdersay = Me.SecimlerDataGridView.Rows(I).Cells(9).Value
                 kisaad = Kisa_Ad_Bul(dersadi)
                 Me.Ders_programi_ogrenciTableAdapter.Ders_Bul_Ozel(Me.Veriler_belnodorDataSet.ders_programi_ogrenci, sinif, secim_ogrencino, kisaad, programdaki_sinif, secimlerdersay)
+                ' "-" marks an empty slot, which cakismabul skips.
+                For J = 0 To 5
+                    cumle(J) = "-"
+                Next
                 If (Me.Ders_programi_ogrenciDataGridView.Rows.Count > 0) Then
-                    ' "-" marks an empty slot, which cakismabul skips.
-                    For J = 0 To 5
-                        cumle(J) = "-"
-                    Next
                     For J = 0 To Me.Ders_programi_ogrenciDataGridView.Rows.Count - 1
                         ' Cells 8 and 7 are gun_adi and saat. The period is shown one-based, so
                         ' saat 2 on Pazartesi becomes "Pts(3)".

@@ -34,6 +34,17 @@ Public Class Form26Tests
         Assert.Equal("103", Deger("SELECT group_concat(numarasi) FROM ders_programi_ogrenci"))
         Assert.Equal("1|2", form.Label24.Text & "|" & form.Label27.Text)
         Assert.Equal(1, form.DataGridView2.Rows.Count)
+        Assert.True(IO.File.Exists(IO.Path.Combine(Klasor, "Geciciyedek", "veriler_belnodor.mdb")))
+    End Sub
+
+    <Fact>
+    Public Sub Cikista_ogrencisiz_ders_varsa_sorulur()
+        Dim form = Ac()
+        Yanitla(Sub() form.Button18.PerformClick(), Cevap(DialogResult.No))
+        Assert.False(form.IsDisposed)
+        Yanitla(Sub() form.Button18.PerformClick(), Cevap(DialogResult.Yes))
+        Assert.Contains("Hicbir Ogrencinin Kayitli Olmadigi", Mesajlar.Last())
+        Assert.True(form.IsDisposed)
     End Sub
 
     <Fact>
