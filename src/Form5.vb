@@ -27,10 +27,11 @@ Public Class Form5
                     MsgBox("          Ad Soyad Bilgisi Bos Birakilamaz.", MsgBoxStyle.OkOnly, "UYARI")
                 Else
                     Dim kont As Integer = 0
-                    ' Any count above zero blocks the update; a Nothing result lets it through.
+                    ' A count above zero blocks a number other than the student's own (Label4); a
+                    ' Nothing result lets it through.
                     Dim sonuc As Nullable(Of Integer) = Form4.OgrencilerTableAdapter.Numara_Say(Numara)
                     If Not (sonuc Is Nothing) Then
-                        If (sonuc > kont) Then
+                        If (sonuc > kont) And Numara <> Label4.Text Then
                             MsgBox("          " & Numara & " Numarasiyla Daha Once Sisteme Kaydedilmis Baska Bir Ogrenci Vardir. Lutfen Farkli Bir Numara Giriniz.", MsgBoxStyle.OkOnly, "UYARI")
                             Exit Sub
                         End If
