@@ -206,9 +206,10 @@ Public Class Form10
             kontrol = True 'kontrolu true yaparak artık yapması lazım olan işlemleri yapacak.
         Else
             MsgBox("          Sisteme Kayitli Hicbir Ders Bulunamadi.", MsgBoxStyle.OkOnly, "UYARI")
-            ' With no course rows the form disposes itself, so everything above relies on at least
-            ' one course existing.
-            Dispose()
+            ' With no course rows the form closes itself, so everything above relies on at least
+            ' one course existing. Closed, not disposed: under Mono, ShowDialog throws on a form
+            ' disposed in Load.
+            Close()
         End If
         Panel4.Visible = False
         ExcelBekle.Visible = False

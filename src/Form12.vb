@@ -177,9 +177,10 @@ Public Class Form12
             Dersleri_Dagit()
             kontrol = True
         Else
-            ' With no students there is nothing to show, so the form is disposed during Load.
+            ' With no students there is nothing to show, so the form is closed during Load (not
+            ' disposed: under Mono, ShowDialog throws on a form disposed in Load).
             MsgBox("          Sisteme Kayitli Hicbir Ogrenci Bulunamadi.", MsgBoxStyle.OkOnly, "UYARI")
-            Me.Dispose()
+            Me.Close()
         End If
 
         Panel4.Visible = False

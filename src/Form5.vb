@@ -51,7 +51,8 @@ Public Class Form5
                     Form4.DataGridView5.Rows(Satir_No).Cells(3).Value = Ad_Soyad
                     Form4.DataGridView5.Rows(Satir_No).Selected = True
                     ExcelBekle.Visible = False
-                    Me.Dispose()
+                    ' Closed, not disposed: under Mono a dialog that disposes itself leaves Form4 disabled.
+                    Me.Close()
                 End If
             End If
         End If

@@ -252,7 +252,7 @@ Public Class Form6
         DerslerTableAdapter.Insert(derskodu, ders_adi, kisa_ad, Sinif_adiComboBox.Text, hds, 0, ComboBox2.Text, 0)
         ogret_adi = ComboBox2.Text
         ' A new course starts with 0 students, so it is always highlighted red.
-        DataGridView5.Rows.Add(False, Sinif_adiComboBox.Text, ders_adi, ComboBox2.Text, hds, "0", derskodu)
+        DataGridView5.Rows.Add(False, Sinif_adiComboBox.Text, ders_adi, ComboBox2.Text, hds, "0", derskodu, kisa_ad)
         DataGridView5.Rows(DataGridView5.Rows.Count - 1).Cells(0).Style.BackColor = kirmizi
         DataGridView5.Rows(DataGridView5.Rows.Count - 1).Cells(1).Style.BackColor = kirmizi
         DataGridView5.Rows(DataGridView5.Rows.Count - 1).Cells(2).Style.BackColor = kirmizi
@@ -355,7 +355,7 @@ Public Class Form6
 
             For i = 0 To DerslerDataGridView.Rows.Count - 1
                 ders_adi = DerslerDataGridView.Rows(i).Cells(1).Value
-                DataGridView5.Rows.Add(False, DerslerDataGridView.Rows(i).Cells(3).Value, ders_adi, DerslerDataGridView.Rows(i).Cells(6).Value, DerslerDataGridView.Rows(i).Cells(4).Value, DerslerDataGridView.Rows(i).Cells(5).Value, DerslerDataGridView.Rows(i).Cells(0).Value)
+                DataGridView5.Rows.Add(False, DerslerDataGridView.Rows(i).Cells(3).Value, ders_adi, DerslerDataGridView.Rows(i).Cells(6).Value, DerslerDataGridView.Rows(i).Cells(4).Value, DerslerDataGridView.Rows(i).Cells(5).Value, DerslerDataGridView.Rows(i).Cells(0).Value, DerslerDataGridView.Rows(i).Cells(2).Value)
             Next
         End If
 
@@ -457,6 +457,7 @@ Public Class Form6
         Form9.Label17.Text = DataGridView5.Rows(derin_kodu).Cells(6).Value
         Form9.Label21.Text = DataGridView5.Rows(derin_kodu).Cells(1).Value
         Form9.Label28.Text = DataGridView5.Rows(derin_kodu).Cells(7).Value
+        Form9.NumericUpDown1.Value = DataGridView5.Rows(derin_kodu).Cells(4).Value
         ' Form9 is a reused instance, so its lists are cleared first; otherwise items would pile
         ' up across openings.
         Form9.ComboBox1.Items.Clear()

@@ -17,6 +17,7 @@ Public Class Form7
         End If
         Form6.ComboBox1.Items.Add(ders_adi)
         Form6.ComboBox1.SelectedIndex = Form6.ComboBox1.Items.Count - 1
-        Me.Dispose()
+        TextBox1.Clear()
+        Me.Close()
     End Sub
 End Class

@@ -17,6 +17,7 @@ Public Class Form8
         End If
         Form6.ComboBox2.Items.Add(ogretmen)
         Form6.ComboBox2.SelectedIndex = Form6.ComboBox2.Items.Count - 1
-        Me.Dispose()
+        TextBox1.Clear()
+        Me.Close()
     End Sub
 End Class

@@ -64,7 +64,8 @@ Public Class Form9
         Form6.DataGridView5.Rows(i).Cells(4).Value = YeniHDS
 
         ExcelBekle.Visible = False : MsgBox("          Derse Ait Bilgiler Basariyla Guncellendi.", MsgBoxStyle.OkOnly, "Islem Basarili")
-        Form6.DataGridView5.Rows(i).Selected = True : Me.Dispose()
+        ' Closed, not disposed: under Mono a dialog that disposes itself leaves Form6 disabled.
+        Form6.DataGridView5.Rows(i).Selected = True : Me.Close()
     End Sub
 
     Private Sub Form9_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

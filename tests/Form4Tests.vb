@@ -91,6 +91,7 @@ Public Class Form4Tests
         Assert.Equal("10|B|10-B|555|Ali Cem", String.Join("|", Sorgu("SELECT sinifi, subesi, sinif_adi, numarasi, adi_soyadi FROM ogrenciler WHERE ogrenci_kodu='k1'").Rows(0).ItemArray))
         Assert.Equal("10|10-B|555|Ali Cem", String.Join("|", Sorgu("SELECT sinif, sinif_adi, numarasi, ogrenci FROM secimler").Rows(0).ItemArray))
         Assert.Equal("555|Ali Cem|10", String.Join("|", Sorgu("SELECT * FROM cakisanlar").Rows(0).ItemArray))
+        Assert.True(form.Enabled)
         Assert.Equal("10-B|555|Ali Cem", String.Join("|", form.DataGridView5.Rows(satir).Cells.Cast(Of DataGridViewCell).Skip(1).Take(3).Select(Function(c) c.Value)))
     End Sub
 
@@ -111,38 +112,3 @@ Public Class Form4Tests
         Assert.Equal("101|Ali Cem", String.Join("|", Sorgu("SELECT numarasi, adi_soyadi FROM ogrenciler WHERE ogrenci_kodu='k1'").Rows(0).ItemArray))
     End Sub
 End Class
-
-''' <summary>Raises the events a user's click would raise, through the controls' own On... methods, and fills dialogs.</summary>
-Friend Module KontrolOlaylari
-    Private Sub Tetikle(grid As DataGridView, olay As String, satir As Integer)
-        grid.CurrentCell = grid.Rows(satir).Cells(1)
-        GetType(DataGridView).GetMethod(olay, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, satir)})
-    End Sub
-
-    Public Sub HucreTikla(grid As DataGridView, satir As Integer)
-        Tetikle(grid, "OnCellContentClick", satir)
-    End Sub
-
-    Public Sub CiftTikla(grid As DataGridView, satir As Integer)
-        Tetikle(grid, "OnCellDoubleClick", satir)
-    End Sub
-
-    ''' <summary>Answer for a dialog whose own button does the work (and may open message boxes): fills the
-    ''' dialog, clicks the button once the answer has returned, and closes the dialog if it is still open.</summary>
-    Public Function Doldur(Of T As Form)(hazirla As Action(Of T), dugme As Func(Of T, Button)) As Func(Of Form, DialogResult)
-        Return Function(f)
-                   Dim d As T = CType(f, T)
-                   hazirla(d)
-                   d.BeginInvoke(New MethodInvoker(Sub()
-                                                       dugme(d).PerformClick()
-                                                       If Not d.IsDisposed Then d.Close()
-                                                   End Sub))
-                   Return DialogResult.None
-               End Function
-    End Function
-
-    ''' <summary>Clicks a control that has no PerformClick (a label), through its OnClick.</summary>
-    Public Sub Tikla(kontrol As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kontrol, {EventArgs.Empty})
-    End Sub
-End Module
