@@ -14,14 +14,6 @@ Public Class Form10Tests
         MyBase.Dispose()
     End Sub
 
-    Private Shared Function Liste(grid As DataGridView) As String
-        Return String.Join(";", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Take(4).Select(Function(c) c.Value))))
-    End Function
-
-    Private Function Satir(grid As DataGridView, no As String) As Integer
-        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value = no).Index
-    End Function
-
     Private Function Sayilar() As String
         Return Deger("SELECT (SELECT group_concat(secen_ogr_say) FROM dersler WHERE ders_kodu='d1') || ' ' || (SELECT group_concat(secen_ogr_say) FROM ogretmenler WHERE ogretmen_kodu='o1') || ' ' || (SELECT group_concat(numarasi || ':' || sectigi_ders_say) FROM ogrenciler WHERE sinifi='9')")
     End Function
@@ -34,14 +26,14 @@ Public Class Form10Tests
         Assert.Equal("Satranc|Mert Yol|9", form.Label13.Text & "|" & form.Label14.Text & "|" & form.Label15.Text)
         Assert.Equal("9-A|101|Ali Can|1", Liste(form.DataGridView1))
         Assert.Equal("9-B|102|Ayse Kaya|0", Liste(form.DataGridView2))
-        Surukle(form, "sag", form.DataGridView1, Satir(form.DataGridView2, "102"))
+        Surukle(form, "sag", form.DataGridView1, Satir(form.DataGridView2, 1, "102"))
         Assert.Equal("9-A|101|Ali Can|1;9-B|102|Ayse Kaya|1", Liste(form.DataGridView1))
         Assert.Equal(0, form.DataGridView2.Rows.Count)
         Assert.Equal(2, form.DataGridView5.Rows(0).Cells(3).Value)
         Assert.Equal("2 2 101:1,102:1", Sayilar())
         Assert.Equal("s1:101:1:2;?:102:1:2", Deger("SELECT group_concat(CASE secim_kodu WHEN 's1' THEN 's1' ELSE '?' END || ':' || numarasi || ':' || sectigi_ders_say || ':' || secen_ogr_say, ';') FROM secimler"))
         Assert.Equal("9|9-B|102|Ayse Kaya|Satranc|Mert Yol|-", String.Join("|", Sorgu("SELECT sinif, sinif_adi, numarasi, ogrenci, dersin_adi, ogretmen, grup FROM secimler WHERE numarasi='102'").Rows(0).ItemArray))
-        Surukle(form, "sol", form.DataGridView2, Satir(form.DataGridView1, "101"))
+        Surukle(form, "sol", form.DataGridView2, Satir(form.DataGridView1, 1, "101"))
         Assert.Equal("9-B|102|Ayse Kaya|1", Liste(form.DataGridView1))
         Assert.Equal("9-A|101|Ali Can|0", Liste(form.DataGridView2))
         Assert.Equal("1 1 101:0,102:1", Sayilar())

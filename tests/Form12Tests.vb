@@ -7,12 +7,8 @@ Public Class Form12Tests
         MyBase.Dispose()
     End Sub
 
-    Private Shared Function Liste(grid As DataGridView) As String
-        Return String.Join(";", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Take(4).Select(Function(c) c.Value))))
-    End Function
-
     Private Function Ogrenci(form As Form12, no As String) As Form12
-        form.DataGridView5.CurrentCell = form.DataGridView5.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value = no).Cells(0)
+        form.DataGridView5.CurrentCell = form.DataGridView5.Rows(Satir(form.DataGridView5, 1, no)).Cells(0)
         Return form
     End Function
 
@@ -53,8 +49,7 @@ Public Class Form12Tests
         Ogrenci(form, "101")
         Surukle(form, "sag", form.DataGridView2, 0)
         Surukle(form, "sol", form.DataGridView1, 0)
-        Dim robotik = form.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value = "Robotik").Index
-        Yanitla(Sub() Surukle(form, "sol", form.DataGridView2, robotik), Cevap(DialogResult.OK))
+        Yanitla(Sub() Surukle(form, "sol", form.DataGridView2, Satir(form.DataGridView1, 1, "Robotik")), Cevap(DialogResult.OK))
         Assert.Contains("Ogrencinin Ait Oldugu Sinifa Ait Bir Ders Degildir", Mesajlar.Single())
         Assert.Equal(2L, Deger("SELECT COUNT(*) FROM secimler WHERE numarasi='101'"))
         Assert.Equal("1,9 1,9,0 2", Sayilar())

@@ -14,80 +14,77 @@ Public Class Form6Tests
 
     Private Function Ac() As Form6
         Calistir(Tohum)
-        Dim form = Formlar.Form6
-        form.Show()
-        Return form
+        Formlar.Form6.Show()
+        Return Formlar.Form6
     End Function
 
-    Private Sub Sec(combo As ComboBox, metin As String)
-        combo.SelectedIndex = combo.Items.IndexOf(metin)
-    End Sub
-
     Private Sub Kaydet(form As Form6, sinif As String, ders As String, ogretmen As String, ParamArray cevaplar() As Func(Of Form, DialogResult))
-        Sec(form.Sinif_adiComboBox, sinif) : Sec(form.ComboBox1, ders) : Sec(form.ComboBox2, ogretmen)
+        form.Sinif_adiComboBox.SelectedItem = sinif : form.ComboBox1.SelectedItem = ders : form.ComboBox2.SelectedItem = ogretmen
         Yanitla(Sub() form.Button3.PerformClick(), cevaplar)
     End Sub
 
-    ''' <summary>Types the text into an InputBox and presses OK.</summary>
+    Private Sub YeniDers(form As Form6, ad As String)
+        Yanitla(Sub() Tikla(form.Label8), Doldur(Of Form7)(Sub(f7) f7.TextBox1.Text = ad, Function(f7) f7.Button1), Cevap(DialogResult.OK))
+    End Sub
+
+    ''' <summary>Types the text into the InputBox and presses OK.</summary>
     Private Shared Function Yaz(metin As String) As Func(Of Form, DialogResult)
         Return Function(f)
-                   Dim kutu = KontrolOlaylari.Kutu(f)
-                   kutu.Text = metin
+                   Kutu(f).Text = metin
                    Return DialogResult.OK
                End Function
     End Function
 
-    Private Function Satir(form As Form6, sinif As String, ders As String, ogretmen As String) As Integer
-        Return form.DataGridView5.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value = sinif AndAlso r.Cells(2).Value = ders AndAlso r.Cells(3).Value = ogretmen).Index
-    End Function
+    Private Sub Duzenle(form As Form6, ders As String, ogretmen As String, hds As Integer, ParamArray cevaplar() As Func(Of Form, DialogResult))
+        Yanitla(Sub() CiftTikla(form.DataGridView5, Satir(form.DataGridView5, 3, "Mert Yol")),
+                {Doldur(Of Form9)(Sub(f9)
+                                      f9.ComboBox1.SelectedItem = ders : f9.ComboBox2.SelectedItem = ogretmen
+                                      If hds > 0 Then f9.NumericUpDown1.Value = hds
+                                  End Sub, Function(f9) f9.Button3)}.Concat(cevaplar).ToArray())
+    End Sub
 
     Private Function Programda(ogretmen As String) As Long
-        Return Deger("SELECT (SELECT COUNT(*) FROM ders_programi WHERE ogretmen='" & ogretmen & "') + (SELECT COUNT(*) FROM ders_programi_ogrenci WHERE ogretmen='" & ogretmen & "') + (SELECT COUNT(*) FROM yerlesmeyen_dersler WHERE ogretmen='" & ogretmen & "')")
+        Return Deger("SELECT COUNT(*) FROM (SELECT ogretmen FROM ders_programi UNION ALL SELECT ogretmen FROM ders_programi_ogrenci UNION ALL SELECT ogretmen FROM yerlesmeyen_dersler) WHERE ogretmen='" & ogretmen & "'")
     End Function
+
+    Private Const Ogretmenler As String = "SELECT group_concat(adi_soyadi||':'||bransi||':'||secen_ogr_say, ';') FROM ogretmenler"
 
     <Fact>
     Public Sub Form7_ve_Form8_listeye_ad_ekler_bos_ve_var_olani_reddeder()
         Dim form = Ac()
         Dim uzun = New String("x"c, 60)
         For Each ad In {"  ", "Satranc", uzun, "  Robotik  "}
-            Yanitla(Sub() Tikla(form.Label8), Doldur(Of Form7)(Sub(f7) f7.TextBox1.Text = ad, Function(f7) f7.Button1), Cevap(DialogResult.OK))
+            YeniDers(form, ad)
         Next
-        Assert.Equal(2, Mesajlar.Count)
-        Assert.Contains("Ders Adi Bos Birakilamaz", Mesajlar(0))
-        Assert.Contains("Satranc Dersi Listede Zaten Var", Mesajlar(1))
-        Assert.Equal({"Satranc", "Resim", uzun.Substring(0, 39), "Robotik"}, form.ComboBox1.Items.Cast(Of String))
-        Assert.Equal("Robotik", form.ComboBox1.Text)
-        Mesajlar.Clear()
         For Each ad In {"", "Ece Su", uzun, "Can Er"}
             Yanitla(Sub() Tikla(form.Label9), Doldur(Of Form8)(Sub(f8) f8.TextBox1.Text = ad, Function(f8) f8.Button1), Cevap(DialogResult.OK))
         Next
-        Assert.Equal(2, Mesajlar.Count)
-        Assert.Contains("Ece Su Adli Ogretmen Listede Zaten Var", Mesajlar(1))
+        Assert.Equal({"Ders Adi Bos Birakilamaz.", "Satranc Dersi Listede Zaten Var.", "Ogretmen Adi Bos Birakilamaz.", "Ece Su Adli Ogretmen Listede Zaten Var."}, Mesajlar.Select(Function(m) m.Trim()))
+        Assert.Equal({"Satranc", "Resim", uzun.Substring(0, 39), "Robotik"}, form.ComboBox1.Items.Cast(Of String))
         Assert.Equal({"Mert Yol", "Ece Su", uzun.Substring(0, 49), "Can Er"}, form.ComboBox2.Items.Cast(Of String))
-        Assert.Equal("Can Er", form.ComboBox2.Text)
+        Assert.Equal("Robotik|Can Er", form.ComboBox1.Text & "|" & form.ComboBox2.Text)
         Assert.Equal(4L, Deger("SELECT (SELECT COUNT(*) FROM dersler) + (SELECT COUNT(*) FROM ogretmenler)"))
     End Sub
 
     <Fact>
     Public Sub Ders_eklenir_yeni_ada_kisa_ad_sorulur_ikinci_ogretmen_eklenir_kirmizilar_secilir()
         Dim form = Ac()
-        Yanitla(Sub() Tikla(form.Label8), Doldur(Of Form7)(Sub(f7) f7.TextBox1.Text = "Robotik", Function(f7) f7.Button1))
+        YeniDers(form, "Robotik")
         Kaydet(form, "10", "Robotik", "Ece Su", Yaz("ROB"))
         Kaydet(form, "9", "Satranc", "Ece Su")
-        Assert.Equal("Robotik|ROB|10|2|0|Ece Su;Satranc|SAT|9|2|0|Ece Su", String.Join(";", Sorgu("SELECT ders_adi, kisa_adi, sinif, hds, secen_ogr_say, ogretmeni FROM dersler WHERE ders_kodu NOT LIKE 'd%' ORDER BY ders_adi").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))))
-        Assert.Equal("Ece Su|Robotik|0;Ece Su|Satranc|0", String.Join(";", Sorgu("SELECT adi_soyadi, bransi, secen_ogr_say FROM ogretmenler WHERE ogretmen_kodu NOT LIKE 'o%' ORDER BY bransi").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))))
-        Assert.Equal(4, form.DataGridView5.Rows.Count)
+        Assert.Equal("Robotik|ROB|10|2|0|Ece Su;Satranc|SAT|9|2|0|Ece Su", Deger("SELECT group_concat(ders_adi||'|'||kisa_adi||'|'||sinif||'|'||hds||'|'||secen_ogr_say||'|'||ogretmeni, ';') FROM dersler WHERE ders_kodu NOT LIKE 'd%'"))
+        Assert.Equal("Mert Yol:Satranc:12;Ece Su:Resim:1;Ece Su:Robotik:0;Ece Su:Satranc:0", Deger(Ogretmenler))
         Kaydet(form, "9", "Satranc", "Ece Su")
         Assert.Contains("Zaten Sistemde Kayitli", Mesajlar.Single())
         form.Button5.PerformClick()
         Assert.Equal("3", form.Label7.Text)
-        Assert.Equal({"Resim|Ece Su", "Robotik|Ece Su", "Satranc|Ece Su"}, form.DataGridView5.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells(0).Value = True).Select(Function(r) r.Cells(2).Value & "|" & r.Cells(3).Value).OrderBy(Function(t) t))
+        Assert.Equal("9|Resim|Ece Su;10|Robotik|Ece Su;9|Satranc|Ece Su", String.Join(";", form.DataGridView5.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells(0).Value = True).Select(Function(r) Hucreler(r, 1, 3))))
     End Sub
 
     <Fact>
     Public Sub Yeni_ders_adinin_kisa_adi_bos_uzun_ya_da_kullanilmis_olamaz()
         Dim form = Ac()
-        Yanitla(Sub() Tikla(form.Label8), Doldur(Of Form7)(Sub(f7) f7.TextBox1.Text = "Robotik", Function(f7) f7.Button1))
+        YeniDers(form, "Robotik")
         Kaydet(form, "10", "Robotik", "Ece Su", Cevap(DialogResult.Cancel), Cevap(DialogResult.OK))
         Kaydet(form, "10", "Robotik", "Ece Su", Yaz("ROBOTIK2024"), Cevap(DialogResult.OK))
         Kaydet(form, "10", "Robotik", "Ece Su", Yaz("SAT"), Cevap(DialogResult.OK))
@@ -104,13 +101,9 @@ Public Class Form6Tests
         Dim form = Ac()
         Yanitla(Sub() form.Button11.PerformClick(), Cevap(DialogResult.OK))
         Assert.Contains("Hicbir Satir Secmemissiniz", Mesajlar.Last())
-        HucreTikla(form.DataGridView5, Satir(form, "9", "Satranc", "Mert Yol"))
+        HucreTikla(form.DataGridView5, Satir(form.DataGridView5, 3, "Mert Yol"))
         Yanitla(Sub() form.Button11.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
-        Assert.Equal("Resim", Deger("SELECT group_concat(ders_adi) FROM dersler"))
-        Assert.Equal("Resim", Deger("SELECT group_concat(dersin_adi) FROM secimler"))
-        Assert.Equal("101:1;102:0", Deger("SELECT group_concat(numarasi || ':' || sectigi_ders_say, ';') FROM ogrenciler"))
-        Assert.Equal(1L, Deger("SELECT sectigi_ders_say FROM secimler"))
-        Assert.Equal("0;1", Deger("SELECT group_concat(secen_ogr_say, ';') FROM ogretmenler"))
+        Assert.Equal("Resim Resim:1 101:1;102:0 0;1", Deger("SELECT (SELECT group_concat(ders_adi) FROM dersler)||' '||(SELECT group_concat(dersin_adi||':'||sectigi_ders_say) FROM secimler)||' '||(SELECT group_concat(numarasi||':'||sectigi_ders_say, ';') FROM ogrenciler)||' '||(SELECT group_concat(secen_ogr_say, ';') FROM ogretmenler)"))
         Assert.Equal(0L, Programda("Mert Yol"))
         Assert.Equal(3L, Programda("Ece Su"))
         Assert.Equal(1, form.DataGridView5.Rows.Count)
@@ -119,17 +112,14 @@ Public Class Form6Tests
     <Fact>
     Public Sub Isaretli_ogretmenin_dersleri_silinir_yeni_ve_yeniden_dizilen_satirlar_kisa_adla_eslesir()
         Dim form = Ac()
-        ' A new row for a course name that already has a short name: deleting its teacher also
-        ' clears that teacher's timetable rows for the course.
+        ' The new row reuses the course name's short name; deleting its teacher clears that
+        ' teacher's timetable rows of the course.
         Kaydet(form, "10", "Satranc", "Mert Yol")
-        HucreTikla(form.DataGridView5, Satir(form, "10", "Satranc", "Mert Yol"))
+        HucreTikla(form.DataGridView5, form.DataGridView5.Rows.Count - 1)
         Yanitla(Sub() form.Button4.PerformClick(), Cevap(DialogResult.No))
         Assert.Equal(3L, Deger("SELECT COUNT(*) FROM dersler"))
         Yanitla(Sub() form.Button4.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
-        Assert.Equal("Resim", Deger("SELECT group_concat(ders_adi) FROM dersler"))
-        Assert.Equal("Ece Su", Deger("SELECT group_concat(adi_soyadi) FROM ogretmenler"))
-        Assert.Equal("Resim", Deger("SELECT group_concat(dersin_adi) FROM secimler"))
-        Assert.Equal("101:1;102:0", Deger("SELECT group_concat(numarasi || ':' || sectigi_ders_say, ';') FROM ogrenciler"))
+        Assert.Equal("Resim Ece Su Resim 101:1;102:0", Deger("SELECT (SELECT group_concat(ders_adi) FROM dersler)||' '||(SELECT group_concat(adi_soyadi) FROM ogretmenler)||' '||(SELECT group_concat(dersin_adi) FROM secimler)||' '||(SELECT group_concat(numarasi||':'||sectigi_ders_say, ';') FROM ogrenciler)"))
         Assert.Equal(0L, Programda("Mert Yol"))
         ' The rebuilt list still deletes by short name.
         Assert.Equal(1, form.DataGridView5.Rows.Count)
@@ -142,30 +132,24 @@ Public Class Form6Tests
     <Fact>
     Public Sub Form9_ders_adini_ogretmenini_saatini_degistirir_sayilar_tasinir()
         Dim form = Ac()
-        Dim sira = Satir(form, "9", "Satranc", "Mert Yol")
-        Yanitla(Sub() CiftTikla(form.DataGridView5, sira), Doldur(Of Form9)(Sub(f9)
-                                                                                f9.ComboBox1.SelectedItem = "Resim"
-                                                                                f9.NumericUpDown1.Value = 4
-                                                                            End Sub, Function(f9) f9.Button3), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
+        Dim sira = Satir(form.DataGridView5, 3, "Mert Yol")
+        Duzenle(form, "Resim", "Mert Yol", 4, Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
         Assert.Contains("Basariyla Guncellendi", Mesajlar.Last())
-        Assert.Equal("Resim|RES|9|4|12|Mert Yol", String.Join("|", Sorgu("SELECT ders_adi, kisa_adi, sinif, hds, secen_ogr_say, ogretmeni FROM dersler WHERE ders_kodu='d1'").Rows(0).ItemArray))
-        Assert.Equal("Mert Yol:Satranc:0;Ece Su:Resim:1;Mert Yol:Resim:12", Deger("SELECT group_concat(adi_soyadi || ':' || bransi || ':' || secen_ogr_say, ';') FROM ogretmenler"))
-        Assert.Equal("s1:Resim:Mert Yol:12;s2:Resim:Mert Yol:12;s3:Resim:Ece Su:1", Deger("SELECT group_concat(secim_kodu || ':' || dersin_adi || ':' || ogretmen || ':' || secen_ogr_say, ';') FROM secimler"))
-        Assert.Equal("Resim:RES:Mert Yol;Resim:RES:Ece Su", Deger("SELECT group_concat(ders_adi || ':' || kisa_adi || ':' || ogretmen, ';') FROM ders_programi"))
-        Assert.Equal("Resim|Mert Yol|4", String.Join("|", form.DataGridView5.Rows(sira).Cells.Cast(Of DataGridViewCell).Skip(2).Take(3).Select(Function(c) c.Value)))
+        Assert.Equal("Resim|RES|9|4|12|Mert Yol", Deger("SELECT ders_adi||'|'||kisa_adi||'|'||sinif||'|'||hds||'|'||secen_ogr_say||'|'||ogretmeni FROM dersler WHERE ders_kodu='d1'"))
+        Assert.Equal("Mert Yol:Satranc:0;Ece Su:Resim:1;Mert Yol:Resim:12", Deger(Ogretmenler))
+        Assert.Equal("s1:Resim:Mert Yol:12;s2:Resim:Mert Yol:12;s3:Resim:Ece Su:1", Deger("SELECT group_concat(secim_kodu||':'||dersin_adi||':'||ogretmen||':'||secen_ogr_say, ';') FROM secimler"))
+        Assert.Equal("Resim:RES:Mert Yol;Resim:RES:Ece Su", Deger("SELECT group_concat(ders_adi||':'||kisa_adi||':'||ogretmen, ';') FROM ders_programi"))
+        Assert.Equal("Resim|Mert Yol|4", Hucreler(form.DataGridView5.Rows(sira), 2, 3))
+        Assert.True(form.Enabled)
     End Sub
 
     <Fact>
     Public Sub Form9_dokunulmayan_haftalik_saati_korur_var_olan_dersi_reddeder()
         Dim form = Ac()
-        Dim sira = Satir(form, "9", "Satranc", "Mert Yol")
-        Yanitla(Sub() CiftTikla(form.DataGridView5, sira), Doldur(Of Form9)(Sub(f9)
-                                                                                f9.ComboBox1.SelectedItem = "Resim"
-                                                                                f9.ComboBox2.SelectedItem = "Ece Su"
-                                                                            End Sub, Function(f9) f9.Button3), Cevap(DialogResult.OK))
+        Duzenle(form, "Resim", "Ece Su", 0, Cevap(DialogResult.OK))
         Assert.Contains("Daha Once Olusturulmus", Mesajlar.Last())
-        Yanitla(Sub() CiftTikla(form.DataGridView5, sira), Doldur(Of Form9)(Sub(f9) f9.ComboBox2.SelectedItem = "Ece Su", Function(f9) f9.Button3), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
-        Assert.Equal("Satranc|3|Ece Su", String.Join("|", Sorgu("SELECT ders_adi, hds, ogretmeni FROM dersler WHERE ders_kodu='d1'").Rows(0).ItemArray))
-        Assert.Equal("Mert Yol:Satranc:0;Ece Su:Resim:1;Ece Su:Satranc:12", Deger("SELECT group_concat(adi_soyadi || ':' || bransi || ':' || secen_ogr_say, ';') FROM ogretmenler"))
+        Duzenle(form, "Satranc", "Ece Su", 0, Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
+        Assert.Equal("Satranc|3|Ece Su", Deger("SELECT ders_adi||'|'||hds||'|'||ogretmeni FROM dersler WHERE ders_kodu='d1'"))
+        Assert.Equal("Mert Yol:Satranc:0;Ece Su:Resim:1;Ece Su:Satranc:12", Deger(Ogretmenler))
     End Sub
 End Class

@@ -1,28 +1,51 @@
-' Helpers of the student and course tests (Form4 to Form12).
-''' <summary>Raises the events a user's click would raise, through the controls' own On... methods, and fills dialogs.</summary>
+' Helpers of the student and course tests (Form4 to Form12): they raise the events a user's click or drag
+' would raise, through the controls' own protected On... methods, and fill dialogs.
 Friend Module KontrolOlaylari
-    Private Sub Tetikle(grid As DataGridView, olay As String, satir As Integer)
-        grid.CurrentCell = grid.Rows(satir).Cells(1)
-        GetType(DataGridView).GetMethod(olay, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, satir)})
+    Private Const Gizli = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+    Private Sub Olay(kontrol As Control, ad As String, e As EventArgs)
+        kontrol.GetType().GetMethod(ad, Gizli, Nothing, {e.GetType()}, Nothing).Invoke(kontrol, {e})
     End Sub
 
+    Private Sub Alan(form As Form, ad As String, deger As Object)
+        form.GetType().GetField(ad, Gizli).SetValue(form, deger)
+    End Sub
+
+    Public Function Satir(grid As DataGridView, sutun As Integer, deger As String) As Integer
+        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(sutun).Value = deger).Index
+    End Function
+
+    Public Function Hucreler(satir As DataGridViewRow, ilk As Integer, kac As Integer) As String
+        Return String.Join("|", satir.Cells.Cast(Of DataGridViewCell).Skip(ilk).Take(kac).Select(Function(c) c.Value))
+    End Function
+
+    Public Function Liste(grid As DataGridView) As String
+        Return String.Join(";", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) Hucreler(r, 0, 4)))
+    End Function
+
     Public Sub HucreTikla(grid As DataGridView, satir As Integer)
-        Tetikle(grid, "OnCellContentClick", satir)
+        grid.CurrentCell = grid.Rows(satir).Cells(1)
+        Olay(grid, "OnCellContentClick", New DataGridViewCellEventArgs(1, satir))
     End Sub
 
     Public Sub CiftTikla(grid As DataGridView, satir As Integer)
-        Tetikle(grid, "OnCellDoubleClick", satir)
+        grid.CurrentCell = grid.Rows(satir).Cells(1)
+        Olay(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, satir))
+    End Sub
+
+    ''' <summary>Clicks a label.</summary>
+    Public Sub Tikla(kontrol As Control)
+        Olay(kontrol, "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>Answer for a dialog whose own button does the work (and may open message boxes): fills the
     ''' dialog, clicks the button once the answer has returned, and closes the dialog if it is still open.</summary>
     Public Function Doldur(Of T As Form)(hazirla As Action(Of T), dugme As Func(Of T, Button)) As Func(Of Form, DialogResult)
         Return Function(f)
-                   Dim d As T = CType(f, T)
-                   hazirla(d)
-                   d.BeginInvoke(New MethodInvoker(Sub()
-                                                       dugme(d).PerformClick()
-                                                       If Not d.IsDisposed Then d.Close()
+                   hazirla(f)
+                   f.BeginInvoke(New MethodInvoker(Sub()
+                                                       dugme(f).PerformClick()
+                                                       If Not f.IsDisposed Then f.Close()
                                                    End Sub))
                    Return DialogResult.None
                End Function
@@ -33,26 +56,20 @@ Friend Module KontrolOlaylari
         Return If(TryCast(kontrol, TextBox), kontrol.Controls.Cast(Of Control).Select(Function(c) Kutu(c)).FirstOrDefault(Function(k) k IsNot Nothing))
     End Function
 
-    ''' <summary>A drag of row <paramref name="satir"/> of one list onto <paramref name="hedef"/>: sets what the
-    ''' source list's MouseDown sets before its DoDragDrop (which waits for a real mouse under Mono), then
-    ''' raises DragOver and DragDrop on the target with the row index as the data.</summary>
+    ''' <summary>Drags row <paramref name="satir"/> of one list onto <paramref name="hedef"/>: sets what the source
+    ''' list's MouseDown sets before its DoDragDrop (which waits for a real mouse under Mono), then raises
+    ''' DragOver and DragDrop on the target with the row index as the data.</summary>
     Public Sub Surukle(form As Form, kaynak As String, hedef As DataGridView, satir As Integer)
-        form.GetType().GetField("kaynak", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, kaynak)
-        Dim olay As New DragEventArgs(New DataObject(satir), 1, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
-        For Each ad In {"OnDragOver", "OnDragDrop"}
-            GetType(Control).GetMethod(ad, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(hedef, {olay})
-        Next
+        Alan(form, "kaynak", kaynak)
+        Dim e As New DragEventArgs(New DataObject(satir), 1, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
+        Olay(hedef, "OnDragOver", e)
+        Olay(hedef, "OnDragDrop", e)
     End Sub
 
-    ''' <summary>Before the test disposes a list screen (Form10, Form12): Mono empties its lists while disposing,
-    ''' and SelectionChanged would answer that by reloading the empty list. The menu's ShowDialog only hides
-    ''' the screen, so this turns the reload off as the screen's Load does.</summary>
+    ''' <summary>Before a test disposes Form10 or Form12: Mono empties their lists while disposing, and
+    ''' SelectionChanged would answer by reloading from the empty list. The menu's ShowDialog only hides
+    ''' them, so this turns the reload off as their Load does.</summary>
     Public Sub Kapanisa_Hazirla(form As Form)
-        form.GetType().GetField("kontrol", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, False)
-    End Sub
-
-    ''' <summary>Clicks a control that has no PerformClick (a label), through its OnClick.</summary>
-    Public Sub Tikla(kontrol As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kontrol, {EventArgs.Empty})
+        Alan(form, "kontrol", False)
     End Sub
 End Module
