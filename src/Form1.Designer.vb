@@ -21,11 +21,18 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button12 = New System.Windows.Forms.Button()
         Me.Button13 = New System.Windows.Forms.Button()
         Me.Button15 = New System.Windows.Forms.Button()
         Me.Button19 = New System.Windows.Forms.Button()
         Me.Button20 = New System.Windows.Forms.Button()
         Me.Button23 = New System.Windows.Forms.Button()
+        Me.Button26 = New System.Windows.Forms.Button()
+        Me.Button27 = New System.Windows.Forms.Button()
+        Me.Button28 = New System.Windows.Forms.Button()
         Me.Button29 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
@@ -37,6 +44,42 @@ Partial Class Form1
         Me.Button3.TabIndex = 1
         Me.Button3.Text = "Sabit Bilgiler"
         Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(12, 58)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(300, 36)
+        Me.Button4.TabIndex = 2
+        Me.Button4.Text = "Ogrenci Guncelleme"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(324, 58)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(300, 36)
+        Me.Button6.TabIndex = 3
+        Me.Button6.Text = "Ogretmen/Ders Guncelleme"
+        Me.Button6.UseVisualStyleBackColor = True
+        '
+        'Button10
+        '
+        Me.Button10.Location = New System.Drawing.Point(12, 104)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(300, 36)
+        Me.Button10.TabIndex = 4
+        Me.Button10.Text = "Derse Ogrenci Secme"
+        Me.Button10.UseVisualStyleBackColor = True
+        '
+        'Button12
+        '
+        Me.Button12.Location = New System.Drawing.Point(324, 104)
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(300, 36)
+        Me.Button12.TabIndex = 5
+        Me.Button12.Text = "Ogrenciye Ders Secme"
+        Me.Button12.UseVisualStyleBackColor = True
         '
         'Button13
         '
@@ -83,6 +126,33 @@ Partial Class Form1
         Me.Button23.Text = "Tum Verileri Sil"
         Me.Button23.UseVisualStyleBackColor = True
         '
+        'Button26
+        '
+        Me.Button26.Location = New System.Drawing.Point(324, 288)
+        Me.Button26.Name = "Button26"
+        Me.Button26.Size = New System.Drawing.Size(300, 36)
+        Me.Button26.TabIndex = 13
+        Me.Button26.Text = "Ogrenci Transferi"
+        Me.Button26.UseVisualStyleBackColor = True
+        '
+        'Button27
+        '
+        Me.Button27.Location = New System.Drawing.Point(12, 334)
+        Me.Button27.Name = "Button27"
+        Me.Button27.Size = New System.Drawing.Size(300, 36)
+        Me.Button27.TabIndex = 14
+        Me.Button27.Text = "Derslik Atama"
+        Me.Button27.UseVisualStyleBackColor = True
+        '
+        'Button28
+        '
+        Me.Button28.Location = New System.Drawing.Point(324, 334)
+        Me.Button28.Name = "Button28"
+        Me.Button28.Size = New System.Drawing.Size(300, 36)
+        Me.Button28.TabIndex = 15
+        Me.Button28.Text = "Grup Optimizasyonu"
+        Me.Button28.UseVisualStyleBackColor = True
+        '
         'Button29
         '
         Me.Button29.Location = New System.Drawing.Point(12, 380)
@@ -98,11 +168,18 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(636, 428)
         Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.Button10)
+        Me.Controls.Add(Me.Button12)
         Me.Controls.Add(Me.Button13)
         Me.Controls.Add(Me.Button15)
         Me.Controls.Add(Me.Button19)
         Me.Controls.Add(Me.Button20)
         Me.Controls.Add(Me.Button23)
+        Me.Controls.Add(Me.Button26)
+        Me.Controls.Add(Me.Button27)
+        Me.Controls.Add(Me.Button28)
         Me.Controls.Add(Me.Button29)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -113,10 +190,17 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents Button15 As System.Windows.Forms.Button
     Friend WithEvents Button19 As System.Windows.Forms.Button
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
     Friend WithEvents Button29 As System.Windows.Forms.Button
 End Class

@@ -438,7 +438,7 @@ Partial Public Class Form19
             Call Ders_Ogrencilerini_Dagit(0, "a")
         Else
             MsgBox("          Sisteme Kayitli Hicbir Ders Bulunamadi.", MsgBoxStyle.OkOnly, "UYARI")
-            Me.Dispose()
+            Me.Close()
         End If
 
 

@@ -175,9 +175,9 @@ Public Class Form26
             kontrol = True
         Else
             MsgBox("          Sisteme Kayitli Hicbir Ders Bulunamadi.", vbOKOnly, "UYARI")
-            ' With no courses the form is disposed at once. The code below expects at least one
-            ' row in both grids.
-            Me.Dispose()
+            ' With no courses the form is closed at once (not disposed: under Mono, ShowDialog throws
+            ' on a form disposed in Load). The code below expects at least one row in both grids.
+            Me.Close()
         End If
         ExcelBekle.Visible = False
     End Sub

@@ -324,7 +324,7 @@ Public Class Form27
 
         If Ders_programiDataGridView.Rows.Count = 0 Then
             MsgBox("          Henuz Ogretmen Ders Programini Yapmamissiniz. Lutfen Once Ogretmen Ders Programini Yapiniz.", vbOKOnly, "UYARI")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 

@@ -15,4 +15,27 @@ Public Class MenuTests
                                                   End Function)
         Assert.StartsWith("Hakkinda|Kasif Belnodor", metin)
     End Sub
+
+    <Fact>
+    Public Sub Her_dugme_kendi_ekranini_acar_bos_veritabaninda_kapanan_ekranlar_menuyu_bozmaz()
+        Dim kendini_kapatan = {"Form10", "Form12", "Form19", "Form26", "Form27"}
+        Dim menu = Formlar.Form1
+        menu.Show()
+        For Each dugme As Button In menu.Controls.OfType(Of Button)()
+            Dim acilan As New List(Of String)
+            Dim kaydet As Func(Of Form, DialogResult) = Function(f)
+                                                             acilan.Add(f.Name)
+                                                             Return If(kendini_kapatan.Contains(f.Name), DialogResult.None, DialogResult.Cancel)
+                                                         End Function
+            Dim mesaj = Mesajlar.Count
+            Yanitla(Sub() dugme.PerformClick(), kaydet, kaydet)
+            Dim ekran = "Form" & dugme.Name.Substring(6)
+            If kendini_kapatan.Contains(ekran) Then
+                Assert.Matches("Hicbir (Ders|Ogrenci) Bulunamadi|Ders Programini Yapmamissiniz", Mesajlar(mesaj))
+            Else
+                Assert.Equal(ekran, acilan(0))
+            End If
+            Assert.True(menu.Enabled)
+        Next
+    End Sub
 End Class
