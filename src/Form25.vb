@@ -234,8 +234,7 @@ Public Class Form25
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
 
-        ' With only one imported row this block is skipped, leaving the four grids empty.
-        If DataGridView5.Rows.Count > 1 Then
+        If DataGridView5.Rows.Count > 0 Then
 
 
             Dim i, j As Integer
