@@ -20,6 +20,7 @@ Partial Class Form1
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button6 = New System.Windows.Forms.Button()
@@ -30,11 +31,22 @@ Partial Class Form1
         Me.Button19 = New System.Windows.Forms.Button()
         Me.Button20 = New System.Windows.Forms.Button()
         Me.Button23 = New System.Windows.Forms.Button()
+        Me.Button24 = New System.Windows.Forms.Button()
+        Me.Button25 = New System.Windows.Forms.Button()
         Me.Button26 = New System.Windows.Forms.Button()
         Me.Button27 = New System.Windows.Forms.Button()
         Me.Button28 = New System.Windows.Forms.Button()
         Me.Button29 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(12, 12)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(300, 36)
+        Me.Button2.TabIndex = 0
+        Me.Button2.Text = "Excelden Kurs Programi Alma"
+        Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
         '
@@ -126,6 +138,24 @@ Partial Class Form1
         Me.Button23.Text = "Tum Verileri Sil"
         Me.Button23.UseVisualStyleBackColor = True
         '
+        'Button24
+        '
+        Me.Button24.Location = New System.Drawing.Point(324, 242)
+        Me.Button24.Name = "Button24"
+        Me.Button24.Size = New System.Drawing.Size(300, 36)
+        Me.Button24.TabIndex = 11
+        Me.Button24.Text = "Ebadan Kurs Programi Alma (Web Sayfasindan)"
+        Me.Button24.UseVisualStyleBackColor = True
+        '
+        'Button25
+        '
+        Me.Button25.Location = New System.Drawing.Point(12, 288)
+        Me.Button25.Name = "Button25"
+        Me.Button25.Size = New System.Drawing.Size(300, 36)
+        Me.Button25.TabIndex = 12
+        Me.Button25.Text = "Ebadan Kurs Programi Alma (Excel Dosyasindan)"
+        Me.Button25.UseVisualStyleBackColor = True
+        '
         'Button26
         '
         Me.Button26.Location = New System.Drawing.Point(324, 288)
@@ -167,6 +197,7 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(636, 428)
+        Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Button6)
@@ -177,6 +208,8 @@ Partial Class Form1
         Me.Controls.Add(Me.Button19)
         Me.Controls.Add(Me.Button20)
         Me.Controls.Add(Me.Button23)
+        Me.Controls.Add(Me.Button24)
+        Me.Controls.Add(Me.Button25)
         Me.Controls.Add(Me.Button26)
         Me.Controls.Add(Me.Button27)
         Me.Controls.Add(Me.Button28)
@@ -189,6 +222,7 @@ Partial Class Form1
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button6 As System.Windows.Forms.Button
@@ -199,6 +233,8 @@ Partial Class Form1
     Friend WithEvents Button19 As System.Windows.Forms.Button
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
     Friend WithEvents Button26 As System.Windows.Forms.Button
     Friend WithEvents Button27 As System.Windows.Forms.Button
     Friend WithEvents Button28 As System.Windows.Forms.Button

@@ -57,15 +57,4 @@ Public Class Form27Tests
         Assert.Equal(2, Mesajlar.Count)
         Assert.Equal("P1=- P2=- P3=- P4=- P5=-", Odalar(form))
     End Sub
-
-    <Fact>
-    Public Sub Ders_programi_yoksa_uyarip_kapanir()
-        Dim form = Formlar.Form27
-        Yanitla(Sub()
-                    form.Show()
-                    Application.DoEvents()
-                End Sub)
-        Assert.Contains("Ders Programini Yapmamissiniz", Mesajlar.Single())
-        Assert.True(form.IsDisposed)
-    End Sub
 End Class

@@ -37,5 +37,12 @@ Public Class MenuTests
             End If
             Assert.True(menu.Enabled)
         Next
+        Calistir("INSERT INTO ders_programi (program_kodu, sinif, kisa_adi, ogretmen, grup_adi) VALUES ('p1', '9', 'MAT', 'Ali', 'GRUP 1')")
+        Dim satir = -1
+        Yanitla(Sub() menu.Button27.PerformClick(), Function(f)
+                                                      satir = CType(f, Form27).PROGRAM.Rows.Count
+                                                      Return DialogResult.Cancel
+                                                  End Function)
+        Assert.Equal(1, satir)
     End Sub
 End Class
