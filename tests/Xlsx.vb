@@ -1,6 +1,5 @@
 ' Writes a small .xlsx file for the import tests: one sheet, the given rows from row 1 and
 ' column A; a numeric text becomes a number cell, any other text an inline string, "" an empty cell.
-Imports System.IO.Compression
 
 Friend Module Xlsx
     Private Const Ana As String = "http://schemas.openxmlformats.org/spreadsheetml/2006/main"

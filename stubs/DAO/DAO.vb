@@ -2,8 +2,6 @@
 ' (Form2, Form3, Form19.5). Each record added through a Recordset is written at once into the
 ' named table of the SQLite file given to OpenDatabase, through Mono.Data.Sqlite.
 ' The root namespace of this project is DAO, so these classes are DAO.DBEngine, DAO.Database ...
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Public Class DBEngine
 

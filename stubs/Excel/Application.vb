@@ -1,8 +1,6 @@
 ' Stands in for the Excel application, which the program makes late bound with
 ' CreateObject("Excel.Application"). Written from the program's calls only; there is no
 ' window, so showing it (Visible = True) writes each workbook to a text file.
-Imports System.IO
-Imports System.Runtime.InteropServices
 
 <ProgId("Excel.Application")>
 Public Class Application

@@ -1,7 +1,6 @@
 ' Stands in for the Excel application's workbooks: Add makes an empty book, Open reads the
 ' first sheet of an .xls or .xlsx file (through ExcelDataReader). The newest book is the
 ' active one.
-Imports System.IO
 
 Public Class Workbooks
     Private Shared sayac As Integer

@@ -1,6 +1,5 @@
 ' Stands in for an Excel worksheet: cell values by (row, column), page settings that are
 ' only kept, and Paste of the application's copied range at its selection.
-Imports System.IO
 
 Public Class Worksheet
     Friend ReadOnly Uygulama As Application
