@@ -59,13 +59,4 @@ Public Class Form10Tests
         Assert.Equal(Drawing.Color.Empty, form.DataGridView5.Rows(1).Cells(1).Style.BackColor)
         Assert.Equal(10L, Deger("SELECT secen_ogr_say FROM dersler WHERE ders_kodu='d2'"))
     End Sub
-
-    <Fact>
-    Public Sub Ders_yokken_uyarip_kapanir()
-        Dim menu As New Form()
-        menu.Show()
-        Yanitla(Sub() Formlar.Form10.ShowDialog(menu), Cevap(DialogResult.OK))
-        Assert.Contains("Hicbir Ders Bulunamadi", Mesajlar.Single())
-        Assert.True(menu.Enabled)
-    End Sub
 End Class

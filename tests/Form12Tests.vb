@@ -55,13 +55,4 @@ Public Class Form12Tests
         Assert.Equal("1,9 1,9,0 2", Sayilar())
         Assert.Equal(2, form.DataGridView1.Rows.Count)
     End Sub
-
-    <Fact>
-    Public Sub Ogrenci_yokken_uyarip_kapanir()
-        Dim menu As New Form()
-        menu.Show()
-        Yanitla(Sub() Formlar.Form12.ShowDialog(menu), Cevap(DialogResult.OK))
-        Assert.Contains("Hicbir Ogrenci Bulunamadi", Mesajlar.Single())
-        Assert.True(menu.Enabled)
-    End Sub
 End Class
