@@ -5,6 +5,7 @@ Partial Class Form10
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        kontrol = False ' Mono's grids clear their selection while disposed; the students must not reload then
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -9,11 +9,6 @@ Public Class Form10Tests
         "INSERT INTO secimler VALUES ('s1','9','9-A','101','Ali Can',1,'Satranc','Mert Yol',1,'-');" &
         "INSERT INTO ders_programi_ogrenci (numarasi, adi_soyadi, dersin_kisa_adi, ogretmen) VALUES ('101','Ali Can','SAT','Mert Yol')"
 
-    Public Overrides Sub Dispose()
-        Kapanisa_Hazirla(Formlar.Form10)
-        MyBase.Dispose()
-    End Sub
-
     Private Function Sayilar() As String
         Return Deger("SELECT (SELECT group_concat(secen_ogr_say) FROM dersler WHERE ders_kodu='d1') || ' ' || (SELECT group_concat(secen_ogr_say) FROM ogretmenler WHERE ogretmen_kodu='o1') || ' ' || (SELECT group_concat(numarasi || ':' || sectigi_ders_say) FROM ogrenciler WHERE sinifi='9')")
     End Function

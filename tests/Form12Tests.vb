@@ -2,11 +2,6 @@
 Public Class Form12Tests
     Inherits Ortam
 
-    Public Overrides Sub Dispose()
-        Kapanisa_Hazirla(Formlar.Form12)
-        MyBase.Dispose()
-    End Sub
-
     Private Function Ogrenci(form As Form12, no As String) As Form12
         form.DataGridView5.CurrentCell = form.DataGridView5.Rows(Satir(form.DataGridView5, 1, no)).Cells(0)
         Return form

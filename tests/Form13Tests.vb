@@ -3,7 +3,7 @@ Public Class Form13Tests
 
     Private Shared Sub Tikla(ByVal form As Form13, ByVal satir As Integer, ByVal sutun As Integer)
         form.DataGridView2.CurrentCell = form.DataGridView2.Rows(satir).Cells(sutun)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.DataGridView2, {New DataGridViewCellEventArgs(sutun, satir)})
+        Olay(form.DataGridView2, "OnCellClick", New DataGridViewCellEventArgs(sutun, satir))
     End Sub
 
     <Fact>

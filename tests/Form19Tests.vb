@@ -48,7 +48,7 @@ Public Class Form19Tests
         Dim hucre = form.DataGridView6.GetCellDisplayRectangle(0, grup, False)
         Dim nokta = form.DataGridView6.PointToScreen(New Drawing.Point(hucre.X + 5, hucre.Y + 5))
         Dim e As New DragEventArgs(New DataObject(CObj(satir)), 0, nokta.X, nokta.Y, DragDropEffects.Copy, DragDropEffects.Copy)
-        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.DataGridView6, {e})
+        Olay(form.DataGridView6, "OnDragDrop", e)
     End Sub
 
     <Fact>

@@ -30,8 +30,8 @@ Public Class Form28Tests
         Dim r = g.GetCellDisplayRectangle(0, hedef, False)
         Dim p = g.PointToScreen(New Drawing.Point(r.X + 2, r.Y + 2))
         Dim e As New DragEventArgs(New DataObject(ogrenci), 0, p.X, p.Y, DragDropEffects.Copy, DragDropEffects.Copy)
-        For Each olay In {"OnDragOver", "OnDragDrop"}
-            GetType(Control).GetMethod(olay, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {e})
+        For Each ad In {"OnDragOver", "OnDragDrop"}
+            Olay(g, ad, e)
         Next
     End Sub
 

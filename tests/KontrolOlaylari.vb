@@ -1,9 +1,9 @@
-' Helpers of the student and course tests (Form4 to Form12): they raise the events a user's click or drag
-' would raise, through the controls' own protected On... methods, and fill dialogs.
+' Helpers of the form tests: they raise the events a user's click or drag would raise, through the
+' controls' own protected On... methods, and fill dialogs.
 Friend Module KontrolOlaylari
     Private Const Gizli = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
-    Private Sub Olay(kontrol As Control, ad As String, e As EventArgs)
+    Public Sub Olay(kontrol As Control, ad As String, e As EventArgs)
         kontrol.GetType().GetMethod(ad, Gizli, Nothing, {e.GetType()}, Nothing).Invoke(kontrol, {e})
     End Sub
 
@@ -64,12 +64,5 @@ Friend Module KontrolOlaylari
         Dim e As New DragEventArgs(New DataObject(satir), 1, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
         Olay(hedef, "OnDragOver", e)
         Olay(hedef, "OnDragDrop", e)
-    End Sub
-
-    ''' <summary>Before a test disposes Form10 or Form12: Mono empties their lists while disposing, and
-    ''' SelectionChanged would answer by reloading from the empty list. The menu's ShowDialog only hides
-    ''' them, so this turns the reload off as their Load does.</summary>
-    Public Sub Kapanisa_Hazirla(form As Form)
-        Alan(form, "kontrol", False)
     End Sub
 End Module
