@@ -498,7 +498,7 @@ Partial Public Class Form19
 
         Else
             MsgBox("          Sisteme Kayitli Hicbir Ders Bulunamadi.", MsgBoxStyle.OkOnly, "UYARI")
-            Me.Dispose()
+            Me.Close()
         End If
 
 

@@ -431,7 +431,7 @@ Partial Public Class Form19
 
         If soru = MsgBoxResult.Yes Then
             ' Choosing Yes closes the form without saving. Choosing No leaves it open.
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

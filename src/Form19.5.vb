@@ -189,8 +189,8 @@ Partial Public Class Form19
             Exit Sub
         End Try
         ExcelBekle.Visible = False
-        ' The form is disposed only after all three tables are written and the database is closed.
-        Dispose()
+        ' The form is closed only after all three tables are written and the database is closed.
+        Me.Close()
 
     End Sub
 

@@ -448,7 +448,7 @@ Public Class Form26
             ' 7 is the vbNo result.
             If karar = 7 Then Exit Sub 'secim iptal
         End If
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click

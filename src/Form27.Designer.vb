@@ -5,6 +5,7 @@ Partial Class Form27
     'Form Dispose edilirken birşeyler silmek için kullanılır. (temizlik kodları)
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        musait = False ' Mono's grids clear their selection while disposed; the free rooms must not reload then
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -452,8 +452,8 @@ Public Class Form27
         Next
         ExcelBekle.Visible = False
         MsgBox("          Derslik Bilgileriniz Basariyla Programlara Islenmistir.", vbOKOnly, "ISLEM BASARILI")
-        ' Dispose closes the form once the save loop ends.
-        Me.Dispose()
+        ' The form closes once the save loop ends.
+        Me.Close()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
