@@ -34,4 +34,30 @@ Public Class Form13Tests
         Yanitla(Sub() form.Button4.PerformClick(), Cevap(DialogResult.No))
         Assert.Equal(2L, Deger("SELECT COUNT(*) FROM musait_saatler"))
     End Sub
+
+    <Fact>
+    Public Sub Menuden_acilan_tablo_her_gorunen_satirinda_fare_hareketini_kaldirir()
+        Dim menu = Formlar.Form1
+        menu.Show()
+        Dim hata As Exception = Nothing
+        Dim satirlar = 0
+        Yanitla(Sub() menu.Button13.PerformClick(), Function(f)
+                                                      Dim grid = CType(f, Form13).DataGridView2
+                                                      Try
+                                                          For sira = 0 To grid.RowCount - 1
+                                                              Dim hucre = grid.GetCellDisplayRectangle(0, sira, False)
+                                                              Dim orta As New Drawing.Point(hucre.X + hucre.Width \ 2, hucre.Y + hucre.Height \ 2)
+                                                              If Not grid.ClientRectangle.Contains(orta) Then Continue For
+                                                              Cursor.Position = grid.PointToScreen(orta)
+                                                              Olay(grid, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+                                                              satirlar += 1
+                                                          Next
+                                                      Catch ex As Exception
+                                                          hata = ex
+                                                      End Try
+                                                      Return DialogResult.Cancel
+                                                  End Function)
+        Assert.Null(hata)
+        Assert.Equal(16, satirlar)
+    End Sub
 End Class

@@ -66,6 +66,13 @@ Public Class Form19Tests
     End Sub
 
     <Fact>
+    Public Sub Park_edilen_paneller_pencerenin_disinda_kalir()
+        Dim form = Ac(20)
+        Assert.False(form.ClientRectangle.IntersectsWith(form.Panel4.Bounds))
+        Assert.False(form.ClientRectangle.IntersectsWith(form.Panel5.Bounds))
+    End Sub
+
+    <Fact>
     Public Sub Otomatik_atama_cakisani_kaydeder_ve_kutu_isaretliyse_gruplari_dengeler()
         Dim form = Ac(20)
         form.CheckBox2.Checked = False
