@@ -345,7 +345,7 @@ Public Class Form2
         End If
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' The labels hold "0" from Form2_Load until Button4 sets them.
+        ' The labels hold "0" from Form2_Load until Button4 sets them; Label6 sets them back.
         If Trim(Label12.Text) = "0" And Trim(Label13.Text) = "0" And Trim(Label14.Text) = "0" And Trim(Label16.Text) = "0" Then
             MsgBox("          Tablolarinizda Veritabanina Aktarilmak Uzere Hicbir Bilgi Bulunamadi.", MsgBoxStyle.OkOnly, "Veri Yok")
         Else
@@ -619,5 +619,9 @@ Public Class Form2
         DataGridView3.Rows.Clear()
         DataGridView4.Rows.Clear()
         DataGridView5.Rows.Clear()
+        Label12.Text = "0"
+        Label13.Text = "0"
+        Label14.Text = "0"
+        Label16.Text = "0"
     End Sub
 End Class

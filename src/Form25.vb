@@ -150,6 +150,10 @@ Public Class Form25
         DataGridView3.Rows.Clear()
         DataGridView4.Rows.Clear()
         DataGridView5.Rows.Clear()
+        Label12.Text = "0"
+        Label13.Text = "0"
+        Label14.Text = "0"
+        Label16.Text = "0"
 
         'acma yazma Excel programnn i(lemcisi
         Dim xlApp As Object
@@ -369,8 +373,8 @@ Public Class Form25
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
 
-        ' The labels start at "0" in Form25_Load and are only set by Button4, so this checks that
-        ' a summary was built.
+        ' The labels start at "0" in Form25_Load, are set by Button4 and set back by Button2, so this
+        ' checks that a summary was built.
         If Trim(Label12.Text) = "0" And Trim(Label13.Text) = "0" And Trim(Label14.Text) = "0" And Trim(Label16.Text) = "0" Then
             MsgBox("          Tablolarinizda Veritabanina Aktarilmak Uzere Hicbir Bilgi Bulunamadi.", vbOKOnly, "Veri Yok")
             Exit Sub

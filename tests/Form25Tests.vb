@@ -29,6 +29,10 @@ Public Class Form25Tests
         Assert.Equal("101 9-A Fizik AYSE KAYA 2 2", Deger("SELECT numarasi || ' ' || sinif_adi || ' ' || dersin_adi || ' ' || ogretmen || ' ' || sectigi_ders_say || ' ' || secen_ogr_say FROM secimler WHERE numarasi = '101' AND dersin_adi = 'Fizik'"))
         Assert.Equal(4L, Deger("SELECT COUNT(*) FROM secimler"))
         Assert.Equal(0L, Deger("SELECT COUNT(*) FROM ders_programi"))
+        form.Button2.PerformClick()
+        Yanitla(Sub() form.Button3.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
+        Assert.Contains("Hicbir Bilgi Bulunamadi", Mesajlar.Last())
+        Assert.Equal(4L, Deger("SELECT COUNT(*) FROM secimler"))
     End Sub
 
     <Fact>
