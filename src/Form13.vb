@@ -86,6 +86,7 @@ Public Class Form13
         ' The hit test gives -1 outside the cells, and those moves are ignored.
         If satir < 0 Then Exit Sub
         If sutun < 0 Then Exit Sub
+        If HficiLabelOgr(satir) Is Nothing OrElse HfsonuLabelOgr(satir) Is Nothing Then Exit Sub
         '----------Satir ve Sutun Renklendirmesi yapiliyor----------
         If OncekiSutOgr < 5 Then
             ' The previous highlight is cleared before the new one is set. Columns 0 to 4 use the

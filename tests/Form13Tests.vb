@@ -52,6 +52,9 @@ Public Class Form13Tests
                                                               Olay(grid, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
                                                               satirlar += 1
                                                           Next
+                                                          ' The bottom pixel row of the grid shows the top of its new-entry row.
+                                                          Cursor.Position = grid.PointToScreen(New Drawing.Point(20, grid.ClientSize.Height - 1))
+                                                          Olay(grid, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
                                                       Catch ex As Exception
                                                           hata = ex
                                                       End Try
