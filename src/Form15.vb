@@ -77,7 +77,11 @@ Public Class Form15
         For n = 0 To DataGridView5.Rows.Count - 1
             DersAdi = DataGridView5.Rows(n).Cells(1).Value
             OgretmenAdi = DataGridView5.Rows(n).Cells(2).Value
-            GrupSayi = DataGridView5.Rows(n).Cells(4).Value
+            If IsNumeric(DataGridView5.Rows(n).Cells(4).Value) Then
+                GrupSayi = DataGridView5.Rows(n).Cells(4).Value
+            Else
+                GrupSayi = 0
+            End If
             For i = 0 To DataGridView1.Rows.Count - 1
                 If OgretmenAdi = DataGridView1.Rows(i).Cells(0).Value And _
                     DersAdi = DataGridView1.Rows(i).Cells(1).Value Then
@@ -285,7 +289,11 @@ Public Class Form15
 
         For n = 0 To DataGridView5.Rows.Count - 1
             DersKodu = DataGridView5.Rows(n).Cells(5).Value
-            GrupSayi = DataGridView5.Rows(n).Cells(4).Value
+            If IsNumeric(DataGridView5.Rows(n).Cells(4).Value) Then
+                GrupSayi = DataGridView5.Rows(n).Cells(4).Value
+            Else
+                GrupSayi = 0
+            End If
             DerslerTableAdapter.Grup_Sayisi_Guncelle(GrupSayi, DersKodu)
         Next
 
