@@ -244,6 +244,9 @@ Partial Public Class Form19
                                 ' Group counts are rebuilt from students already placed in the
                                 ' first pass. Only after that are the remaining students added.
                                 grupnufuslari.Rows.Clear()
+                                For l As Integer = 1 To gecerli_grup_no
+                                    grupnufuslari.Rows.Add("GRUP " & l, 0)
+                                Next
                                 grupnufuslarinibul()
 
                                 For j = 0 To DataGridView1.Rows.Count - 1 'Her bir ogrenciyi tarayacak
@@ -312,8 +315,8 @@ Partial Public Class Form19
         If grupnufuslari.Rows.Count > 0 Then
             For i As Integer = 0 To grupnufuslari.Rows.Count - 1
                 ' The comparison is strict, so on equal counts the first row in grid order wins.
-                ' Only groups with at least one student have a row, so an empty group is never
-                ' picked while any row exists. With no rows, "GRUP 1" is returned. A count of
+                ' Every group of the course is given a row first, so an empty group can be
+                ' picked. With no rows, "GRUP 1" is returned. A count of
                 ' 10000 or more is never chosen.
                 If grupnufuslari.Rows(i).Cells(1).Value < nufus Then
                     nufus = grupnufuslari.Rows(i).Cells(1).Value

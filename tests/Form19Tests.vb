@@ -88,6 +88,20 @@ Public Class Form19Tests
         Assert.Equal("GRUP 1:4,GRUP 2:2", FutbolGruplari(form))
     End Sub
 
+    ' Yuzme's two groups both meet on Monday hour 1, where Ada has Resim and Bora Satranc, so
+    ' neither is placed in the first pass; the clash pass then spreads them over both groups.
+    <Fact>
+    Public Sub Cakisma_turu_ogrencileri_bos_gruba_da_dagitir()
+        Calistir("INSERT INTO dersler VALUES ('5','Yuzme','YUZME','9',1,2,'Eda Oz',2);" &
+                 "INSERT INTO ders_programi VALUES ('p5','9','Yuzme','YUZME','t5','Eda Oz','GRUP 1',0,1,'-'), ('p6','9','Yuzme','YUZME','t5','Eda Oz','GRUP 2',0,1,'-');" &
+                 "INSERT INTO secimler VALUES ('101Yuzme','9','9-A','101','Ada Bal',4,'Yuzme','Eda Oz',0,'-'), ('102Yuzme','9','9-A','102','Bora Can',3,'Yuzme','Eda Oz',0,'-');")
+        Dim form = Ac(20)
+        form.CheckBox2.Checked = False
+        Yanitla(Sub() form.Button12.PerformClick(), Cevap(DialogResult.OK))
+        Sec(form.DataGridView5, 4, "Yuzme")
+        Assert.Equal("GRUP 1,GRUP 2", String.Join(",", form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(3).Value)).OrderBy(Function(g) g)))
+    End Sub
+
     <Fact>
     Public Sub Kaydet_yedek_alip_gruplari_yazar_ve_yeniden_acilista_gosterir()
         Dim form = Ac(20)
