@@ -37,7 +37,7 @@ Partial Public Class Form19
         End Try
 
         Dim fieldsmas() As Field
-        Dim db As Database
+        Dim db As Database = Nothing
         Dim dbEngine1 As DBEngine
         Dim rs As Recordset
         Dim veritabaniimiz As String
@@ -177,12 +177,18 @@ Partial Public Class Form19
         Catch ex As Exception
             ExcelBekle.Visible = False
             MsgBox("          Kayit Islemi Duzgun Olarak Tamamlanamadi. Lutfen Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "UYARI")
+            ' The database is closed first so the backup copy can be written over it.
             Try
-                ' The restore runs only when saving fails. Errors while restoring are swallowed,
-                ' so the user sees only the earlier message.
+                db.Close()
+            Catch ex2 As Exception
+            End Try
+            Try
+                ' The restore runs only when saving fails. Errors while restoring are reported
+                ' to the user with the backup folder.
                 My.Computer.FileSystem.CopyFile(db1 + "\veriler_belnodor.mdb", buraya_kaydet + "\veriler_belnodor.mdb", True)
                 My.Computer.FileSystem.DeleteDirectory(db1, FileIO.DeleteDirectoryOption.DeleteAllContents)
             Catch ex1 As Exception
+                MsgBox("          Veritabaniniz Eski Haline Dondurulurken Hata Olustu. Tablolariniz Bos Kalmis Olabilir. Yedek Kopyaniz Su Klasordedir: " & db1, MsgBoxStyle.OkOnly, "UYARI")
 
             End Try
 
@@ -197,10 +203,11 @@ Partial Public Class Form19
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
-        ' Both flags stay off while the grids are cleared and refilled, so their SelectionChanged
-        ' handlers do not run on partial data.
+        ' The flags stay off while the grids are cleared and refilled, so their SelectionChanged
+        ' handlers do not run on partial data. kontrol3 comes back on when a student is selected.
         kontrol = False
         kontrol2 = False
+        kontrol3 = False
         DataGridView2.Rows.Clear()
         DataGridView3.Rows.Clear()
         DataGridView4.Rows.Clear()
@@ -469,12 +476,11 @@ Partial Public Class Form19
 
                     dpo_say = dpo_say + 1
 
-                    ' Grup_Guncelle is called once per lesson row of the target group, not once
-                    ' per move.
-                    Grup_Guncelle(gitgrup, dersogretim)
-
                 End If
             Next
+
+            ' Grup_Guncelle is called once per move, even when the target group has no lessons.
+            Grup_Guncelle(gitgrup, dersogretim)
 
             'GRUP ADINI DEGISMIS SECIMLERI GUNCELLE
             DataGridView4.Rows(index).Cells(2).Value = gitgrup

@@ -143,6 +143,22 @@ Public Class Form19Tests
         Assert.Equal("GRUP 1,1,0|0", Tablo("SELECT grup, gun, saat FROM ders_programi_ogrenci WHERE numarasi = '106'") & "|" & Tablo("SELECT COUNT(*) FROM ders_programi_ogrenci WHERE numarasi = '102'"))
     End Sub
 
+    ' Tiyatro has no lessons in the timetable, so a move into its group adds no lesson rows.
+    <Fact>
+    Public Sub Manuel_tasima_dersi_olmayan_gruba_da_kaydedilir()
+        Calistir("INSERT INTO dersler VALUES ('6','Tiyatro','TIYATRO','9',1,1,'Oya Ay',1);" &
+                 "INSERT INTO secimler VALUES ('106Tiyatro','9','9-A','106','Fatih Gul',2,'Tiyatro','Oya Ay',0,'-');")
+        Dim form = Ac(20)
+        Yanitla(Sub() form.Button12.PerformClick(), Cevap(DialogResult.OK))
+        form.Button6.PerformClick()
+        Sec(form.DataGridView2, 3, "Tiyatro")
+        Sec(form.DataGridView3, 2, "Fatih Gul")
+        Yanitla(Sub() Birak(form, form.DataGridView4.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value = "Tiyatro").Index, 0))
+        form.Button7.PerformClick()
+        Yanitla(Sub() form.Button4.PerformClick(), Cevap(DialogResult.Yes))
+        Assert.Equal("GRUP 1", Tablo("SELECT grup FROM secimler WHERE numarasi = '106' AND dersin_adi = 'Tiyatro'"))
+    End Sub
+
     <Fact>
     Public Sub Kaydetmeden_cik_hayirda_kalir_evette_kaydetmeden_kapanir()
         Dim form = Ac(20)
