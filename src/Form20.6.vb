@@ -22,6 +22,12 @@ Partial Public Class Form20
         Me.Ders_programiBindingSource.Sort = "gun, saat"
         Me.Ders_programiTableAdapter.Fill(Me.Veriler_belnodorDataSet.ders_programi)
 
+        If Ders_programiDataGridView.Rows.Count = 0 Then
+            MsgBox("          Henuz Ders Programi Yapilmamis. Lutfen Oncelikle Ders Programinizi Yapiniz.", MsgBoxStyle.OkOnly, "UYARI")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End If
+
         Dim baslik As String
         Dim dongu As Integer
         Dim satirsayisi As Integer

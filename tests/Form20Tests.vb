@@ -96,6 +96,11 @@ Public Class Form20Tests
         Next
         Assert.Equal(5, Mesajlar.Count)
         Assert.Contains("Ders Programi Bulunamadi", Mesajlar(2))
+        ' Students' lessons with no course timetable: the class notice warns too.
+        Calistir("INSERT INTO ders_programi_ogrenci VALUES ('k1','5','103','CEM ER','MAT','AHMET YILMAZ',0,0,'Pazartesi','','LAB','GRUP 1','EVET','5-B')")
+        Yanitla(Sub() form.Button2.PerformClick())
+        Assert.Contains("Henuz Ders Programi Yapilmamis", Mesajlar.Last())
+        Assert.False(form.ExcelBekle.Visible)
         Assert.Empty(IO.Directory.GetFiles(Klasor, "*.txt"))
     End Sub
 End Class
