@@ -394,11 +394,10 @@ Public Class Form24
                 If Len(brans) > 49 Then
                     brans = brans.Substring(0, 49)
                 End If
-                ' These lookups use the trimmed and cut values, while the grids hold only trimmed
-                ' text. A value longer than its limit therefore finds no row, and the count stored
-                ' is 0.
-                ib = Ders_Say_Ogrenci(ogrenciadi, sinifikisa)
-                ik = Ders_Say_Ogretmen(brans, sube)
+                ' These lookups use the trimmed but uncut values, matching the trimmed text the
+                ' grids hold.
+                ib = Ders_Say_Ogrenci(Trim(DataGridView5.Rows(i).Cells(3).Value), Trim(DataGridView5.Rows(i).Cells(2).Value))
+                ik = Ders_Say_Ogretmen(Trim(DataGridView5.Rows(i).Cells(5).Value), Trim(DataGridView5.Rows(i).Cells(4).Value))
                 Me.SecimlerTableAdapter.Insert(ia & i, ogrenciogrno, ogrenciogrno & "-" & ogrenciid, sinifikisa, ogrenciadi, ib, sube, brans, ik, "-")
             Next
         End If
