@@ -205,8 +205,8 @@ Public Class Form25
             Dim ogrenci_sinifi As String = Sinif_Bul(kursaciklama)
             Dim ogrenci_subesi As String = Sube_Bul(kursaciklama)
 
-            Replace(ogrenci_sinifi, "-", "/")
-            Replace(ogrenci_subesi, "-", "/")
+            ogrenci_sinifi = Replace(ogrenci_sinifi, "-", "/")
+            ogrenci_subesi = Replace(ogrenci_subesi, "-", "/")
 
             ' DataGridView5 column order is class, branch, student no, student name, course,
             ' teacher. Button4 and Button3 read it by these indexes.
@@ -575,11 +575,10 @@ Public Class Form25
                         dersKisaAdi = dersKisaAdi.Substring(0, 49)
                     End If
 
-                    ' The lookups use the cut values, so a name over 49 characters or a number
-                    ' over 19 finds no row in DataGridView3 and stores 0. The same holds for
-                    ' teacher and course in DataGridView4.
-                    ogrenciSayi = Ders_Say_Ogrenci(ogrenciAdi, ogrenciNumarasi)
-                    ogretmenSayi = Ders_Say_Ogretmen(dersKisaAdi, dersAdi)
+                    ' The lookups use the full trimmed values, so long names, numbers, teachers
+                    ' and courses still find their rows in DataGridView3 and DataGridView4.
+                    ogrenciSayi = Ders_Say_Ogrenci(Trim(DataGridView5.Rows(i).Cells(3).Value), Trim(DataGridView5.Rows(i).Cells(2).Value))
+                    ogretmenSayi = Ders_Say_Ogretmen(Trim(DataGridView5.Rows(i).Cells(5).Value), Trim(DataGridView5.Rows(i).Cells(4).Value))
 
                     SecimlerTableAdapter.Insert(zamanEtiketi & i, ogrencisubesi, ogrencisubesi & "-" & ogrencisinifi, ogrenciNumarasi, ogrenciAdi, ogrenciSayi, dersAdi, dersKisaAdi, ogretmenSayi, "-")
                 Next
