@@ -155,12 +155,13 @@ Partial Public Class Form28
         Catch ex As Exception
             ExcelBekle.Visible = False
             MsgBox("          Kayitlari Silme Islemi Duzgun Olarak Tamamlanamadi. Lutfen Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "UYARI")
-            ' Puts the pre-delete copy back over the database. Errors during the restore are
-            ' ignored, and the grids are left as they were.
+            ' Puts the pre-delete copy back over the database. If the restore fails, the copy is
+            ' kept in the backup folder and the user is told, and the grids are left as they were.
             Try
                 My.Computer.FileSystem.CopyFile(hedef & "\veriler_belnodor.mdb", dosya & "\veriler_belnodor.mdb", True)
                 My.Computer.FileSystem.DeleteDirectory(hedef, FileIO.DeleteDirectoryOption.DeleteAllContents)
             Catch ex1 As Exception
+                MsgBox("          Veritabaniniz Eski Haline Geri Yuklenemedi. Silme Oncesi Kopya " & hedef & " Klasorunde Duruyor. Lutfen Bu Kopyayi Veritabaninizin Yerine Elle Kopyalayin.", MsgBoxStyle.OkOnly, "UYARI")
             End Try
             Exit Sub
         End Try
