@@ -75,6 +75,7 @@ Partial Public Class Form28
 
                 Dim cakisma As Boolean
                 cakisma = False
+                Hedef_Miktar = -1
                 If Ders_programiDataGridView.Rows.Count > 0 Then
                     ' Besides testing for clashes, this fills Hedef_Gun, Hedef_Saat and
                     ' Hedef_Derslik, which the insert loop below copies.

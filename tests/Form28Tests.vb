@@ -54,6 +54,11 @@ Public Class Form28Tests
         Assert.Equal("MATEMATIK/GRUP 1=11 MATEMATIK/GRUP 2=0 MATEMATIK/GRUP 3=1 FIZIK/GRUP 1=1", Liste(form.DataGridView1))
         Assert.Equal(0, form.DataGridView2.Rows.Count)
         Assert.Equal(12L, Deger("SELECT secen_ogr_say FROM dersler WHERE ders_kodu='D1'"))
+        ' With no timetable left for the course, a later move writes no lesson rows.
+        Calistir("DELETE FROM ders_programi WHERE kisa_adi='MAT'")
+        GrupSec(form, 2)
+        Birak(form, 0, 0)
+        Assert.Equal("GRUP 1|0", Deger("SELECT group_concat(grup) || '|' || (SELECT COUNT(*) FROM ders_programi_ogrenci WHERE numarasi='112') FROM secimler WHERE numarasi='112'"))
     End Sub
 
     <Fact>
