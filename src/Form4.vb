@@ -91,19 +91,19 @@ Public Class Form4
         ' blocks painting until it ends.
         ExcelBekle.Refresh()
         Dim parcalar(2) As String
-        Dim adi_soyadi, kodu As String
+        Dim kodu As String
         ' The class name must contain a "-". Without one, parcalar(1) is out of range and throws.
         ' The trimmed parts before and after it are stored as the class and the section.
         parcalar = Split(Sinif_adiComboBox.Text, "-")
         Dim uniqueId(6) As String
         uniqueId(0) = Now().Year
-        uniqueId(1) = Now().Month
-        uniqueId(2) = Now().Day
-        uniqueId(3) = Now().Hour
-        uniqueId(4) = Now().Minute
-        uniqueId(5) = Now().Second
-        uniqueId(6) = Now().Millisecond
-        ' The key is the current time's parts joined as text, with no separators or padding.
+        uniqueId(1) = Now().Month.ToString("00")
+        uniqueId(2) = Now().Day.ToString("00")
+        uniqueId(3) = Now().Hour.ToString("00")
+        uniqueId(4) = Now().Minute.ToString("00")
+        uniqueId(5) = Now().Second.ToString("00")
+        uniqueId(6) = Now().Millisecond.ToString("000")
+        ' The key is the current time's parts joined as text, with no separators, each part zero-padded.
         kodu = String.Concat(uniqueId)
         OgrencilerTableAdapter.Insert(kodu, Trim(parcalar(0)), Trim(parcalar(1)), Trim(Sinif_adiComboBox.Text), Trim(TextBox1.Text), Trim(TextBox2.Text), 0)
         ' The new row is added to the list directly. The bound ogrenciler table is not refilled
@@ -112,9 +112,8 @@ Public Class Form4
         DataGridView5.Sort(DataGridView5.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
 
         For i = 0 To DataGridView5.Rows.Count - 1
-            adi_soyadi = Trim(DataGridView5.Rows(i).Cells(3).Value)
-            ' Picks the first row, in sorted order, whose name contains the typed text.
-            If adi_soyadi.Contains(TextBox2.Text) = True Then
+            ' Picks the row that holds the new student's kodu.
+            If DataGridView5.Rows(i).Cells(4).Value = kodu Then
                 DataGridView5.FirstDisplayedScrollingRowIndex = i
                 DataGridView5.Rows(i).Cells(0).Selected = True
                 DataGridView5.CurrentCell = DataGridView5.Rows(i).Cells(0)

@@ -35,6 +35,9 @@ Public Class Form4Tests
         Assert.Contains("Ad Soyad Bilgisi Bos", Mesajlar(3))
         Assert.Contains("Numarasiyla Programda Kayitli Baska Bir Ogrenci", Mesajlar(4))
         Assert.Equal(2L, Deger("SELECT COUNT(*) FROM ogrenciler"))
+        ' The new student is selected, not Ayse Kaya above, whose name holds the new one.
+        Ekle(form, 0, "301", "Kaya")
+        Assert.Equal("301", form.DataGridView5.CurrentRow.Cells(2).Value)
     End Sub
 
     <Fact>
