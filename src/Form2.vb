@@ -197,8 +197,8 @@ Public Class Form2
             End If
             excel_sube = Sube_Bul(gelen_deger3)
             excel_sinif = Sinif_Bul(gelen_deger3)
-            Replace(excel_sinif, "-", "/")
-            Replace(excel_sube, "-", "/")
+            excel_sinif = Replace(excel_sinif, "-", "/")
+            excel_sube = Replace(excel_sube, "-", "/")
             ' Course columns run from column 7 to son_sayi. Row 1 of each column gives the course
             ' name and the cell in the student's row gives the teacher, so a blank cell means that
             ' course was not chosen.
@@ -574,11 +574,11 @@ Public Class Form2
                         If Len(ders_adi) > 49 Then
                             ders_adi = ders_adi.Substring(0, 49)
                         End If
-                        ' Counts are looked up with the trimmed, shortened values. Each lookup
-                        ' scans a whole summary grid, so this section's cost grows with staged
-                        ' rows times summary rows.
-                        ogr_say_ders = Ders_Say_Ogrenci(adi_soyadi, numara)
-                        ogretmen_say = Ders_Say_Ogretmen(ders_adi, ogretmen_kodu)
+                        ' Counts are looked up with the trimmed values before shortening, as the
+                        ' summary grids hold them. Each lookup scans a whole summary grid, so this
+                        ' section's cost grows with staged rows times summary rows.
+                        ogr_say_ders = Ders_Say_Ogrenci(Trim(DataGridView5.Rows(i).Cells(3).Value), Trim(DataGridView5.Rows(i).Cells(2).Value))
+                        ogretmen_say = Ders_Say_Ogretmen(Trim(DataGridView5.Rows(i).Cells(5).Value), Trim(DataGridView5.Rows(i).Cells(4).Value))
                         rset.AddNew()
                         dField(0).Value = siradaki_kod & i
                         dField(1).Value = ogrsinif
