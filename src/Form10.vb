@@ -309,7 +309,7 @@ Public Class Form10
             ilkmetin = DataGridView2.Rows(satir).Cells(1).Value
             ilkmetin2 = DataGridView2.Rows(satir).Cells(2).Value
             ikincisira = DataGridView2.Rows(satir).Cells(3).Value
-            secim_dosya_kodu = System.DateTime.Now.Year.ToString & System.DateTime.Now.Month.ToString & System.DateTime.Now.Day.ToString & System.DateTime.Now.Hour.ToString & System.DateTime.Now.Minute.ToString & System.DateTime.Now.Second.ToString & System.DateTime.Now.Millisecond.ToString
+            secim_dosya_kodu = Format(Now, "yyyyMMddHHmmssfff")
             ogrenci_kodu = DataGridView2.Rows(satir).Cells(0).Value
             ' Ogrt_ad takes the course name from Label13 and ogr_ad the teacher from Label14; the
             ' queries below expect them in exactly this order.

@@ -281,7 +281,7 @@ Public Class Form12
 
             ' Built from the current time parts with no separators. It is used as the new
             ' selection's key and stored in the hidden column of the left grid.
-            mylistunique = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+            mylistunique = Format(Now, "yyyyMMddHHmmssfff")
             bakilacak_snf_kodu = DataGridView2.Rows(secim_sirasi).Cells(0).Value
             dersadi = DataGridView2.Rows(secim_sirasi).Cells(1).Value
             ogretmen = DataGridView2.Rows(secim_sirasi).Cells(2).Value

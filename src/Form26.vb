@@ -315,7 +315,7 @@ Public Class Form26
                     '**************************Eski ders kayitlarinin Silinmesi Sonu******************************
 
                     'eldeki degiskenler kullanilarak yeni ders icin yeni ders kayit bilgisini hazirla
-                    sabit_bilgi = Year(Now) & Month(Now) & Microsoft.VisualBasic.Day(Now) & Hour(Now) & Minute(Now) & Second(Now) & Now.Millisecond
+                    sabit_bilgi = Format(Now, "yyyyMMddHHmmssfff")
 
 
                     '**************************Yeni ders kayitlarinin Girilmesi Basi******************************
@@ -335,9 +335,8 @@ Public Class Form26
                         hedef_ders_ogretmen_sayisi = 1
                     End If
                     Application.DoEvents()
-                    ' The first value is sabit_bilgi, the date and time parts joined without zero
-                    ' padding. Hour 9, minute 7, second 2 and millisecond 45 append 97245, and
-                    ' month 1 day 11 gives the same 111 as month 11 day 1.
+                    ' The first value is sabit_bilgi, the date and time parts zero-padded. Hour 9,
+                    ' minute 7, second 2 and millisecond 45 append 090702045.
                     SecimlerTableAdapter.Insert(sabit_bilgi, Label15.Text, kaynak_ders_kodu, ogrenci_no, hedef_ders_kisa_adi, secim_sayisi, hedef_ders_kodu, hedef_ders_ogretmeni, hedef_ders_ogretmen_sayisi, "-")
                     '**************************Yeni ders kayitlarini Girilmesi Sonu******************************
                 End If

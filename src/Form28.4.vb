@@ -34,10 +34,10 @@ Partial Public Class Form28
                 Dim Sayac As Integer
                 Dim satir As Integer
 
-                ' The date and time parts are joined without padding. Program_Kodu is the same
-                ' stamp plus "o", so the selection code and the timetable code always differ.
-                Secim_Kodu = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
-                Program_Kodu = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond & "o"
+                ' The date and time parts are zero-padded. Program_Kodu is the same stamp plus
+                ' "o", so the selection code and the timetable code always differ.
+                Secim_Kodu = Format(Now, "yyyyMMddHHmmssfff")
+                Program_Kodu = Format(Now, "yyyyMMddHHmmssfff") & "o"
 
                 ' DataGridView3 columns: 0 branch, 1 teacher, 2 course, 3 group, 4 student count,
                 ' 5 section, 6 course code.

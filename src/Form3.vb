@@ -312,17 +312,17 @@ Partial Public Class Form3
             Next
         End If
 
-        ' Builds the classroom key from the current time parts, concatenated without padding. For
-        ' example, hour 9, minute 5, second 30 and millisecond 7 add "95307" after the date parts.
+        ' Builds the classroom key from the current time parts, each zero-padded. For example,
+        ' hour 9, minute 5, second 30 and millisecond 7 add "090530007" after the date parts.
         Dim benzersiz_sayiyi_olusturacak_diziyi As String()
         ReDim benzersiz_sayiyi_olusturacak_diziyi(6)
         benzersiz_sayiyi_olusturacak_diziyi(0) = Now.Year
-        benzersiz_sayiyi_olusturacak_diziyi(1) = Now.Month
-        benzersiz_sayiyi_olusturacak_diziyi(2) = Now.Day
-        benzersiz_sayiyi_olusturacak_diziyi(3) = Now.Hour
-        benzersiz_sayiyi_olusturacak_diziyi(4) = Now.Minute
-        benzersiz_sayiyi_olusturacak_diziyi(5) = Now.Second
-        benzersiz_sayiyi_olusturacak_diziyi(6) = Now.Millisecond
+        benzersiz_sayiyi_olusturacak_diziyi(1) = Now.Month.ToString("00")
+        benzersiz_sayiyi_olusturacak_diziyi(2) = Now.Day.ToString("00")
+        benzersiz_sayiyi_olusturacak_diziyi(3) = Now.Hour.ToString("00")
+        benzersiz_sayiyi_olusturacak_diziyi(4) = Now.Minute.ToString("00")
+        benzersiz_sayiyi_olusturacak_diziyi(5) = Now.Second.ToString("00")
+        benzersiz_sayiyi_olusturacak_diziyi(6) = Now.Millisecond.ToString("000")
         benzersiz_no = String.Concat(benzersiz_sayiyi_olusturacak_diziyi)
 
         DersliklerTableAdapter.Insert(benzersiz_no, Trim(TextBox6.Text), 40)

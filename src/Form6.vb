@@ -205,14 +205,14 @@ Public Class Form6
 
         Dim derin_kod(6) As String
         derin_kod(0) = Now.Year
-        derin_kod(1) = Now.Month
-        derin_kod(2) = Now.Day
-        derin_kod(3) = Now.Hour
-        derin_kod(4) = Now.Minute
-        derin_kod(5) = Now.Second
-        derin_kod(6) = Now.Millisecond
-        ' The date and time parts are joined without zero-padding. For example, month 1 day 12 and
-        ' month 11 day 2 both give "112" at that position.
+        derin_kod(1) = Now.Month.ToString("00")
+        derin_kod(2) = Now.Day.ToString("00")
+        derin_kod(3) = Now.Hour.ToString("00")
+        derin_kod(4) = Now.Minute.ToString("00")
+        derin_kod(5) = Now.Second.ToString("00")
+        derin_kod(6) = Now.Millisecond.ToString("000")
+        ' The date and time parts are zero-padded, so month 1 day 12 and month 11 day 2 give
+        ' "0112" and "1102".
         derskodu = Join(derin_kod, "")
         hds = HDS_Bul(Sinif_adiComboBox.Text)
 
@@ -266,12 +266,12 @@ Public Class Form6
         If OgretmenlerTableAdapter.Ogretmen_Varmi(ogret_adi, ders_adi) = i Then
             Dim tarih(6) As String
             tarih(0) = Now.Year
-            tarih(1) = Now.Month
-            tarih(2) = Now.Day
-            tarih(3) = Now.Hour
-            tarih(4) = Now.Minute
-            tarih(5) = Now.Second
-            tarih(6) = Now.Millisecond
+            tarih(1) = Now.Month.ToString("00")
+            tarih(2) = Now.Day.ToString("00")
+            tarih(3) = Now.Hour.ToString("00")
+            tarih(4) = Now.Minute.ToString("00")
+            tarih(5) = Now.Second.ToString("00")
+            tarih(6) = Now.Millisecond.ToString("000")
             derskodu = Join(tarih, "")
             OgretmenlerTableAdapter.Insert(derskodu, ogret_adi, ders_adi, 0)
         End If

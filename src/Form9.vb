@@ -28,9 +28,8 @@ Public Class Form9
         Dim YeniSefeden As Integer = (EskiSefeden * -1)
         Dim GrupB As String = Label17.Text
 
-        ' Parts are joined unpadded, so hour 1 and minute 23 give the same "123" as hour 12 and
-        ' minute 3.
-        Dim KayitKoduT As String = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+        ' Parts are zero-padded, so hour 1 and minute 23 give "0123" and hour 12 and minute 3 "1203".
+        Dim KayitKoduT As String = Format(Now, "yyyyMMddHHmmssfff")
         If (EskiDersAdi = YeniDersAdi) And (EskiOgrtmn = YeniOgrtmn) Then OgretmenGuncelle = False
 
         Form6.DerslerTableAdapter.Bilgi_Guncelle(YeniOgrtmn, YeniDersKodu, YeniHDS, YeniDersAdi, GrupB)
