@@ -345,11 +345,12 @@ Public Class Form26
             ExcelBekle.Visible = False
             MsgBox("          Kayit Islemi Duzgun Olarak Tamamlanamadi. Lutfen Tekrar Deneyiniz.", vbOKOnly, "UYARI")
             Try
-                ' This copies the saved file back over the live one and removes the folder. Errors
-                ' here are ignored, and the method exits without touching the grids.
+                ' This copies the saved file back over the live one and removes the folder. If that
+                ' fails, the user is told where the copy is, and the grids are left untouched.
                 My.Computer.FileSystem.CopyFile(geciciziv & "\veriler_belnodor.mdb", eskiziv & "\veriler_belnodor.mdb", True)
                 My.Computer.FileSystem.DeleteDirectory(geciciziv, FileIO.DeleteDirectoryOption.DeleteAllContents)
             Catch ex1 As Exception
+                MsgBox("          Veritabaniniz Eski Haline Geri Yuklenemedi. Islem Oncesi Kopya " & geciciziv & " Klasorunde Duruyor. Lutfen Bu Kopyayi Veritabaninizin Yerine Elle Kopyalayin.", vbOKOnly, "UYARI")
             End Try
             Exit Sub
         End Try
