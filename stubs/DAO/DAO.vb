@@ -1,6 +1,6 @@
 ' Stands in for DAO, the Access data objects COM library: only the members the forms call
-' (Form2, Form3, Form19.5). Each record added through a Recordset is written at once into the
-' named table of the SQLite file given to OpenDatabase, through Mono.Data.Sqlite.
+' (Form2, Form3, Form19.SaveAndManual). Each record added through a Recordset is written at once
+' into the named table of the SQLite file given to OpenDatabase, through Mono.Data.Sqlite.
 ' The root namespace of this project is DAO, so these classes are DAO.DBEngine, DAO.Database ...
 
 Public Class DBEngine
