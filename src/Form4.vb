@@ -138,18 +138,18 @@ Public Class Form4
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
         Dim kodu, ders_sinifi As String
-        Dim sinifi, numarasi, adi_soyadi As String
+        Dim numarasi, adi_soyadi, ogrenci_kodu As String
         Dim dersleri(0) As String
         Dim ogretmenleri(0) As String
         For i = 0 To DataGridView5.Rows.Count - 1
             ' Cells 2, 3 and 4 of the list hold the number, the name and the hidden kodu. The
             ' variables below receive them in that order.
             If DataGridView5.Rows(i).Cells(0).Value = True Then
-                sinifi = DataGridView5.Rows(i).Cells(2).Value
-                numarasi = DataGridView5.Rows(i).Cells(3).Value
-                adi_soyadi = DataGridView5.Rows(i).Cells(4).Value
+                numarasi = DataGridView5.Rows(i).Cells(2).Value
+                adi_soyadi = DataGridView5.Rows(i).Cells(3).Value
+                ogrenci_kodu = DataGridView5.Rows(i).Cells(4).Value
                 ' Fills secimler with the matching rows, which SecimlerDataGridView then shows.
-                SecimlerTableAdapter.Ogrenci_Bul(Veriler_belnodorDataSet.secimler, sinifi, numarasi)
+                SecimlerTableAdapter.Ogrenci_Bul(Veriler_belnodorDataSet.secimler, numarasi, adi_soyadi)
 
                 If SecimlerDataGridView.Rows.Count > 0 Then
                     For j = 0 To SecimlerDataGridView.Rows.Count - 1
@@ -165,9 +165,9 @@ Public Class Form4
                         SecimlerTableAdapter.Secim_Sil(kodu)
                     Next
                 End If
-                OgrencilerTableAdapter.Ogrenci_Sil(adi_soyadi)
-                Ders_programi_ogrenciTableAdapter.Ogrenci_Sil(sinifi, numarasi)
-                CakisanlarTableAdapter.Ogrenci_Sil(sinifi, numarasi)
+                OgrencilerTableAdapter.Ogrenci_Sil(ogrenci_kodu)
+                Ders_programi_ogrenciTableAdapter.Ogrenci_Sil(numarasi, adi_soyadi)
+                CakisanlarTableAdapter.Ogrenci_Sil(numarasi, adi_soyadi)
             End If
         Next
         ' Reload and rebuild as in Form4_Load. All check marks and the count return to zero.
