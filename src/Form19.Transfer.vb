@@ -7,9 +7,9 @@ Partial Public Class Form19
     ''' then stops, so at most one student moves per call. Returns True only if a move was made.
     ''' </summary>
     Public Function transferdene(ByVal ogretmen As String, ByVal dersadi As String, ByVal sinif As String, ByVal kisaadi As String, ByVal grup_eski As String)
-        Dim alternatif_grupcode, day, cakisma As String
+        Dim alternatif_grupcode, saat, cakisma As String
         Dim varmi, transfer_etti As Boolean
-        Dim saat As String
+        Dim gun As String
         Dim cakisma_varmi, i, ii, j, k, kk As Integer
         Dim sira As String
         Dim ogrenciadi, ogrenciadi_code, grupcode As String
@@ -61,8 +61,8 @@ Partial Public Class Form19
                     For j = 0 To ders_programi_say - 1
                         If alternatif_grupcode = ders_programi(j, 6) And sinif = ders_programi(j, 1) _
                             And ogretmen = ders_programi(j, 5) And kisaadi = ders_programi(j, 3) Then
-                            saat = ders_programi(j, 7)
-                            day = ders_programi(j, 8)
+                            gun = ders_programi(j, 7)
+                            saat = ders_programi(j, 8)
                             cakisma = ders_programi(j, 9)
                             ' j is appended so rows built in the same pass get different values.
                             sira = DateTime.Now.Year & DateTime.Now.Month & DateTime.Now.Day & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second & DateTime.Now.Millisecond & j
@@ -72,11 +72,11 @@ Partial Public Class Form19
                             ders_programi_ogrenci(dpo_say, 3) = ogrenciadi
                             ders_programi_ogrenci(dpo_say, 4) = kisaadi
                             ders_programi_ogrenci(dpo_say, 5) = ogretmen
-                            ders_programi_ogrenci(dpo_say, 6) = saat
-                            ders_programi_ogrenci(dpo_say, 7) = day
-                            ' saat is a string here and is converted to an index into gunler, so
+                            ders_programi_ogrenci(dpo_say, 6) = gun
+                            ders_programi_ogrenci(dpo_say, 7) = saat
+                            ' gun is a string here and is converted to an index into gunler, so
                             ' it must be a number within gunler's bounds.
-                            ders_programi_ogrenci(dpo_say, 8) = gunler(saat)
+                            ders_programi_ogrenci(dpo_say, 8) = gunler(gun)
                             ders_programi_ogrenci(dpo_say, 9) = ""
                             ders_programi_ogrenci(dpo_say, 10) = cakisma
                             ders_programi_ogrenci(dpo_say, 11) = alternatif_grupcode
@@ -137,14 +137,14 @@ Partial Public Class Form19
     Public Function Cakisma_Varmi_Optimizasyon(ByVal grup_adi As String, ByVal ogr_adi As String, ByVal ogr_no As String, ByVal sinif As String, ByVal ogretmen As String, ByVal kisaadi As String) As Boolean
         Dim sonuc As Boolean = False
         Dim i As Integer
-        Dim saat, day As Integer
+        Dim gun, saat As Integer
         For i = 0 To ders_programi_say - 1
             If grup_adi = ders_programi(i, 6) And sinif = ders_programi(i, 1) _
             And ogretmen = ders_programi(i, 5) And kisaadi = ders_programi(i, 3) Then
                 ' These are converted from strings to Integer. A non-numeric value throws.
-                saat = ders_programi(i, 7)
-                day = ders_programi(i, 8)
-                If Cakisma_Bul(ogr_adi, ogr_no, saat, day) = True Then
+                gun = ders_programi(i, 7)
+                saat = ders_programi(i, 8)
+                If Cakisma_Bul(ogr_adi, ogr_no, gun, saat) = True Then
                     sonuc = True
                     Exit For
                 End If
