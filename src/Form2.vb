@@ -237,7 +237,7 @@ Public Class Form2
             ExcelBekle.Visible = True
             ExcelBekle.Refresh()
             If DataGridView5.Rows.Count > 0 Then
-                Dim ders_adi, hds_adi, kısa_adı, sube, sınıf, ogretmen, ogr_adi As String
+                Dim ders_adi, ogretmen_adi, kısa_adı, sube, sınıf, ogrenci_adi, ogrenci_no As String
                 Dim bulundu_mu As Boolean
                 Dim son_grup As Integer
                 son_grup = 1
@@ -258,11 +258,11 @@ Public Class Form2
                     sınıf = DataGridView5.Rows(i).Cells(0).Value
                     sube = DataGridView5.Rows(i).Cells(1).Value
                     ders_adi = DataGridView5.Rows(i).Cells(4).Value
-                    ' In this loop hds_adi holds cell 5 (the teacher), ogretmen cell 3 (the
-                    ' student name) and ogr_adi cell 2 (the number).
-                    hds_adi = DataGridView5.Rows(i).Cells(5).Value
-                    ogretmen = DataGridView5.Rows(i).Cells(3).Value
-                    ogr_adi = DataGridView5.Rows(i).Cells(2).Value
+                    ' In this loop ogretmen_adi holds cell 5 (the teacher), ogrenci_adi cell 3 (the
+                    ' student name) and ogrenci_no cell 2 (the number).
+                    ogretmen_adi = DataGridView5.Rows(i).Cells(5).Value
+                    ogrenci_adi = DataGridView5.Rows(i).Cells(3).Value
+                    ogrenci_no = DataGridView5.Rows(i).Cells(2).Value
                     If Len(Trim(ders_adi)) > 7 Then
                         kısa_adı = ders_adi.Substring(0, 7)
                     Else
@@ -272,7 +272,7 @@ Public Class Form2
                     For s_say = 0 To DataGridView1.Rows.Count - 1
                         ' A course row is keyed on course, teacher and class together, and each
                         ' further match adds one student to its count in cell 4.
-                        If ders_adi = DataGridView1.Rows(s_say).Cells(0).Value AndAlso hds_adi = DataGridView1.Rows(s_say).Cells(2).Value AndAlso sınıf = DataGridView1.Rows(s_say).Cells(3).Value Then
+                        If ders_adi = DataGridView1.Rows(s_say).Cells(0).Value AndAlso ogretmen_adi = DataGridView1.Rows(s_say).Cells(2).Value AndAlso sınıf = DataGridView1.Rows(s_say).Cells(3).Value Then
                             son_grup = DataGridView1.Rows(s_say).Cells(4).Value
                             son_grup = son_grup + 1
                             DataGridView1.Rows(s_say).Cells(4).Value = son_grup
@@ -284,7 +284,7 @@ Public Class Form2
                         son_grup = 1
                         ' son_grup is the scratch counter for all four grids, so it is reset to 1
                         ' before every new row.
-                        DataGridView1.Rows.Add(ders_adi, kısa_adı, hds_adi, sınıf, son_grup, HDS_Bul(Trim(sınıf)))
+                        DataGridView1.Rows.Add(ders_adi, kısa_adı, ogretmen_adi, sınıf, son_grup, HDS_Bul(Trim(sınıf)))
                     End If
                     bulundu_mu = False
                     For s_say = 0 To DataGridView2.Rows.Count - 1
@@ -301,7 +301,7 @@ Public Class Form2
                     For s_say = 0 To DataGridView3.Rows.Count - 1
                         ' A student is keyed on number and name; class and branch come from the
                         ' first row seen.
-                        If ogr_adi = DataGridView3.Rows(s_say).Cells(0).Value AndAlso ogretmen = DataGridView3.Rows(s_say).Cells(1).Value Then
+                        If ogrenci_no = DataGridView3.Rows(s_say).Cells(0).Value AndAlso ogrenci_adi = DataGridView3.Rows(s_say).Cells(1).Value Then
                             son_grup = DataGridView3.Rows(s_say).Cells(4).Value
                             son_grup = son_grup + 1
                             DataGridView3.Rows(s_say).Cells(4).Value = son_grup
@@ -311,13 +311,13 @@ Public Class Form2
                     Next
                     If bulundu_mu = False Then
                         son_grup = 1
-                        DataGridView3.Rows.Add(ogr_adi, ogretmen, sınıf, sube, son_grup)
+                        DataGridView3.Rows.Add(ogrenci_no, ogrenci_adi, sınıf, sube, son_grup)
                     End If
                     bulundu_mu = False
                     For s_say = 0 To DataGridView4.Rows.Count - 1
                         ' Teacher counts are keyed on teacher and course only, so choices from all
                         ' classes add up in one row.
-                        If hds_adi = DataGridView4.Rows(s_say).Cells(0).Value AndAlso ders_adi = DataGridView4.Rows(s_say).Cells(1).Value Then
+                        If ogretmen_adi = DataGridView4.Rows(s_say).Cells(0).Value AndAlso ders_adi = DataGridView4.Rows(s_say).Cells(1).Value Then
                             son_grup = DataGridView4.Rows(s_say).Cells(2).Value
                             son_grup = son_grup + 1
                             DataGridView4.Rows(s_say).Cells(2).Value = son_grup
@@ -327,7 +327,7 @@ Public Class Form2
                     Next
                     If bulundu_mu = False Then
                         son_grup = 1
-                        DataGridView4.Rows.Add(hds_adi, ders_adi, son_grup)
+                        DataGridView4.Rows.Add(ogretmen_adi, ders_adi, son_grup)
                     End If
                 Next
                 ' Button3 tests these labels to decide whether there is data to save.
@@ -350,7 +350,7 @@ Public Class Form2
             MsgBox("          Tablolarinizda Veritabanina Aktarilmak Uzere Hicbir Bilgi Bulunamadi.", MsgBoxStyle.OkOnly, "Veri Yok")
         Else
             If MsgBox("          Veritabaninizda Daha Onceden Kayitli Ogrenci, Ogretmen ve Ders Bilgileri Varsa Bu Bilgiler Silinerek, Excel Dosyanizdan Alinan Yeni Veriler Kaydedilecektir. Eger Eski Bilgilerinize Ihtiyac Duyabileceginizi Dusunuyordsaniz Ana Sayfadan Veritabaninizin Bir Yedegini Alarak Daha Sonra Ihtiyac Duydugunuzda Bu Yedekten Geri Yukleme Yapabilirsiniz. Devam Edip Bilgileri Veritabaniniza Kaydetmek Istediginizden Emin Misiniz?", MsgBoxStyle.YesNo, "Kayit Onayi") = MsgBoxResult.No Then Exit Sub
-            Dim ders_adi, hds_adi As String
+            Dim ogretmen_adi, ders_adi As String
             Dim kayit, ogrsinif, ogrsubesi, numara, adi_soyadi, brans As String
             Dim i, ogr_say_ders As Integer
             ExcelBekle.Visible = True
@@ -381,7 +381,7 @@ Public Class Form2
                 Dim rset As DAO.Recordset
                 Dim siradaki_kod As String
                 Dim ogr_say_deger As Integer
-                Dim ogretmen_kodu As String
+                Dim dersin_adi As String
 
                 '''''Siniflari kaydedis'''
 
@@ -500,29 +500,29 @@ Public Class Form2
                     For i = 0 To DataGridView1.Rows.Count - 1
                         ogr_say_deger = DataGridView1.Rows(i).Cells(4).Value
                         ogr_say_ders = DataGridView1.Rows(i).Cells(5).Value
-                        ' Here hds_adi is the course name from cell 0 and ders_adi the teacher
+                        ' Here ders_adi is the course name from cell 0 and ogretmen_adi the teacher
                         ' from cell 2. ogr_say_deger is the student count and ogr_say_ders the
                         ' H.D.S. value, and the field names decide where each is written.
-                        hds_adi = Trim(DataGridView1.Rows(i).Cells(0).Value)
-                        If Len(hds_adi) > 39 Then
-                            hds_adi = hds_adi.Substring(0, 39)
+                        ders_adi = Trim(DataGridView1.Rows(i).Cells(0).Value)
+                        If Len(ders_adi) > 39 Then
+                            ders_adi = ders_adi.Substring(0, 39)
                         End If
                         ogrsinif = Trim(DataGridView1.Rows(i).Cells(3).Value)
                         If Len(ogrsinif) > 9 Then
                             ogrsinif = ogrsinif.Substring(0, 9)
                         End If
-                        ders_adi = Trim(DataGridView1.Rows(i).Cells(2).Value)
-                        If Len(ders_adi) > 49 Then
-                            ders_adi = ders_adi.Substring(0, 49)
+                        ogretmen_adi = Trim(DataGridView1.Rows(i).Cells(2).Value)
+                        If Len(ogretmen_adi) > 49 Then
+                            ogretmen_adi = ogretmen_adi.Substring(0, 49)
                         End If
                         rset.AddNew()
                         dField(0).Value = siradaki_kod & i
-                        dField(1).Value = hds_adi
+                        dField(1).Value = ders_adi
                         dField(2).Value = Trim(DataGridView1.Rows(i).Cells(1).Value)
                         dField(3).Value = ogrsinif
                         dField(4).Value = ogr_say_ders
                         dField(5).Value = ogr_say_deger
-                        dField(6).Value = ders_adi
+                        dField(6).Value = ogretmen_adi
                         ' grup_sayisi starts at 0 for every course.
                         dField(7).Value = 0
                         rset.Update(1, False)
@@ -564,15 +564,15 @@ Public Class Form2
                         If Len(adi_soyadi) > 49 Then
                             adi_soyadi = adi_soyadi.Substring(0, 49)
                         End If
-                        ' ogretmen_kodu holds the course from cell 4 and ders_adi the teacher from
+                        ' dersin_adi holds the course from cell 4 and ogretmen_adi the teacher from
                         ' cell 5; they are written to dersin_adi and ogretmen.
-                        ogretmen_kodu = Trim(DataGridView5.Rows(i).Cells(4).Value)
-                        If Len(ogretmen_kodu) > 39 Then
-                            ogretmen_kodu = ogretmen_kodu.Substring(0, 39)
+                        dersin_adi = Trim(DataGridView5.Rows(i).Cells(4).Value)
+                        If Len(dersin_adi) > 39 Then
+                            dersin_adi = dersin_adi.Substring(0, 39)
                         End If
-                        ders_adi = Trim(DataGridView5.Rows(i).Cells(5).Value)
-                        If Len(ders_adi) > 49 Then
-                            ders_adi = ders_adi.Substring(0, 49)
+                        ogretmen_adi = Trim(DataGridView5.Rows(i).Cells(5).Value)
+                        If Len(ogretmen_adi) > 49 Then
+                            ogretmen_adi = ogretmen_adi.Substring(0, 49)
                         End If
                         ' Counts are looked up with the trimmed values before shortening, as the
                         ' summary grids hold them. Each lookup scans a whole summary grid, so this
@@ -586,8 +586,8 @@ Public Class Form2
                         dField(3).Value = numara
                         dField(4).Value = adi_soyadi
                         dField(5).Value = ogr_say_ders
-                        dField(6).Value = ogretmen_kodu
-                        dField(7).Value = ders_adi
+                        dField(6).Value = dersin_adi
+                        dField(7).Value = ogretmen_adi
                         dField(8).Value = ogretmen_say
                         dField(9).Value = "-"
                         rset.Update(1, False)
