@@ -12,47 +12,47 @@ Public Class Form9
         ' Refresh paints the label now, because the UI thread stays busy until the handler ends.
         ExcelBekle.Visible = True : ExcelBekle.Refresh()
         Dim OgretmenGuncelle As Boolean = True
-        Dim EskiOgrtmn As String = Label9.Text
-        Dim YeniOgrtmn As String = ComboBox1.Text
+        Dim EskiDersAdi As String = Label9.Text
+        Dim YeniDersAdi As String = ComboBox1.Text
 
-        DerslerTableAdapter.DersAdiBul(Veriler_belnodorDataSet.dersler, YeniOgrtmn)
+        DerslerTableAdapter.DersAdiBul(Veriler_belnodorDataSet.dersler, YeniDersAdi)
         ' Cell 2 is the kisa_adi column; Rows(0) needs the fill to return at least one row.
-        Dim YeniDersKodu As String = DerslerDataGridView.Rows(0).Cells(2).Value
-        Dim EskiDersAdi As String = Label10.Text
-        Dim YeniDersAdi As String = ComboBox2.Text
-        Dim DersKisaAdi As String = Label21.Text
+        Dim YeniKisaAdi As String = DerslerDataGridView.Rows(0).Cells(2).Value
+        Dim EskiOgrtmn As String = Label10.Text
+        Dim YeniOgrtmn As String = ComboBox2.Text
+        Dim DersSinifi As String = Label21.Text
         Dim EskiHDS As Integer = Val(Label11.Text)
         Dim YeniHDS As Integer = NumericUpDown1.Value
         Dim EskiSefeden As Integer = Val(Label12.Text)
         ' Used to take the old student count off the previous pairing, e.g. 12 gives -12.
         Dim YeniSefeden As Integer = (EskiSefeden * -1)
-        Dim GrupB As String = Label17.Text
+        Dim DersKodu As String = Label17.Text
 
         ' Parts are zero-padded, so hour 1 and minute 23 give "0123" and hour 12 and minute 3 "1203".
         Dim KayitKoduT As String = Format(Now, "yyyyMMddHHmmssfff")
-        If (EskiDersAdi = YeniDersAdi) And (EskiOgrtmn = YeniOgrtmn) Then OgretmenGuncelle = False
+        If (EskiOgrtmn = YeniOgrtmn) And (EskiDersAdi = YeniDersAdi) Then OgretmenGuncelle = False
 
-        Form6.DerslerTableAdapter.Bilgi_Guncelle(YeniOgrtmn, YeniDersKodu, YeniHDS, YeniDersAdi, GrupB)
+        Form6.DerslerTableAdapter.Bilgi_Guncelle(YeniDersAdi, YeniKisaAdi, YeniHDS, YeniOgrtmn, DersKodu)
         ' These updates match rows on the old name and Label28.Text, so both must hold the
         ' pre-edit values.
-        Ders_programiTableAdapter.Ders_Guncelle(YeniOgrtmn, YeniDersAdi, YeniDersKodu, DersKisaAdi, EskiDersAdi, Label28.Text)
-        Ders_programi_ogrenciTableAdapter.Ders_Guncelle(YeniDersAdi, YeniDersKodu, DersKisaAdi, EskiDersAdi, Label28.Text)
-        Yerlesmeyen_derslerTableAdapter.Ders_Guncelle(YeniDersAdi, YeniHDS, YeniDersKodu, EskiDersAdi, Label28.Text, DersKisaAdi)
+        Ders_programiTableAdapter.Ders_Guncelle(YeniDersAdi, YeniOgrtmn, YeniKisaAdi, DersSinifi, EskiOgrtmn, Label28.Text)
+        Ders_programi_ogrenciTableAdapter.Ders_Guncelle(YeniOgrtmn, YeniKisaAdi, DersSinifi, EskiOgrtmn, Label28.Text)
+        Yerlesmeyen_derslerTableAdapter.Ders_Guncelle(YeniOgrtmn, YeniHDS, YeniKisaAdi, EskiOgrtmn, Label28.Text, DersSinifi)
         If OgretmenGuncelle = True Then
-            Form6.SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(YeniSefeden, EskiDersAdi, EskiOgrtmn)
-            Form6.SecimlerTableAdapter.Ders_Ogretmen_Guncelle(YeniOgrtmn, YeniDersAdi, EskiSefeden, DersKisaAdi, EskiOgrtmn, EskiDersAdi)
-            OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(YeniSefeden, EskiDersAdi, EskiOgrtmn)
+            Form6.SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(YeniSefeden, EskiOgrtmn, EskiDersAdi)
+            Form6.SecimlerTableAdapter.Ders_Ogretmen_Guncelle(YeniDersAdi, YeniOgrtmn, EskiSefeden, DersSinifi, EskiDersAdi, EskiOgrtmn)
+            OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(YeniSefeden, EskiOgrtmn, EskiDersAdi)
 
             Dim Varmi As Integer = 0
             ' An existing pairing gets the count added; otherwise a new row is inserted with it.
-            If OgretmenlerTableAdapter.Ogretmen_Varmi(YeniDersAdi, YeniOgrtmn) > Varmi Then
-                OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(EskiSefeden, YeniDersAdi, YeniOgrtmn)
-                OgretmenlerTableAdapter.Ogretmen_Bul(Veriler_belnodorDataSet.ogretmenler, YeniDersAdi, YeniOgrtmn)
+            If OgretmenlerTableAdapter.Ogretmen_Varmi(YeniOgrtmn, YeniDersAdi) > Varmi Then
+                OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(EskiSefeden, YeniOgrtmn, YeniDersAdi)
+                OgretmenlerTableAdapter.Ogretmen_Bul(Veriler_belnodorDataSet.ogretmenler, YeniOgrtmn, YeniDersAdi)
                 ' Cell 3 is secen_ogr_say, read after the count was added above.
                 Dim SecilenKacKisi As Integer = Val(OgretmenlerDataGridView.Rows(0).Cells(3).Value)
-                Form6.SecimlerTableAdapter.Ogretmen_Secen_Sayisi_Belirle(SecilenKacKisi, YeniDersAdi, YeniOgrtmn)
+                Form6.SecimlerTableAdapter.Ogretmen_Secen_Sayisi_Belirle(SecilenKacKisi, YeniOgrtmn, YeniDersAdi)
             Else
-                OgretmenlerTableAdapter.Insert(KayitKoduT, YeniDersAdi, YeniOgrtmn, EskiSefeden)
+                OgretmenlerTableAdapter.Insert(KayitKoduT, YeniOgrtmn, YeniDersAdi, EskiSefeden)
             End If
         End If
 
