@@ -284,12 +284,14 @@ Public Class Form6
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
-        Dim derin_kodu As String, i As Integer, ii As Integer
+        Dim kisa_adi As String, i As Integer, ii As Integer
         Dim ders_adi As String
+        Dim secim_kodu As String
+        Dim ogrenci_no As String
         Dim ogretmen_kodu As String
-        Dim ders_kisa_ad As String
-        Dim ogretmen As String
-        Dim yeni_ogr_kodu As String
+        Dim ogrenci_adi As String
+        Dim dersin_adi As String
+        Dim ogretmen_adi As String
         Dim mesaj As String
         Dim sayi As Integer
 
@@ -310,36 +312,32 @@ Public Class Form6
                 ' DoEvents repaints the wait label between rows and also processes any queued
                 ' input before the next database call.
                 System.Windows.Forms.Application.DoEvents()
-                ' The variable names do not match the columns. Cells(3) is the teacher, Cells(2)
-                ' the course name and Cells(7) the short name, and they are passed in that order.
-                yeni_ogr_kodu = DataGridView5.Rows(i).Cells(3).Value
-                ogretmen = DataGridView5.Rows(i).Cells(2).Value
-                derin_kodu = DataGridView5.Rows(i).Cells(7).Value
-                OgretmenlerTableAdapter.Ogretmen_Sil(yeni_ogr_kodu, ogretmen)
-                Ders_programiTableAdapter.Ogretmen_Sil(yeni_ogr_kodu, derin_kodu)
-                Ders_programi_ogrenciTableAdapter.Ogretmen_Sil(yeni_ogr_kodu, derin_kodu)
-                Yerlesmeyen_derslerTableAdapter.Ogretmen_Sil(yeni_ogr_kodu, derin_kodu)
-                OgretmenlerTableAdapter.Ogretmen_Bul(Veriler_belnodorDataSet.ogretmenler, yeni_ogr_kodu, ogretmen)
+                ogretmen_adi = DataGridView5.Rows(i).Cells(3).Value
+                dersin_adi = DataGridView5.Rows(i).Cells(2).Value
+                kisa_adi = DataGridView5.Rows(i).Cells(7).Value
+                OgretmenlerTableAdapter.Ogretmen_Sil(ogretmen_adi, dersin_adi)
+                Ders_programiTableAdapter.Ogretmen_Sil(ogretmen_adi, kisa_adi)
+                Ders_programi_ogrenciTableAdapter.Ogretmen_Sil(ogretmen_adi, kisa_adi)
+                Yerlesmeyen_derslerTableAdapter.Ogretmen_Sil(ogretmen_adi, kisa_adi)
+                OgretmenlerTableAdapter.Ogretmen_Bul(Veriler_belnodorDataSet.ogretmenler, ogretmen_adi, dersin_adi)
                 If OgretmenlerDataGridView.Rows.Count > 0 Then
                     ogretmen_kodu = OgretmenlerDataGridView.Rows(0).Cells(0).Value
                     Ogretmen_kapatmaTableAdapter.Ogretmen_Sil(ogretmen_kodu)
                 End If
-                DerslerTableAdapter.Ogretmene_Gore_Sil(ogretmen, yeni_ogr_kodu)
-                SecimlerTableAdapter.Ogretmene_Gore_Bul(Veriler_belnodorDataSet.secimler, ogretmen, yeni_ogr_kodu)
+                DerslerTableAdapter.Ogretmene_Gore_Sil(dersin_adi, ogretmen_adi)
+                SecimlerTableAdapter.Ogretmene_Gore_Bul(Veriler_belnodorDataSet.secimler, dersin_adi, ogretmen_adi)
                 If (SecimlerDataGridView.Rows.Count > 0) Then
                     For ii = 0 To SecimlerDataGridView.Rows.Count - 1
                         System.Windows.Forms.Application.DoEvents()
                         ' Cells(4) is ogrenci and Cells(3) is numarasi in secimler. Each choice
                         ' lowers that student's course count by one before the choice itself is
                         ' deleted.
-                        ders_kisa_ad = SecimlerDataGridView.Rows(ii).Cells(4).Value
-                        ders_adi = SecimlerDataGridView.Rows(ii).Cells(3).Value
-                        ' derin_kodu is reused here for secim_kodu; the outer loop reads it again
-                        ' for each selected row.
-                        derin_kodu = SecimlerDataGridView.Rows(ii).Cells(0).Value
-                        OgrencilerTableAdapter.Ders_Sayisi_Guncelle(-1, ders_adi, ders_kisa_ad)
-                        SecimlerTableAdapter.Ogrenci_Ders_Sayisi_Guncelle(-1, ders_kisa_ad, ders_adi)
-                        SecimlerTableAdapter.Secim_Sil(derin_kodu)
+                        ogrenci_adi = SecimlerDataGridView.Rows(ii).Cells(4).Value
+                        ogrenci_no = SecimlerDataGridView.Rows(ii).Cells(3).Value
+                        secim_kodu = SecimlerDataGridView.Rows(ii).Cells(0).Value
+                        OgrencilerTableAdapter.Ders_Sayisi_Guncelle(-1, ogrenci_no, ogrenci_adi)
+                        SecimlerTableAdapter.Ogrenci_Ders_Sayisi_Guncelle(-1, ogrenci_adi, ogrenci_no)
+                        SecimlerTableAdapter.Secim_Sil(secim_kodu)
                     Next
                 End If
             End If
@@ -365,15 +363,15 @@ Public Class Form6
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Dim derin_kodu As String
+        Dim ders_kodu As String
         Dim i As Integer, ii As Integer
-        Dim ders_adi As String
+        Dim sinifi As String
         Dim secim_kodu As String
         Dim numarasi As String
         Dim ogrenci As String
         Dim ders_kisa_ad As String
         Dim ogretmen As String
-        Dim ogr_yeni_kod As String
+        Dim dersin_adi As String
         Dim mesaj As String
         Dim sayi As Integer
 
@@ -393,24 +391,24 @@ Public Class Form6
         For i = DataGridView5.Rows.Count - 1 To 0 Step -1
             System.Windows.Forms.Application.DoEvents()
             If DataGridView5.Rows(i).Cells(0).Value = True Then
-                derin_kodu = DataGridView5.Rows(i).Cells(6).Value
+                ders_kodu = DataGridView5.Rows(i).Cells(6).Value
                 ogretmen = DataGridView5.Rows(i).Cells(3).Value
-                ogr_yeni_kod = DataGridView5.Rows(i).Cells(2).Value
-                ders_adi = DataGridView5.Rows(i).Cells(1).Value
+                dersin_adi = DataGridView5.Rows(i).Cells(2).Value
+                sinifi = DataGridView5.Rows(i).Cells(1).Value
                 ders_kisa_ad = DataGridView5.Rows(i).Cells(7).Value
 
                 Dim ders_sayisi As Integer
                 ' The student count is read from the row this lookup returns, so it has to run
                 ' before Koda_Gore_Sil removes that row. Rows(0) assumes the code is still
                 ' present.
-                DerslerTableAdapter.Koda_Gore_Bul(Veriler_belnodorDataSet.dersler, derin_kodu)
+                DerslerTableAdapter.Koda_Gore_Bul(Veriler_belnodorDataSet.dersler, ders_kodu)
                 ders_sayisi = DerslerDataGridView.Rows(0).Cells(5).Value
                 ' Negated so the update subtracts the course's students. For example, 12 students
                 ' gives -12 on both the teacher and the choice totals.
                 ders_sayisi = ders_sayisi * -1
-                OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(ders_sayisi, ogretmen, ogr_yeni_kod)
-                SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(ders_sayisi, ogretmen, ogr_yeni_kod)
-                SecimlerTableAdapter.Derse_Gore_Bul(Veriler_belnodorDataSet.secimler, ogr_yeni_kod, ogretmen, ders_adi)
+                OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(ders_sayisi, ogretmen, dersin_adi)
+                SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(ders_sayisi, ogretmen, dersin_adi)
+                SecimlerTableAdapter.Derse_Gore_Bul(Veriler_belnodorDataSet.secimler, dersin_adi, ogretmen, sinifi)
                 If (SecimlerDataGridView.Rows.Count > 0) Then
                     For ii = 0 To SecimlerDataGridView.Rows.Count - 1
                         System.Windows.Forms.Application.DoEvents()
@@ -423,13 +421,13 @@ Public Class Form6
                     Next
                 End If
 
-                DerslerTableAdapter.Koda_Gore_Sil(derin_kodu)
-                Ders_programiTableAdapter.Ders_Sil(ders_adi, ogretmen, ders_kisa_ad)
-                Ders_programi_ogrenciTableAdapter.Ders_Sil(ders_adi, ders_kisa_ad, ogretmen)
-                Yerlesmeyen_derslerTableAdapter.Ders_Sil_Detayli(ogretmen, ders_kisa_ad, ders_adi)
+                DerslerTableAdapter.Koda_Gore_Sil(ders_kodu)
+                Ders_programiTableAdapter.Ders_Sil(sinifi, ogretmen, ders_kisa_ad)
+                Ders_programi_ogrenciTableAdapter.Ders_Sil(sinifi, ders_kisa_ad, ogretmen)
+                Yerlesmeyen_derslerTableAdapter.Ders_Sil_Detayli(ogretmen, ders_kisa_ad, sinifi)
                 ' The teacher record is deleted only when the teacher name is blank.
                 If Len(Trim(ogretmen)) = 0 Then
-                    OgretmenlerTableAdapter.Ogretmen_Sil(ogretmen, ogr_yeni_kod)
+                    OgretmenlerTableAdapter.Ogretmen_Sil(ogretmen, dersin_adi)
                 End If
                 DataGridView5.Rows.RemoveAt(i)
             End If
@@ -442,42 +440,42 @@ Public Class Form6
 
     Private Sub DataGridView5_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellDoubleClick
         Dim i As Integer
-        Dim yeni_sinif As Integer
-        Dim ogret_adi As Integer
-        Dim derin_kodu As Integer
+        Dim ders_sirasi As Integer
+        Dim ogretmen_sirasi As Integer
+        Dim satir As Integer
         If DataGridView5.Rows.Count = 0 Then Exit Sub
         If e.RowIndex < 0 Then Exit Sub
-        ' derin_kodu holds the grid row index here, which is handed to Form9 through Label16.
-        derin_kodu = e.RowIndex
-        Form9.Label9.Text = DataGridView5.Rows(derin_kodu).Cells(2).Value
-        Form9.Label10.Text = DataGridView5.Rows(derin_kodu).Cells(3).Value
-        Form9.Label11.Text = DataGridView5.Rows(derin_kodu).Cells(4).Value
-        Form9.Label12.Text = DataGridView5.Rows(derin_kodu).Cells(5).Value
-        Form9.Label16.Text = derin_kodu
-        Form9.Label17.Text = DataGridView5.Rows(derin_kodu).Cells(6).Value
-        Form9.Label21.Text = DataGridView5.Rows(derin_kodu).Cells(1).Value
-        Form9.Label28.Text = DataGridView5.Rows(derin_kodu).Cells(7).Value
-        Form9.NumericUpDown1.Value = DataGridView5.Rows(derin_kodu).Cells(4).Value
+        ' The grid row index is handed to Form9 through Label16.
+        satir = e.RowIndex
+        Form9.Label9.Text = DataGridView5.Rows(satir).Cells(2).Value
+        Form9.Label10.Text = DataGridView5.Rows(satir).Cells(3).Value
+        Form9.Label11.Text = DataGridView5.Rows(satir).Cells(4).Value
+        Form9.Label12.Text = DataGridView5.Rows(satir).Cells(5).Value
+        Form9.Label16.Text = satir
+        Form9.Label17.Text = DataGridView5.Rows(satir).Cells(6).Value
+        Form9.Label21.Text = DataGridView5.Rows(satir).Cells(1).Value
+        Form9.Label28.Text = DataGridView5.Rows(satir).Cells(7).Value
+        Form9.NumericUpDown1.Value = DataGridView5.Rows(satir).Cells(4).Value
         ' Form9 is a reused instance, so its lists are cleared first; otherwise items would pile
         ' up across openings.
         Form9.ComboBox1.Items.Clear()
         Form9.ComboBox2.Items.Clear()
-        yeni_sinif = 0
-        ogret_adi = 0
+        ders_sirasi = 0
+        ogretmen_sirasi = 0
         If ComboBox1.Items.Count > 0 Then
             For i = 0 To ComboBox1.Items.Count - 1
                 Form9.ComboBox1.Items.Add(ComboBox1.Items(i))
                 ' Falls back to index 0 when the course name is not found in the list.
-                If Form9.Label9.Text = ComboBox1.Items(i) Then yeni_sinif = Form9.ComboBox1.Items.Count - 1
+                If Form9.Label9.Text = ComboBox1.Items(i) Then ders_sirasi = Form9.ComboBox1.Items.Count - 1
             Next
-            Form9.ComboBox1.SelectedIndex = yeni_sinif
+            Form9.ComboBox1.SelectedIndex = ders_sirasi
         End If
         If ComboBox2.Items.Count > 0 Then
             For i = 0 To ComboBox2.Items.Count - 1
                 Form9.ComboBox2.Items.Add(ComboBox2.Items(i))
-                If Form9.Label10.Text = ComboBox2.Items(i) Then ogret_adi = Form9.ComboBox2.Items.Count - 1
+                If Form9.Label10.Text = ComboBox2.Items(i) Then ogretmen_sirasi = Form9.ComboBox2.Items.Count - 1
             Next
-            Form9.ComboBox2.SelectedIndex = ogret_adi
+            Form9.ComboBox2.SelectedIndex = ogretmen_sirasi
         End If
         Form9.ShowDialog()
     End Sub
