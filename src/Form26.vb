@@ -218,15 +218,15 @@ Public Class Form26
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
         If DataGridView2.Rows.Count = 0 Then Exit Sub 'transfer edilecek ogrenci yoksa islem yapma
-        Dim kaynak_ders_kodu As String
-        Dim hedef_ders_kodu As String
+        Dim sinif_adi As String
+        Dim ders_adi As String
         Dim eski_ders_sinif_sayisi As Integer
         Dim yeni_ders_sinif_sayisi As Integer
-        Dim kaynak_ders_ogretmeni As String
-        Dim hedef_ders_ogretmeni As String
+        Dim kaynak_kisa_adi As String
+        Dim ogretmen_adi As String
         Dim hedef_ders_ogretmen_sayisi As Integer
         Dim ogrenci_no As String
-        Dim hedef_ders_kisa_adi As String
+        Dim ogrenci_adi As String
         Dim sabit_bilgi As String
         Dim secim_sayisi As Integer
         Dim dongu As Integer
@@ -291,27 +291,27 @@ Public Class Form26
                 If DataGridView2.Rows(i).Cells(0).Value = True Then
                     Application.DoEvents()
                     '**************************Eski ders kayitlarinin Silinmesi Basi******************************
-                    hedef_ders_kisa_adi = DataGridView2.Rows(i).Cells(3).Value
+                    ogrenci_adi = DataGridView2.Rows(i).Cells(3).Value
                     ' DataGridView2 columns are 1 class name, 2 number, 3 student name and 4 the
                     ' student's course count. The line above takes column 3.
-                    kaynak_ders_kodu = DataGridView2.Rows(i).Cells(1).Value
+                    sinif_adi = DataGridView2.Rows(i).Cells(1).Value
                     ogrenci_no = DataGridView2.Rows(i).Cells(2).Value
-                    ' hedef_ders_kodu and hedef_ders_ogretmeni first hold the source course name
+                    ' ders_adi and ogretmen_adi first hold the source course name
                     ' and teacher for the deletions. They are reassigned to the target values
                     ' before the insert, so the deletion block must stay ahead of the insert
                     ' block.
-                    hedef_ders_kodu = Label13.Text
-                    hedef_ders_ogretmeni = Label14.Text
+                    ders_adi = Label13.Text
+                    ogretmen_adi = Label14.Text
                     ' Kisa_Ad_Bul returns an empty string when the name is not in Ders_Adlari.
-                    kaynak_ders_ogretmeni = Kisa_Ad_Bul(hedef_ders_kodu)
+                    kaynak_kisa_adi = Kisa_Ad_Bul(ders_adi)
                     eski_ders_sinif_sayisi = -1
                     ' The -1 is applied once per student, so moving N students lowers each count
                     ' by N.
                     DerslerTableAdapter.Ogr_Say_Guncelle_Koda_Gore(eski_ders_sinif_sayisi, secilidersinkodu)
-                    OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(eski_ders_sinif_sayisi, hedef_ders_ogretmeni, hedef_ders_kodu)
-                    SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(eski_ders_sinif_sayisi, hedef_ders_ogretmeni, hedef_ders_kodu)
-                    SecimlerTableAdapter.Secim_Sil_Detayli(ogrenci_no, hedef_ders_kisa_adi, hedef_ders_kodu, hedef_ders_ogretmeni)
-                    Ders_programi_ogrenciTableAdapter.Ogrencinin_Dersini_Sil(ogrenci_no, hedef_ders_kisa_adi, kaynak_ders_ogretmeni, hedef_ders_ogretmeni) 'ders_programi_ogrenci tablosundan kaydi silinir
+                    OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(eski_ders_sinif_sayisi, ogretmen_adi, ders_adi)
+                    SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(eski_ders_sinif_sayisi, ogretmen_adi, ders_adi)
+                    SecimlerTableAdapter.Secim_Sil_Detayli(ogrenci_no, ogrenci_adi, ders_adi, ogretmen_adi)
+                    Ders_programi_ogrenciTableAdapter.Ogrencinin_Dersini_Sil(ogrenci_no, ogrenci_adi, kaynak_kisa_adi, ogretmen_adi) 'ders_programi_ogrenci tablosundan kaydi silinir
                     '**************************Eski ders kayitlarinin Silinmesi Sonu******************************
 
                     'eldeki degiskenler kullanilarak yeni ders icin yeni ders kayit bilgisini hazirla
@@ -319,14 +319,14 @@ Public Class Form26
 
 
                     '**************************Yeni ders kayitlarinin Girilmesi Basi******************************
-                    hedef_ders_kodu = Label3.Text
-                    hedef_ders_ogretmeni = Label5.Text
+                    ders_adi = Label3.Text
+                    ogretmen_adi = Label5.Text
                     secim_sayisi = DataGridView2.Rows(i).Cells(4).Value
                     yeni_ders_sinif_sayisi = 1
                     DerslerTableAdapter.Ogr_Say_Guncelle_Koda_Gore(yeni_ders_sinif_sayisi, hedefdersinkodu)
-                    OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(yeni_ders_sinif_sayisi, hedef_ders_ogretmeni, hedef_ders_kodu)
-                    SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(yeni_ders_sinif_sayisi, hedef_ders_ogretmeni, hedef_ders_kodu)
-                    OgretmenlerTableAdapter.Ogretmen_Bul(Veriler_belnodorDataSet.ogretmenler, hedef_ders_ogretmeni, hedef_ders_kodu)
+                    OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(yeni_ders_sinif_sayisi, ogretmen_adi, ders_adi)
+                    SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(yeni_ders_sinif_sayisi, ogretmen_adi, ders_adi)
+                    OgretmenlerTableAdapter.Ogretmen_Bul(Veriler_belnodorDataSet.ogretmenler, ogretmen_adi, ders_adi)
                     If OgretmenlerDataGridView.Rows.Count > 0 Then
                         ' This is read after the +1 update above, so the count already includes
                         ' this student. It falls back to 1 when Ogretmen_Bul fills no row.
@@ -337,7 +337,7 @@ Public Class Form26
                     Application.DoEvents()
                     ' The first value is sabit_bilgi, the date and time parts zero-padded. Hour 9,
                     ' minute 7, second 2 and millisecond 45 append 090702045.
-                    SecimlerTableAdapter.Insert(sabit_bilgi, Label15.Text, kaynak_ders_kodu, ogrenci_no, hedef_ders_kisa_adi, secim_sayisi, hedef_ders_kodu, hedef_ders_ogretmeni, hedef_ders_ogretmen_sayisi, "-")
+                    SecimlerTableAdapter.Insert(sabit_bilgi, Label15.Text, sinif_adi, ogrenci_no, ogrenci_adi, secim_sayisi, ders_adi, ogretmen_adi, hedef_ders_ogretmen_sayisi, "-")
                     '**************************Yeni ders kayitlarini Girilmesi Sonu******************************
                 End If
             Next
@@ -453,57 +453,57 @@ Public Class Form26
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If DataGridView5.Rows.Count = 0 Then Exit Sub 'gosterilen hic ders yoksa silme yapilmaz
-        Dim hedef_ders_kodu, kaynak_ders_kodu, hedef_ders_kaynak_ayni_kayit_no, ogrenci_sehir As String
-        Dim secimler_tablo_kayit_no, ogr_secim_sil As String
-        Dim kisakaynakders As String
+        Dim ders_kodu, ogretmen_adi, ogrenci_adi, secim_kodu As String
+        Dim numarasi, sinifi As String
+        Dim ders_adi As String
         Dim hedefders_ogrsay As Integer 'silinecek derse kayitli ogrenci sayisi
         Dim karar, i As Integer 'karar icin kullanilir
         Dim ogretmen_ad_soyad As String 'dersi veren ogretmenin adini tutmak icin kullanilir
-        Dim kaynak_ders_ogretmeni As String
+        Dim kisa_adi As String
         karar = MsgBox("          " & Label14.Text & " Adli Ogretmenin " & Label15.Text & ".Sinif " & Label13.Text & " Dersini Silmek Uzeresiniz. Bu Ders Sistemden silinecek ve Varsa Bu Derse Kayitli Ogrencilerin Ders Secimleri de Iptal Edilecektir. Devam Edip Silme Islemini Tamamlamak Istediginizden Emin Misiniz?", vbYesNo, "SILME ONAYI")
         If karar = 7 Then Exit Sub 'secimden vazgecti
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
-        hedef_ders_kodu = secilidersinkodu
-        kaynak_ders_kodu = Label14.Text
-        kisakaynakders = Label13.Text
-        ogr_secim_sil = Label15.Text
-        kaynak_ders_ogretmeni = Kisa_Ad_Bul(kisakaynakders)
+        ders_kodu = secilidersinkodu
+        ogretmen_adi = Label14.Text
+        ders_adi = Label13.Text
+        sinifi = Label15.Text
+        kisa_adi = Kisa_Ad_Bul(ders_adi)
 
-        DerslerTableAdapter.Koda_Gore_Bul(Veriler_belnodorDataSet.dersler, hedef_ders_kodu)
+        DerslerTableAdapter.Koda_Gore_Bul(Veriler_belnodorDataSet.dersler, ders_kodu)
         ' Reads the count from column 5 of the first row returned by Koda_Gore_Bul, so at least
         ' one row must come back. The count is negated, so 14 becomes -14 and the totals drop by
         ' the whole course.
         hedefders_ogrsay = DerslerDataGridView.Rows(0).Cells(5).Value
         hedefders_ogrsay = hedefders_ogrsay * (-1)
-        OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(hedefders_ogrsay, kaynak_ders_kodu, kisakaynakders)
-        SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(hedefders_ogrsay, kaynak_ders_kodu, kisakaynakders)
-        SecimlerTableAdapter.Derse_Gore_Bul(Veriler_belnodorDataSet.secimler, kisakaynakders, kaynak_ders_kodu, ogr_secim_sil)
+        OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(hedefders_ogrsay, ogretmen_adi, ders_adi)
+        SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(hedefders_ogrsay, ogretmen_adi, ders_adi)
+        SecimlerTableAdapter.Derse_Gore_Bul(Veriler_belnodorDataSet.secimler, ders_adi, ogretmen_adi, sinifi)
         If SecimlerDataGridView.Rows.Count > 0 Then
             ' Each selection lowers that student's course count by one and is then deleted by its
             ' secim_kodu in column 0.
             For i = 0 To SecimlerDataGridView.Rows.Count - 1
-                ogrenci_sehir = SecimlerDataGridView.Rows(i).Cells(0).Value
-                secimler_tablo_kayit_no = SecimlerDataGridView.Rows(i).Cells(3).Value
-                hedef_ders_kaynak_ayni_kayit_no = SecimlerDataGridView.Rows(i).Cells(4).Value
-                OgrencilerTableAdapter.Ders_Sayisi_Guncelle(-1, secimler_tablo_kayit_no, hedef_ders_kaynak_ayni_kayit_no)
-                SecimlerTableAdapter.Ogrenci_Ders_Sayisi_Guncelle(-1, hedef_ders_kaynak_ayni_kayit_no, secimler_tablo_kayit_no)
-                SecimlerTableAdapter.Secim_Sil(ogrenci_sehir) 'secimler tablosundan kayit siline
+                secim_kodu = SecimlerDataGridView.Rows(i).Cells(0).Value
+                numarasi = SecimlerDataGridView.Rows(i).Cells(3).Value
+                ogrenci_adi = SecimlerDataGridView.Rows(i).Cells(4).Value
+                OgrencilerTableAdapter.Ders_Sayisi_Guncelle(-1, numarasi, ogrenci_adi)
+                SecimlerTableAdapter.Ogrenci_Ders_Sayisi_Guncelle(-1, ogrenci_adi, numarasi)
+                SecimlerTableAdapter.Secim_Sil(secim_kodu) 'secimler tablosundan kayit siline
             Next
         End If
-        DerslerTableAdapter.Koda_Gore_Sil(hedef_ders_kodu) 'dersler tablosu siline
-        Ders_programiTableAdapter.Ders_Sil(ogr_secim_sil, kaynak_ders_kodu, kaynak_ders_ogretmeni) 'ders programi tablosu siline
-        Ders_programi_ogrenciTableAdapter.Ders_Sil(ogr_secim_sil, kaynak_ders_ogretmeni, kaynak_ders_kodu) 'ders programi tablosu siline
-        Yerlesmeyen_derslerTableAdapter.Ders_Sil_Detayli(kaynak_ders_kodu, kaynak_ders_ogretmeni, ogr_secim_sil)
-        ogretmen_ad_soyad = Trim(kaynak_ders_kodu)
+        DerslerTableAdapter.Koda_Gore_Sil(ders_kodu) 'dersler tablosu siline
+        Ders_programiTableAdapter.Ders_Sil(sinifi, ogretmen_adi, kisa_adi) 'ders programi tablosu siline
+        Ders_programi_ogrenciTableAdapter.Ders_Sil(sinifi, kisa_adi, ogretmen_adi) 'ders programi tablosu siline
+        Yerlesmeyen_derslerTableAdapter.Ders_Sil_Detayli(ogretmen_adi, kisa_adi, sinifi)
+        ogretmen_ad_soyad = Trim(ogretmen_adi)
         ' The teacher row is removed only when the teacher text is blank after trimming.
         If Len(ogretmen_ad_soyad) = 0 Then
-            OgretmenlerTableAdapter.Ogretmen_Sil(kaynak_ders_kodu, kisakaynakders) 'Hedef ders ogretmeni yok ise ogretmeni de sil
+            OgretmenlerTableAdapter.Ogretmen_Sil(ogretmen_adi, ders_adi) 'Hedef ders ogretmeni yok ise ogretmeni de sil
         End If
         DataGridView5.Rows.RemoveAt(DataGridView5.CurrentRow.Index)
         ' Only the first match found from the end is removed.
         For i = DataGridView1.Rows.Count - 1 To 0 Step -1
-            If DataGridView1.Rows(i).Cells(4).Value = hedef_ders_kodu Then
+            If DataGridView1.Rows(i).Cells(4).Value = ders_kodu Then
                 DataGridView1.Rows.RemoveAt(i)
                 Exit For
             End If
