@@ -51,23 +51,23 @@ Partial Public Class Form28
         Catch ex As Exception
             Exit Sub
         End Try
-        Dim program_koda, ogr_ad, kod, ders_ad, grup_ad, grup_kod, tur, sinif, ders_kod As String
+        Dim sinifi, ogretmeni, dersin_adi, silinen_grup, grup_ad, grup_kod, secili_ders_kodu, kisa_adi, ders_kod As String
         Dim ogr_say As Integer
-        program_koda = DataGridView1.Rows(satirveri).Cells(0).Value
-        ogr_ad = DataGridView1.Rows(satirveri).Cells(1).Value
-        kod = DataGridView1.Rows(satirveri).Cells(2).Value
-        sinif = DataGridView1.Rows(satirveri).Cells(5).Value
-        ders_ad = DataGridView1.Rows(satirveri).Cells(3).Value
+        sinifi = DataGridView1.Rows(satirveri).Cells(0).Value
+        ogretmeni = DataGridView1.Rows(satirveri).Cells(1).Value
+        dersin_adi = DataGridView1.Rows(satirveri).Cells(2).Value
+        kisa_adi = DataGridView1.Rows(satirveri).Cells(5).Value
+        silinen_grup = DataGridView1.Rows(satirveri).Cells(3).Value
         ogr_say = DataGridView1.Rows(satirveri).Cells(4).Value
-        tur = DataGridView1.Rows(satirveri).Cells(6).Value
-        If MsgBox("          " & ogr_ad & " Adli Ogretmenin " & kod _
-                                        & " Dersine Ait " & ogr_say & " Ogrencinin Kayitli Oldugu " & ders_ad & " Adli Grubu Silmek (Kapatmak) Uzeresiniz. Grubu Sildiginizde Eger Bu Gruba Kayitli Ogrenciler Varsa, Tum Bu Ogrencilerin Secimleri Kalici Olarak Iptal Olacaktir. Devam Edip Grubu Silmek Istediginizden Emin Misiniz?", _
+        secili_ders_kodu = DataGridView1.Rows(satirveri).Cells(6).Value
+        If MsgBox("          " & ogretmeni & " Adli Ogretmenin " & dersin_adi _
+                                        & " Dersine Ait " & ogr_say & " Ogrencinin Kayitli Oldugu " & silinen_grup & " Adli Grubu Silmek (Kapatmak) Uzeresiniz. Grubu Sildiginizde Eger Bu Gruba Kayitli Ogrenciler Varsa, Tum Bu Ogrencilerin Secimleri Kalici Olarak Iptal Olacaktir. Devam Edip Grubu Silmek Istediginizden Emin Misiniz?", _
                               MsgBoxStyle.YesNo, "SILME ONAYI") = MsgBoxResult.No Then
             Exit Sub
         End If
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
-        Dim dosya, hedef, ogrnum, veriler As String
+        Dim dosya, hedef, ogrenci_no, ogrenci_adi As String
         dosya = My.Computer.FileSystem.CurrentDirectory
         hedef = My.Computer.FileSystem.CurrentDirectory & "\Geciciyedek"
         ' The database file is copied before any change. If the copy fails, nothing has been
@@ -87,22 +87,22 @@ Partial Public Class Form28
                 ' The student count is applied as a negative delta. For example, 12 listed
                 ' students gives -12 to the course, teacher and selection totals.
                 silinecek_kayit_sayi = silinecek_kayit_sayi * (-1)
-                DerslerTableAdapter.Ogr_Say_Guncelle_Koda_Gore(silinecek_kayit_sayi, tur)
-                OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(silinecek_kayit_sayi, ogr_ad, kod)
-                SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(silinecek_kayit_sayi, ogr_ad, kod)
-                Ders_programi_ogrenciTableAdapter.Gruba_Gore_Sil(program_koda, sinif, ogr_ad, ders_ad)
-                SecimlerTableAdapter.Gruba_Gore_Sil(program_koda, kod, ogr_ad, ders_ad)
+                DerslerTableAdapter.Ogr_Say_Guncelle_Koda_Gore(silinecek_kayit_sayi, secili_ders_kodu)
+                OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(silinecek_kayit_sayi, ogretmeni, dersin_adi)
+                SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(silinecek_kayit_sayi, ogretmeni, dersin_adi)
+                Ders_programi_ogrenciTableAdapter.Gruba_Gore_Sil(sinifi, kisa_adi, ogretmeni, silinen_grup)
+                SecimlerTableAdapter.Gruba_Gore_Sil(sinifi, dersin_adi, ogretmeni, silinen_grup)
                 For i = 0 To DataGridView2.Rows.Count - 1
                     Application.DoEvents()
-                    ogrnum = DataGridView2.Rows(i).Cells(0).Value
-                    veriler = DataGridView2.Rows(i).Cells(1).Value
-                    OgrencilerTableAdapter.Ders_Sayisi_Guncelle(-1, ogrnum, veriler)
-                    SecimlerTableAdapter.Ogrenci_Ders_Sayisi_Guncelle(-1, veriler, ogrnum)
+                    ogrenci_no = DataGridView2.Rows(i).Cells(0).Value
+                    ogrenci_adi = DataGridView2.Rows(i).Cells(1).Value
+                    OgrencilerTableAdapter.Ders_Sayisi_Guncelle(-1, ogrenci_no, ogrenci_adi)
+                    SecimlerTableAdapter.Ogrenci_Ders_Sayisi_Guncelle(-1, ogrenci_adi, ogrenci_no)
                 Next
             End If
             ' Timetable slots must be read before Gruba_Gore_Sil below deletes them, or the
             ' analysis counts would never be reduced.
-            Ders_programiTableAdapter.Gruba_Gore_Bul(Veriler_belnodorDataSet.ders_programi, program_koda, ogr_ad, ders_ad, sinif)
+            Ders_programiTableAdapter.Gruba_Gore_Bul(Veriler_belnodorDataSet.ders_programi, sinifi, ogretmeni, silinen_grup, kisa_adi)
             If Ders_programiDataGridView.Rows.Count > 0 Then
                 Dim gun, ders_saati As Integer
                 For i = 0 To Ders_programiDataGridView.Rows.Count - 1
@@ -113,8 +113,8 @@ Partial Public Class Form28
                     AnalizTableAdapter.Deger_Arttir_Azalt(-1, gun, ders_saati)
                 Next
             End If
-            Ders_programiTableAdapter.Gruba_Gore_Sil(program_koda, sinif, ogr_ad, ders_ad)
-            DerslerTableAdapter.Ders_Bul(Veriler_belnodorDataSet.dersler, kod, program_koda, ogr_ad)
+            Ders_programiTableAdapter.Gruba_Gore_Sil(sinifi, kisa_adi, ogretmeni, silinen_grup)
+            DerslerTableAdapter.Ders_Bul(Veriler_belnodorDataSet.dersler, dersin_adi, sinifi, ogretmeni)
             If DerslerDataGridView.Rows.Count > 0 Then
                 grup_kod = DerslerDataGridView.Rows(0).Cells(7).Value
                 ders_kod = DerslerDataGridView.Rows(0).Cells(0).Value
@@ -135,17 +135,17 @@ Partial Public Class Form28
                 If grup_kod > 1 Then
                     ' Removes the deleted group from a list of GRUP 1..n and gives each remaining
                     ' group its new consecutive name. grup_kod still holds the group count from
-                    ' before the decrement, and ders_ad is the deleted group's name.
-                    grup_cikar(grup_kod, ders_ad)
+                    ' before the decrement, and silinen_grup is the deleted group's name.
+                    grup_cikar(grup_kod, silinen_grup)
                     If DataGridView4.Rows.Count > 0 Then
                         ' Renames in ascending order. Each group only moves down by one, into a
                         ' name that has already been vacated, so renames never collide.
                         For i = 0 To DataGridView4.Rows.Count - 1
                             grup_ad = DataGridView4.Rows(i).Cells(0).Value
                             grup_kod = DataGridView4.Rows(i).Cells(1).Value
-                            SecimlerTableAdapter.Grup_Guncelle_Derse_Gore(grup_kod, program_koda, kod, ogr_ad, grup_ad)
-                            Ders_programiTableAdapter.Grup_Guncelle_Derse_Gore(grup_kod, program_koda, sinif, ogr_ad, grup_ad)
-                            Ders_programi_ogrenciTableAdapter.Grup_Guncelle_Derse_Gore(grup_kod, program_koda, sinif, ogr_ad, grup_ad)
+                            SecimlerTableAdapter.Grup_Guncelle_Derse_Gore(grup_kod, sinifi, dersin_adi, ogretmeni, grup_ad)
+                            Ders_programiTableAdapter.Grup_Guncelle_Derse_Gore(grup_kod, sinifi, kisa_adi, ogretmeni, grup_ad)
+                            Ders_programi_ogrenciTableAdapter.Grup_Guncelle_Derse_Gore(grup_kod, sinifi, kisa_adi, ogretmeni, grup_ad)
                         Next
                     End If
                 End If

@@ -5,9 +5,9 @@ Partial Public Class Form28
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds DataGridView1 with one row per distinct teacher, group code, class and short name.
-    ''' Columns are 0 teacher, 1 group code, 2 course name, 3 short name, 4 count, 5 class and 6
-    ''' selectors. Both early returns leave the three grids holding their earlier contents.
+    ''' Builds DataGridView1 with one row per distinct class, teacher, group and short name.
+    ''' Columns are 0 class, 1 teacher, 2 course name, 3 group, 4 count, 5 short name and 6
+    ''' course code. Both early returns leave the three grids holding their earlier contents.
     ''' </summary>
     Function Grup_Listesi_Doldur()
         ' The sort is set before the fill, so the grid rows come grouped by teacher, then short
@@ -17,14 +17,14 @@ Partial Public Class Form28
         If Ders_programiDataGridView.Rows.Count = 0 Then
             Return Nothing
         End If
-        Dim secilenler As String
+        Dim ders_kodu As String
         Dim bulunan_adet As Integer
+        Dim grup_adi As String
         Dim kisa_adi As String
         Dim sinifi As String
-        Dim ogretmeni As String
         Dim satirda_bulunmus As Boolean
         Dim i, j As Integer
-        Dim grup_kodu, dersin_kodu, dersin_adi As String
+        Dim ogretmeni, hds, dersin_adi As String
         Dersleri_Getir()
         If DerslerDataGridView.Rows.Count = 0 Then
             Return Nothing
@@ -38,17 +38,17 @@ Partial Public Class Form28
         DataGridView3.Rows.Clear()
         Dim k As Integer = 0
         For i = k To Ders_programiDataGridView.Rows.Count - 1
-            grup_kodu = Ders_programiDataGridView.Rows(i).Cells(5).Value
-            sinifi = Ders_programiDataGridView.Rows(i).Cells(3).Value
-            ogretmeni = Ders_programiDataGridView.Rows(i).Cells(1).Value
-            kisa_adi = Ders_programiDataGridView.Rows(i).Cells(6).Value
+            ogretmeni = Ders_programiDataGridView.Rows(i).Cells(5).Value
+            kisa_adi = Ders_programiDataGridView.Rows(i).Cells(3).Value
+            sinifi = Ders_programiDataGridView.Rows(i).Cells(1).Value
+            grup_adi = Ders_programiDataGridView.Rows(i).Cells(6).Value
 
             satirda_bulunmus = False
-            ' Skips a timetable row whose teacher, group code, class and short name already appear
+            ' Skips a timetable row whose class, teacher, short name and group already appear
             ' in DataGridView1. The column indexes must match the order used in Rows.Add below.
             If DataGridView1.Rows.Count > 0 Then
                 For j = 0 To DataGridView1.Rows.Count - 1
-                    If DataGridView1.Rows(j).Cells(0).Value = ogretmeni And DataGridView1.Rows(j).Cells(1).Value = grup_kodu And DataGridView1.Rows(j).Cells(5).Value = sinifi And DataGridView1.Rows(j).Cells(3).Value = kisa_adi Then
+                    If DataGridView1.Rows(j).Cells(0).Value = sinifi And DataGridView1.Rows(j).Cells(1).Value = ogretmeni And DataGridView1.Rows(j).Cells(5).Value = kisa_adi And DataGridView1.Rows(j).Cells(3).Value = grup_adi Then
                         satirda_bulunmus = True
                         Exit For
                     End If
@@ -56,22 +56,22 @@ Partial Public Class Form28
             End If
 
             If Not satirda_bulunmus Then
-                dersin_kodu = "" : dersin_adi = "" : secilenler = ""
+                hds = "" : dersin_adi = "" : ders_kodu = ""
                 bulunan_adet = 0
-                ' The first matching course row wins. If none matches, the code, name and
-                ' selectors stay empty.
+                ' The first matching course row wins. If none matches, the hours, name and code
+                ' stay empty.
                 For j = 0 To DerslerDataGridView.Rows.Count - 1
-                    If DerslerDataGridView.Rows(j).Cells(2).Value = sinifi And DerslerDataGridView.Rows(j).Cells(3).Value = ogretmeni And DerslerDataGridView.Rows(j).Cells(6).Value = grup_kodu Then
-                        dersin_kodu = DerslerDataGridView.Rows(j).Cells(4).Value
+                    If DerslerDataGridView.Rows(j).Cells(2).Value = kisa_adi And DerslerDataGridView.Rows(j).Cells(3).Value = sinifi And DerslerDataGridView.Rows(j).Cells(6).Value = ogretmeni Then
+                        hds = DerslerDataGridView.Rows(j).Cells(4).Value
                         dersin_adi = DerslerDataGridView.Rows(j).Cells(1).Value
-                        secilenler = DerslerDataGridView.Rows(j).Cells(0).Value
+                        ders_kodu = DerslerDataGridView.Rows(j).Cells(0).Value
                         Exit For
                     End If
                 Next
-                ' The count is taken per teacher, course name, group code and short name, in that
-                ' argument order.
-                bulunan_adet = SecimlerTableAdapter.Grup_Secenleri_Say(ogretmeni, dersin_adi, grup_kodu, kisa_adi)
-                DataGridView1.Rows.Add(ogretmeni, grup_kodu, dersin_adi, kisa_adi, bulunan_adet, sinifi, secilenler)
+                ' The count is taken per class, course name, teacher and group, in that argument
+                ' order.
+                bulunan_adet = SecimlerTableAdapter.Grup_Secenleri_Say(sinifi, dersin_adi, ogretmeni, grup_adi)
+                DataGridView1.Rows.Add(sinifi, ogretmeni, dersin_adi, grup_adi, bulunan_adet, kisa_adi, ders_kodu)
                 ' Groups with fewer than ten students get the first five cells in red. The hidden
                 ' columns 5 and 6 are left uncoloured.
                 If bulunan_adet < 10 Then

@@ -27,10 +27,10 @@ Partial Public Class Form28
 
                 Dim rowIndex As Integer =
                     hittest.RowIndex 'If the DragDrop does not occur on a cell then ignore the drop action.
-                Dim Kod1, Kod2, Ogr, G_Aktarilacak_Ogrenci, Grup, Ders, Grup_Aktarilacak As String
-                Dim Hedef_Brans, Hedef_Ogretmen, Hedef_Ders, Hedef_Sube, Kaynak_Sube, Kaynak_Grup, Ogrenci_Sinif As String
+                Dim Kaynak_Ders_Kodu, Hedef_Ders_Kodu, Kaynak_Ogretmen, Ogrenci_No, Kaynak_Ders, Ogrenci_Adi, Grup_Aktarilacak As String
+                Dim Hedef_Sinif, Hedef_Ogretmen, Hedef_Ders, Hedef_Kisa_Adi, Kaynak_Kisa_Adi, Kaynak_Grup, Ogrenci_Sinif As String
                 Dim Secim_Kodu, Program_Kodu As String
-                Dim Ogrenci_No_Oku As Integer
+                Dim Ogrenci_Ders_Sayisi As Integer
                 Dim Sayac As Integer
                 Dim satir As Integer
 
@@ -39,29 +39,29 @@ Partial Public Class Form28
                 Secim_Kodu = Format(Now, "yyyyMMddHHmmssfff")
                 Program_Kodu = Format(Now, "yyyyMMddHHmmssfff") & "o"
 
-                ' DataGridView3 columns: 0 branch, 1 teacher, 2 course, 3 group, 4 student count,
-                ' 5 section, 6 course code.
-                Hedef_Brans = DataGridView3.Rows(rowIndex).Cells(0).Value
+                ' DataGridView3 columns: 0 class, 1 teacher, 2 course, 3 group, 4 student count,
+                ' 5 short name, 6 course code.
+                Hedef_Sinif = DataGridView3.Rows(rowIndex).Cells(0).Value
                 Hedef_Ogretmen = DataGridView3.Rows(rowIndex).Cells(1).Value
                 Hedef_Ders = DataGridView3.Rows(rowIndex).Cells(2).Value
-                Hedef_Sube = DataGridView3.Rows(rowIndex).Cells(5).Value
+                Hedef_Kisa_Adi = DataGridView3.Rows(rowIndex).Cells(5).Value
                 Grup_Aktarilacak = DataGridView3.Rows(rowIndex).Cells(3).Value
-                Ders = DataGridView2.Rows(Sayi).Cells(1).Value
-                G_Aktarilacak_Ogrenci = DataGridView2.Rows(Sayi).Cells(0).Value
+                Ogrenci_Adi = DataGridView2.Rows(Sayi).Cells(1).Value
+                Ogrenci_No = DataGridView2.Rows(Sayi).Cells(0).Value
                 Ogrenci_Sinif = DataGridView2.Rows(Sayi).Cells(2).Value
-                Ogrenci_No_Oku = DataGridView2.Rows(Sayi).Cells(3).Value
-                Kod2 = DataGridView3.Rows(rowIndex).Cells(6).Value
+                Ogrenci_Ders_Sayisi = DataGridView2.Rows(Sayi).Cells(3).Value
+                Hedef_Ders_Kodu = DataGridView3.Rows(rowIndex).Cells(6).Value
                 ' The source group comes from the current row of DataGridView1, so that row must
                 ' be the group the student is leaving.
-                Kod1 = DataGridView1.CurrentRow.Cells(6).Value
-                Ogr = DataGridView1.CurrentRow.Cells(1).Value
-                Grup = DataGridView1.CurrentRow.Cells(2).Value
-                Kaynak_Sube = DataGridView1.CurrentRow.Cells(5).Value
+                Kaynak_Ders_Kodu = DataGridView1.CurrentRow.Cells(6).Value
+                Kaynak_Ogretmen = DataGridView1.CurrentRow.Cells(1).Value
+                Kaynak_Ders = DataGridView1.CurrentRow.Cells(2).Value
+                Kaynak_Kisa_Adi = DataGridView1.CurrentRow.Cells(5).Value
                 Kaynak_Grup = DataGridView1.CurrentRow.Cells(3).Value
 
                 ' The same branch, teacher, course and group as the source means the student is
                 ' already enrolled there. The method aborts before any database write.
-                If Hedef_Brans = DataGridView1.CurrentRow.Cells(0).Value And Hedef_Ogretmen = DataGridView1.CurrentRow.Cells(1).Value And Hedef_Ders = DataGridView1.CurrentRow.Cells(2).Value And Grup_Aktarilacak = DataGridView1.CurrentRow.Cells(3).Value Then
+                If Hedef_Sinif = DataGridView1.CurrentRow.Cells(0).Value And Hedef_Ogretmen = DataGridView1.CurrentRow.Cells(1).Value And Hedef_Ders = DataGridView1.CurrentRow.Cells(2).Value And Grup_Aktarilacak = DataGridView1.CurrentRow.Cells(3).Value Then
                     Sayi = -1
                     surukleme = False
                     ExcelBekle.Visible = False
@@ -70,7 +70,7 @@ Partial Public Class Form28
                 End If
                 ' Cakisma_Varmi reads Ders_programiDataGridView, so the target teacher's timetable
                 ' is loaded first.
-                Ders_programiTableAdapter.Program_Bul(Veriler_belnodorDataSet.ders_programi, Hedef_Brans, Hedef_Ogretmen, Hedef_Sube)
+                Ders_programiTableAdapter.Program_Bul(Veriler_belnodorDataSet.ders_programi, Hedef_Sinif, Hedef_Ogretmen, Hedef_Kisa_Adi)
 
 
                 Dim cakisma As Boolean
@@ -79,7 +79,7 @@ Partial Public Class Form28
                 If Ders_programiDataGridView.Rows.Count > 0 Then
                     ' Besides testing for clashes, this fills Hedef_Gun, Hedef_Saat and
                     ' Hedef_Derslik, which the insert loop below copies.
-                    cakisma = Cakisma_Varmi(Grup_Aktarilacak, Ders, G_Aktarilacak_Ogrenci)
+                    cakisma = Cakisma_Varmi(Grup_Aktarilacak, Ogrenci_Adi, Ogrenci_No)
                 End If
 
                 If cakisma Then
@@ -96,18 +96,18 @@ Partial Public Class Form28
                 ' Then the student's selection and timetable rows for it are deleted.
                 Sayac = -1
 
-                DerslerTableAdapter.Ogr_Say_Guncelle_Koda_Gore(Sayac, Kod1)
-                OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(Sayac, Ogr, Grup)
-                SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(Sayac, Ogr, Grup)
+                DerslerTableAdapter.Ogr_Say_Guncelle_Koda_Gore(Sayac, Kaynak_Ders_Kodu)
+                OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(Sayac, Kaynak_Ogretmen, Kaynak_Ders)
+                SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(Sayac, Kaynak_Ogretmen, Kaynak_Ders)
 
-                SecimlerTableAdapter.Secim_Sil_Detayli(G_Aktarilacak_Ogrenci, Ders, Grup, Ogr)
-                Ders_programi_ogrenciTableAdapter.Ogrencinin_Dersini_Sil(G_Aktarilacak_Ogrenci, Ders, Kaynak_Sube, Ogr)
+                SecimlerTableAdapter.Secim_Sil_Detayli(Ogrenci_No, Ogrenci_Adi, Kaynak_Ders, Kaynak_Ogretmen)
+                Ders_programi_ogrenciTableAdapter.Ogrencinin_Dersini_Sil(Ogrenci_No, Ogrenci_Adi, Kaynak_Kisa_Adi, Kaynak_Ogretmen)
 
 
                 ' The target group gains one student in the same three counts.
                 Sayac = 1
 
-                DerslerTableAdapter.Ogr_Say_Guncelle_Koda_Gore(Sayac, Kod2)
+                DerslerTableAdapter.Ogr_Say_Guncelle_Koda_Gore(Sayac, Hedef_Ders_Kodu)
                 OgretmenlerTableAdapter.Ogr_Sayisi_Guncelle(Sayac, Hedef_Ogretmen, Hedef_Ders)
                 SecimlerTableAdapter.Ogretmen_Ders_Sayisi_Guncelle(Sayac, Hedef_Ogretmen, Hedef_Ders)
 
@@ -120,20 +120,20 @@ Partial Public Class Form28
                     Sayac = 1
                 End If
 
-                SecimlerTableAdapter.Insert(Secim_Kodu, Hedef_Brans, DataGridView2.Rows(Sayi).Cells(2).Value, G_Aktarilacak_Ogrenci, Ders, Ogrenci_No_Oku, Hedef_Ders, Hedef_Ogretmen, Sayac, Grup_Aktarilacak)
+                SecimlerTableAdapter.Insert(Secim_Kodu, Hedef_Sinif, DataGridView2.Rows(Sayi).Cells(2).Value, Ogrenci_No, Ogrenci_Adi, Ogrenci_Ders_Sayisi, Hedef_Ders, Hedef_Ogretmen, Sayac, Grup_Aktarilacak)
 
                 ' Writes one timetable row per target slot, indexes 0 to Hedef_Miktar. When
                 ' Hedef_Miktar is -1, no row is written.
                 For j As Integer = 0 To Hedef_Miktar
-                    Ders_programi_ogrenciTableAdapter.Insert(Program_Kodu, Hedef_Brans, G_Aktarilacak_Ogrenci, Ders, Hedef_Sube, Hedef_Ogretmen, Hedef_Gun(j), Hedef_Saat(j), Gun_Adlari(Hedef_Gun(j)), "", Hedef_Derslik(j), Grup_Aktarilacak, "EVET", Ogrenci_Sinif)
+                    Ders_programi_ogrenciTableAdapter.Insert(Program_Kodu, Hedef_Sinif, Ogrenci_No, Ogrenci_Adi, Hedef_Kisa_Adi, Hedef_Ogretmen, Hedef_Gun(j), Hedef_Saat(j), Gun_Adlari(Hedef_Gun(j)), "", Hedef_Derslik(j), Grup_Aktarilacak, "EVET", Ogrenci_Sinif)
 
                 Next
-                ' Updates the visible counts without reloading. The source group (Kod1,
-                ' Kaynak_Grup) goes down by one and the target (Kod2, Grup_Aktarilacak) goes up by
-                ' one. Cells 0 to 4 turn kirmizi below ten and reset otherwise. For example, 10
+                ' Updates the visible counts without reloading. The source group (Kaynak_Ders_Kodu,
+                ' Kaynak_Grup) goes down by one and the target (Hedef_Ders_Kodu, Grup_Aktarilacak) goes
+                ' up by one. Cells 0 to 4 turn kirmizi below ten and reset otherwise. For example, 10
                 ' becomes 9 and turns red, while 9 becomes 10 and is cleared.
                 For satir = 0 To DataGridView1.Rows.Count - 1
-                    If Kod1 = DataGridView1.Rows(satir).Cells(6).Value And Kaynak_Grup = DataGridView1.Rows(satir).Cells(3).Value Then
+                    If Kaynak_Ders_Kodu = DataGridView1.Rows(satir).Cells(6).Value And Kaynak_Grup = DataGridView1.Rows(satir).Cells(3).Value Then
                         Sayac = DataGridView1.Rows(satir).Cells(4).Value
                         Sayac = Sayac - 1
                         DataGridView1.Rows(satir).Cells(4).Value = Sayac
@@ -153,7 +153,7 @@ Partial Public Class Form28
                         End If
 
                     End If
-                    If Kod2 = DataGridView1.Rows(satir).Cells(6).Value And Grup_Aktarilacak = DataGridView1.Rows(satir).Cells(3).Value Then
+                    If Hedef_Ders_Kodu = DataGridView1.Rows(satir).Cells(6).Value And Grup_Aktarilacak = DataGridView1.Rows(satir).Cells(3).Value Then
                         Sayac = DataGridView1.Rows(satir).Cells(4).Value
                         Sayac = Sayac + 1
                         DataGridView1.Rows(satir).Cells(4).Value = Sayac
@@ -174,7 +174,7 @@ Partial Public Class Form28
                 Next
                 ' Applies the same count and colour update to the target list.
                 For satir = 0 To DataGridView3.Rows.Count - 1
-                    If Kod1 = DataGridView3.Rows(satir).Cells(6).Value And Kaynak_Grup = DataGridView3.Rows(satir).Cells(3).Value Then
+                    If Kaynak_Ders_Kodu = DataGridView3.Rows(satir).Cells(6).Value And Kaynak_Grup = DataGridView3.Rows(satir).Cells(3).Value Then
                         Sayac = DataGridView3.Rows(satir).Cells(4).Value
                         Sayac = Sayac - 1
                         DataGridView3.Rows(satir).Cells(4).Value = Sayac
@@ -194,7 +194,7 @@ Partial Public Class Form28
                         End If
 
                     End If
-                    If Kod2 = DataGridView3.Rows(satir).Cells(6).Value And Grup_Aktarilacak = DataGridView3.Rows(satir).Cells(3).Value Then
+                    If Hedef_Ders_Kodu = DataGridView3.Rows(satir).Cells(6).Value And Grup_Aktarilacak = DataGridView3.Rows(satir).Cells(3).Value Then
                         Sayac = DataGridView3.Rows(satir).Cells(4).Value
                         Sayac = Sayac + 1
                         DataGridView3.Rows(satir).Cells(4).Value = Sayac
