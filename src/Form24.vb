@@ -146,42 +146,42 @@ Public Class Form24
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
         If DataGridView5.Rows.Count > 0 Then
-            Dim dr_onceki, dr_kura As String
+            Dim tut_ders_adi, tut_kisa_ad As String
             Dim sayici, ia, i As Integer
             Dim kur As Integer
-            Dim tut_ders_kodu, tut_ders_adi, tut_brans, tut_ogretmen, tut_ogrno As String
+            Dim tut_sinif, tut_sube, tut_ogrenci_adi, tut_ogretmen, tut_ogrno As String
             Dim bulundu As Boolean
             ' Row 0 seeds all four grids with a count of 1, so the loop below can start at row 1
             ' and only ever search rows that already exist.
             sayici = 1
-            dr_onceki = DataGridView5.Rows(0).Cells(4).Value
+            tut_ders_adi = DataGridView5.Rows(0).Cells(4).Value
             ' The short name is the first 7 characters, so "Matematik" becomes "Matemat". Shorter
             ' values are kept whole.
-            If Len(Trim(dr_onceki)) > 7 Then
-                dr_kura = dr_onceki.Substring(0, 7)
-            Else : dr_kura = dr_onceki
+            If Len(Trim(tut_ders_adi)) > 7 Then
+                tut_kisa_ad = tut_ders_adi.Substring(0, 7)
+            Else : tut_kisa_ad = tut_ders_adi
             End If
-            DataGridView1.Rows.Add(DataGridView5.Rows(0).Cells(4).Value, dr_kura, DataGridView5.Rows(0).Cells(5).Value, DataGridView5.Rows(0).Cells(0).Value, sayici, HDS_Bul(Trim(DataGridView5.Rows(0).Cells(0).Value)))
+            DataGridView1.Rows.Add(DataGridView5.Rows(0).Cells(4).Value, tut_kisa_ad, DataGridView5.Rows(0).Cells(5).Value, DataGridView5.Rows(0).Cells(0).Value, sayici, HDS_Bul(Trim(DataGridView5.Rows(0).Cells(0).Value)))
             DataGridView2.Rows.Add(Trim(DataGridView5.Rows(0).Cells(0).Value) + "-" + Trim(DataGridView5.Rows(0).Cells(1).Value))
             DataGridView3.Rows.Add(DataGridView5.Rows(0).Cells(2).Value, DataGridView5.Rows(0).Cells(3).Value, DataGridView5.Rows(0).Cells(0).Value, DataGridView5.Rows(0).Cells(1).Value, sayici)
             DataGridView4.Rows.Add(DataGridView5.Rows(0).Cells(5).Value, DataGridView5.Rows(0).Cells(4).Value, sayici)
             For ia = 1 To DataGridView5.Rows.Count - 1
-                tut_ders_kodu = DataGridView5.Rows(ia).Cells(0).Value
-                tut_ders_adi = DataGridView5.Rows(ia).Cells(1).Value
-                dr_onceki = DataGridView5.Rows(ia).Cells(4).Value
+                tut_sinif = DataGridView5.Rows(ia).Cells(0).Value
+                tut_sube = DataGridView5.Rows(ia).Cells(1).Value
+                tut_ders_adi = DataGridView5.Rows(ia).Cells(4).Value
                 tut_ogretmen = DataGridView5.Rows(ia).Cells(5).Value
-                tut_brans = DataGridView5.Rows(ia).Cells(3).Value
+                tut_ogrenci_adi = DataGridView5.Rows(ia).Cells(3).Value
                 tut_ogrno = DataGridView5.Rows(ia).Cells(2).Value
-                If Len(Trim(dr_onceki)) > 7 Then
-                    dr_kura = dr_onceki.Substring(0, 7)
-                Else : dr_kura = dr_onceki
+                If Len(Trim(tut_ders_adi)) > 7 Then
+                    tut_kisa_ad = tut_ders_adi.Substring(0, 7)
+                Else : tut_kisa_ad = tut_ders_adi
                 End If
                 bulundu = False
                 ' A course row is keyed by the full cell 4 text, the cell 5 value and the cell 0
                 ' code. A repeat adds 1 to its count; a new combination starts at 1. The match is
                 ' exact with no trimming, unlike the class list below.
                 For i = 0 To DataGridView1.Rows.Count - 1
-                    If CBool(dr_onceki = DataGridView1.Rows(i).Cells(0).Value) AndAlso CBool(tut_ogretmen = DataGridView1.Rows(i).Cells(2).Value) AndAlso CBool(tut_ders_kodu = DataGridView1.Rows(i).Cells(3).Value) Then
+                    If tut_ders_adi = DataGridView1.Rows(i).Cells(0).Value AndAlso tut_ogretmen = DataGridView1.Rows(i).Cells(2).Value AndAlso tut_sinif = DataGridView1.Rows(i).Cells(3).Value Then
                         kur = DataGridView1.Rows(i).Cells(4).Value
                         kur = kur + 1
                         DataGridView1.Rows(i).Cells(4).Value = kur
@@ -191,24 +191,24 @@ Public Class Form24
                 Next
                 If bulundu = False Then
                     sayici = 1
-                    DataGridView1.Rows.Add(dr_onceki, dr_kura, tut_ogretmen, tut_ders_kodu, sayici, HDS_Bul(Trim(tut_ders_kodu)))
+                    DataGridView1.Rows.Add(tut_ders_adi, tut_kisa_ad, tut_ogretmen, tut_sinif, sayici, HDS_Bul(Trim(tut_sinif)))
                 End If
                 bulundu = False
                 ' The class list keeps each trimmed "code-name" text once and has no count. This
                 ' loop does not stop at the first match.
                 For i = 0 To DataGridView2.Rows.Count - 1
-                    If Trim(DataGridView2.Rows(i).Cells(0).Value) = Trim(tut_ders_kodu) + "-" + Trim(tut_ders_adi) Then
+                    If Trim(DataGridView2.Rows(i).Cells(0).Value) = Trim(tut_sinif) + "-" + Trim(tut_sube) Then
                         bulundu = True
                     End If
                 Next
                 If bulundu = False Then
-                    DataGridView2.Rows.Add(Trim(tut_ders_kodu) + "-" + Trim(tut_ders_adi))
+                    DataGridView2.Rows.Add(Trim(tut_sinif) + "-" + Trim(tut_sube))
                 End If
                 bulundu = False
                 ' Student rows are keyed by the pair of cells 2 and 3. The count is the number of
                 ' selection rows that share that pair.
                 For i = 0 To DataGridView3.Rows.Count - 1
-                    If CBool(tut_ogrno = DataGridView3.Rows(i).Cells(0).Value) AndAlso CBool(tut_brans = DataGridView3.Rows(i).Cells(1).Value) Then
+                    If tut_ogrno = DataGridView3.Rows(i).Cells(0).Value AndAlso tut_ogrenci_adi = DataGridView3.Rows(i).Cells(1).Value Then
                         kur = DataGridView3.Rows(i).Cells(4).Value
                         kur = kur + 1
                         DataGridView3.Rows(i).Cells(4).Value = kur
@@ -218,12 +218,12 @@ Public Class Form24
                 Next
                 If bulundu = False Then
                     sayici = 1
-                    DataGridView3.Rows.Add(tut_ogrno, tut_brans, tut_ders_kodu, tut_ders_adi, sayici)
+                    DataGridView3.Rows.Add(tut_ogrno, tut_ogrenci_adi, tut_sinif, tut_sube, sayici)
                 End If
                 bulundu = False
                 ' Teacher rows are keyed by cell 5 and the full cell 4 text.
                 For i = 0 To DataGridView4.Rows.Count - 1
-                    If CBool(tut_ogretmen = DataGridView4.Rows(i).Cells(0).Value) AndAlso CBool(dr_onceki = DataGridView4.Rows(i).Cells(1).Value) Then
+                    If tut_ogretmen = DataGridView4.Rows(i).Cells(0).Value AndAlso tut_ders_adi = DataGridView4.Rows(i).Cells(1).Value Then
                         kur = DataGridView4.Rows(i).Cells(2).Value
                         kur = kur + 1
                         DataGridView4.Rows(i).Cells(2).Value = kur
@@ -233,7 +233,7 @@ Public Class Form24
                 Next
                 If bulundu = False Then
                     sayici = 1
-                    DataGridView4.Rows.Add(tut_ogretmen, dr_onceki, sayici)
+                    DataGridView4.Rows.Add(tut_ogretmen, tut_ders_adi, sayici)
                 End If
             Next
             ' Button3 treats all four labels showing "0" as nothing to save, so these labels must
