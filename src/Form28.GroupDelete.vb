@@ -124,7 +124,7 @@ Partial Public Class Form28
                     If grup_kod = 1 Or grup_kod = 0 Then
                         DerslerTableAdapter.Koda_Gore_Sil(ders_kod)
                     Else
-                        DerslerTableAdapter.Grup_Sayisi_Guncelle(CInt(grup_kod - 1), ders_kod)
+                        DerslerTableAdapter.Grup_Sayisi_Guncelle(grup_kod - 1, ders_kod)
                     End If
                 Else
                     DerslerTableAdapter.Koda_Gore_Sil(ders_kod)
