@@ -263,7 +263,7 @@ Public Class Form26
         ExcelBekle.Visible = False
         karar = MsgBox("          " & Label14.Text & " Adli Ogretmenin " & Label15.Text & ".Sinif " & Label13.Text & " Dersine Kayitli " & dongu & " Ogrenciyi, " & Label5.Text & " Adli Ogretmenin " & Label1.Text & ".Sinif " & Label3.Text & " Dersine Transfer Etmek Uzeresiniz. Devam Edip Transfer Islemini Tamamlamak Istediginizden Emin Misiniz?", vbYesNo, "ONAY ALMA")
         ' 7 is the vbNo result.
-        If karar = 7 Then Exit Sub 'secimden vazgecti
+        If karar = vbNo Then Exit Sub 'secimden vazgecti
         'veritabani yedekleme basi (ana rutinde bozulma meydana gelirse silinen ogrenciyi geri yuklemek icin)
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
@@ -446,7 +446,7 @@ Public Class Form26
         If bulundu = True Then
             karar = MsgBox("          (Ogretmen ve Dersleri) Listenizde Dersine Hicbir Ogrencinin Kayitli Olmadigi Ogretmen(ler) Var. Sayfadan Ayrilmadan Once Bu Dersleri Silmenizi Oneririz. Yine de Sayfadan Cikmak Istediginizden Emin Misiniz?", vbYesNo, "UYARI")
             ' 7 is the vbNo result.
-            If karar = 7 Then Exit Sub 'secim iptal
+            If karar = vbNo Then Exit Sub 'secim iptal
         End If
         Me.Close()
     End Sub
@@ -461,7 +461,7 @@ Public Class Form26
         Dim ogretmen_ad_soyad As String 'dersi veren ogretmenin adini tutmak icin kullanilir
         Dim kisa_adi As String
         karar = MsgBox("          " & Label14.Text & " Adli Ogretmenin " & Label15.Text & ".Sinif " & Label13.Text & " Dersini Silmek Uzeresiniz. Bu Ders Sistemden silinecek ve Varsa Bu Derse Kayitli Ogrencilerin Ders Secimleri de Iptal Edilecektir. Devam Edip Silme Islemini Tamamlamak Istediginizden Emin Misiniz?", vbYesNo, "SILME ONAYI")
-        If karar = 7 Then Exit Sub 'secimden vazgecti
+        If karar = vbNo Then Exit Sub 'secimden vazgecti
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
         ders_kodu = secilidersinkodu
