@@ -56,7 +56,7 @@ Public Class Form6
     End Function
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
-        Dim derskodu As String
+        Dim ders_adi As String
         Dim hds As Integer
         Dim ogretmen As String
         Dim Dersler_Bolukler() As String = New String(2) {}
@@ -87,14 +87,14 @@ Public Class Form6
         If DerslerDataGridView.Rows.Count > 0 Then
 
             For i = 0 To DerslerDataGridView.Rows.Count - 1
-                derskodu = DerslerDataGridView.Rows(i).Cells(1).Value
-                If Ders_Adi_Varmi(derskodu) = False Then
-                    ComboBox1.Items.Add(derskodu)
+                ders_adi = DerslerDataGridView.Rows(i).Cells(1).Value
+                If Ders_Adi_Varmi(ders_adi) = False Then
+                    ComboBox1.Items.Add(ders_adi)
                 End If
                 ' Despite its name, hds here holds Cells(5), the secen_ogr_say student count. It
                 ' goes into the "Ogr.Sayi" column, and a count under 10 turns the row red.
                 hds = DerslerDataGridView.Rows(i).Cells(5).Value
-                DataGridView5.Rows.Add(False, DerslerDataGridView.Rows(i).Cells(3).Value, derskodu, DerslerDataGridView.Rows(i).Cells(6).Value, DerslerDataGridView.Rows(i).Cells(4).Value, hds, DerslerDataGridView.Rows(i).Cells(0).Value, DerslerDataGridView.Rows(i).Cells(2).Value)
+                DataGridView5.Rows.Add(False, DerslerDataGridView.Rows(i).Cells(3).Value, ders_adi, DerslerDataGridView.Rows(i).Cells(6).Value, DerslerDataGridView.Rows(i).Cells(4).Value, hds, DerslerDataGridView.Rows(i).Cells(0).Value, DerslerDataGridView.Rows(i).Cells(2).Value)
                 If hds < 10 Then
                     DataGridView5.Rows(DataGridView5.Rows.Count - 1).Cells(0).Style.BackColor = kirmizi
                     DataGridView5.Rows(DataGridView5.Rows.Count - 1).Cells(1).Style.BackColor = kirmizi
@@ -203,17 +203,17 @@ Public Class Form6
         ' point has to hide it again.
         ExcelBekle.Refresh()
 
-        Dim derin_kod(6) As String
-        derin_kod(0) = Now.Year
-        derin_kod(1) = Now.Month.ToString("00")
-        derin_kod(2) = Now.Day.ToString("00")
-        derin_kod(3) = Now.Hour.ToString("00")
-        derin_kod(4) = Now.Minute.ToString("00")
-        derin_kod(5) = Now.Second.ToString("00")
-        derin_kod(6) = Now.Millisecond.ToString("000")
+        Dim derskodu_parcalari(6) As String
+        derskodu_parcalari(0) = Now.Year
+        derskodu_parcalari(1) = Now.Month.ToString("00")
+        derskodu_parcalari(2) = Now.Day.ToString("00")
+        derskodu_parcalari(3) = Now.Hour.ToString("00")
+        derskodu_parcalari(4) = Now.Minute.ToString("00")
+        derskodu_parcalari(5) = Now.Second.ToString("00")
+        derskodu_parcalari(6) = Now.Millisecond.ToString("000")
         ' The date and time parts are zero-padded, so month 1 day 12 and month 11 day 2 give
         ' "0112" and "1102".
-        derskodu = Join(derin_kod, "")
+        derskodu = Join(derskodu_parcalari, "")
         hds = HDS_Bul(Sinif_adiComboBox.Text)
 
         ders_adi = ComboBox1.Text
