@@ -19,7 +19,7 @@ Public Class Form26Tests
     End Function
 
     <Fact>
-    Public Sub J19_isaretli_iki_ogrenci_ayni_sinifin_baska_dersine_aktarilir()
+    Public Sub Isaretli_iki_ogrenci_ayni_sinifin_baska_dersine_aktarilir()
         Dim form = Ac()
         Assert.Equal(3, form.DataGridView2.Rows.Count)
         form.DataGridView1.CurrentCell = form.DataGridView1.Rows(1).Cells(0)

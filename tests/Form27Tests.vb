@@ -25,7 +25,7 @@ Public Class Form27Tests
     End Sub
 
     <Fact>
-    Public Sub J20_otomatik_atama_bos_derslikleri_gun_ve_saate_gore_dagitir_ve_kaydedilir()
+    Public Sub Otomatik_atama_bos_derslikleri_gun_ve_saate_gore_dagitir_ve_kaydedilir()
         Dim form = Ac()
         Assert.Equal(5, form.PROGRAM.Rows.Count)
         Yanitla(Sub() form.Button2.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))

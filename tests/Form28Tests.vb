@@ -40,7 +40,7 @@ Public Class Form28Tests
     End Function
 
     <Fact>
-    Public Sub J21_gruplar_listelenir_ve_ogrenci_ayni_dersin_baska_grubuna_tasinir()
+    Public Sub Gruplar_listelenir_ve_ogrenci_ayni_dersin_baska_grubuna_tasinir()
         Dim form = Ac()
         Assert.Equal("MATEMATIK/GRUP 1=10 MATEMATIK/GRUP 2=1 MATEMATIK/GRUP 3=1 FIZIK/GRUP 1=1", Liste(form.DataGridView1))
         Assert.Equal(Drawing.Color.Empty, form.DataGridView1.Rows(0).Cells(4).Style.BackColor)

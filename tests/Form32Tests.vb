@@ -36,7 +36,7 @@ Public Class Form32Tests
     End Sub
 
     <Fact>
-    Public Sub J22_cakisan_ders_silinince_ogrenci_listeden_cikar()
+    Public Sub Cakisan_ders_silinince_ogrenci_listeden_cikar()
         Dim form = Ac()
         Assert.Equal("MATEMATIK:Pts(1)!,Sal(2),-,-,-,- RESIM:-,-,-,-,-,- FIZIK:Pts(1)!,-,-,-,-,-", Satirlar(form))
         Assert.Equal("1", form.Label24.Text)

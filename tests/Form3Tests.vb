@@ -22,7 +22,7 @@ Public Class Form3Tests
     End Function
 
     <Fact>
-    Public Sub J1_ayarlar_kaydedilir_ve_yeniden_acilinca_gelir()
+    Public Sub Ayarlar_kaydedilir_ve_yeniden_acilinca_gelir()
         Dim form = Ac()
         Assert.Equal(2D, form.NumericUpDown1.Value)
         form.NumericUpDown1.Value = 5
@@ -39,7 +39,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub J2_saatler_DAO_ile_kaydedilir_yeniden_acilinca_sirayla_gelir_temizle_yalniz_tabloyu_bosaltir()
+    Public Sub Saatler_DAO_ile_kaydedilir_yeniden_acilinca_sirayla_gelir_temizle_yalniz_tabloyu_bosaltir()
         Dim form = Ac()
         Dim saatler = {"08:30", "09:10", "09:20", "10:00"}
         For i = 0 To 3
@@ -69,7 +69,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub J3_pazartesi_saatleri_isaretli_gunlere_kopyalanir_ve_kaydedilir()
+    Public Sub Pazartesi_saatleri_isaretli_gunlere_kopyalanir_ve_kaydedilir()
         Dim form = Ac()
         form.DataGridView1.Rows(0).Cells(0).Value = "08:30"
         form.DataGridView1.Rows(1).Cells(0).Value = "09:10"
@@ -88,7 +88,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub J4_derslik_eklenir_secilen_silinir_tumu_silinir()
+    Public Sub Derslik_eklenir_secilen_silinir_tumu_silinir()
         Dim form = Ac()
         Ekle(form, "A101")
         Ekle(form, "B202")
