@@ -60,6 +60,12 @@ Public Class Form15
         Return 1
     End Function
 
+    ' An emptied group-count cell counts as no group.
+    Private Function Grup_Sayisi(ByVal n As Integer) As Integer
+        If IsNumeric(DataGridView5.Rows(n).Cells(4).Value) Then Return DataGridView5.Rows(n).Cells(4).Value
+        Return 0
+    End Function
+
     ''' <summary>
     ''' Sums column 4 of DataGridView5 per teacher and course pair, then compares each sum with the
     ''' weekly hours in Label4. Label4 must hold a number, or the conversion below throws.
@@ -77,11 +83,7 @@ Public Class Form15
         For n = 0 To DataGridView5.Rows.Count - 1
             DersAdi = DataGridView5.Rows(n).Cells(1).Value
             OgretmenAdi = DataGridView5.Rows(n).Cells(2).Value
-            If IsNumeric(DataGridView5.Rows(n).Cells(4).Value) Then
-                GrupSayi = DataGridView5.Rows(n).Cells(4).Value
-            Else
-                GrupSayi = 0
-            End If
+            GrupSayi = Grup_Sayisi(n)
             For i = 0 To DataGridView1.Rows.Count - 1
                 If OgretmenAdi = DataGridView1.Rows(i).Cells(0).Value And _
                     DersAdi = DataGridView1.Rows(i).Cells(1).Value Then
@@ -289,11 +291,7 @@ Public Class Form15
 
         For n = 0 To DataGridView5.Rows.Count - 1
             DersKodu = DataGridView5.Rows(n).Cells(5).Value
-            If IsNumeric(DataGridView5.Rows(n).Cells(4).Value) Then
-                GrupSayi = DataGridView5.Rows(n).Cells(4).Value
-            Else
-                GrupSayi = 0
-            End If
+            GrupSayi = Grup_Sayisi(n)
             DerslerTableAdapter.Grup_Sayisi_Guncelle(GrupSayi, DersKodu)
         Next
 
