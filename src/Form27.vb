@@ -137,16 +137,17 @@ Public Class Form27
                     End If
                     ' Only later rows are swept; since the list is sorted by day and hour, these
                     ' are the teacher's later hours that day. Each one still without a room gets
-                    ' the same room, and that room's slot at its hour is set "dolu". The main loop
-                    ' then skips these rows and does not hand the slot to another lesson.
+                    ' the same room if that room is free at its hour, and that slot is set "dolu".
+                    ' The main loop then skips these rows and does not hand the slot to another
+                    ' lesson; a row whose slot was taken keeps no room and gets its own there.
                     For biti = satir + 1 To PROGRAM.Rows.Count - 1
                         ' DoEvents lets queued UI events run in the middle of the sweep.
                         Application.DoEvents()
                         If PROGRAM.Rows(biti).Cells(9).Value = gun And PROGRAM.Rows(biti).Cells(3).Value = ogretmen And (PROGRAM.Rows(biti).Cells(7).Value = "-" Or Len(Trim(PROGRAM.Rows(biti).Cells(7).Value)) = 0) Then
-                            PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                             saat_olcak = PROGRAM.Rows(biti).Cells(10).Value
                             For saatsatir = 0 To PAZARTESI.Rows.Count - 1
-                                If PAZARTESI.Rows(saatsatir).Cells(0).Value = derslik_olcak And PAZARTESI.Rows(saatsatir).Cells(1).Value = saat_olcak Then
+                                If PAZARTESI.Rows(saatsatir).Cells(0).Value = derslik_olcak And PAZARTESI.Rows(saatsatir).Cells(1).Value = saat_olcak And PAZARTESI.Rows(saatsatir).Cells(2).Value <> "dolu" Then
+                                    PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                                     PAZARTESI.Rows(saatsatir).Cells(2).Value = "dolu"
                                 End If
                             Next
@@ -169,10 +170,10 @@ Public Class Form27
                     For biti = satir + 1 To PROGRAM.Rows.Count - 1
                         Application.DoEvents()
                         If PROGRAM.Rows(biti).Cells(9).Value = gun And PROGRAM.Rows(biti).Cells(3).Value = ogretmen And (PROGRAM.Rows(biti).Cells(7).Value = "-" Or Len(Trim(PROGRAM.Rows(biti).Cells(7).Value)) = 0) Then
-                            PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                             saat_olcak = PROGRAM.Rows(biti).Cells(10).Value
                             For saatsatir = 0 To SALI.Rows.Count - 1
-                                If SALI.Rows(saatsatir).Cells(0).Value = derslik_olcak And SALI.Rows(saatsatir).Cells(1).Value = saat_olcak Then
+                                If SALI.Rows(saatsatir).Cells(0).Value = derslik_olcak And SALI.Rows(saatsatir).Cells(1).Value = saat_olcak And SALI.Rows(saatsatir).Cells(2).Value <> "dolu" Then
+                                    PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                                     SALI.Rows(saatsatir).Cells(2).Value = "dolu"
                                 End If
                             Next
@@ -195,10 +196,10 @@ Public Class Form27
                     For biti = satir + 1 To PROGRAM.Rows.Count - 1
                         Application.DoEvents()
                         If PROGRAM.Rows(biti).Cells(9).Value = gun And PROGRAM.Rows(biti).Cells(3).Value = ogretmen And (PROGRAM.Rows(biti).Cells(7).Value = "-" Or Len(Trim(PROGRAM.Rows(biti).Cells(7).Value)) = 0) Then
-                            PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                             saat_olcak = PROGRAM.Rows(biti).Cells(10).Value
                             For saatsatir = 0 To CARSAMBA.Rows.Count - 1
-                                If CARSAMBA.Rows(saatsatir).Cells(0).Value = derslik_olcak And CARSAMBA.Rows(saatsatir).Cells(1).Value = saat_olcak Then
+                                If CARSAMBA.Rows(saatsatir).Cells(0).Value = derslik_olcak And CARSAMBA.Rows(saatsatir).Cells(1).Value = saat_olcak And CARSAMBA.Rows(saatsatir).Cells(2).Value <> "dolu" Then
+                                    PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                                     CARSAMBA.Rows(saatsatir).Cells(2).Value = "dolu"
                                 End If
                             Next
@@ -221,10 +222,10 @@ Public Class Form27
                     For biti = satir + 1 To PROGRAM.Rows.Count - 1
                         Application.DoEvents()
                         If PROGRAM.Rows(biti).Cells(9).Value = gun And PROGRAM.Rows(biti).Cells(3).Value = ogretmen And (PROGRAM.Rows(biti).Cells(7).Value = "-" Or Len(Trim(PROGRAM.Rows(biti).Cells(7).Value)) = 0) Then
-                            PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                             saat_olcak = PROGRAM.Rows(biti).Cells(10).Value
                             For saatsatir = 0 To PERSEMBE.Rows.Count - 1
-                                If PERSEMBE.Rows(saatsatir).Cells(0).Value = derslik_olcak And PERSEMBE.Rows(saatsatir).Cells(1).Value = saat_olcak Then
+                                If PERSEMBE.Rows(saatsatir).Cells(0).Value = derslik_olcak And PERSEMBE.Rows(saatsatir).Cells(1).Value = saat_olcak And PERSEMBE.Rows(saatsatir).Cells(2).Value <> "dolu" Then
+                                    PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                                     PERSEMBE.Rows(saatsatir).Cells(2).Value = "dolu"
                                 End If
                             Next
@@ -247,10 +248,10 @@ Public Class Form27
                     For biti = satir + 1 To PROGRAM.Rows.Count - 1
                         Application.DoEvents()
                         If PROGRAM.Rows(biti).Cells(9).Value = gun And PROGRAM.Rows(biti).Cells(3).Value = ogretmen And (PROGRAM.Rows(biti).Cells(7).Value = "-" Or Len(Trim(PROGRAM.Rows(biti).Cells(7).Value)) = 0) Then
-                            PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                             saat_olcak = PROGRAM.Rows(biti).Cells(10).Value
                             For saatsatir = 0 To CUMA.Rows.Count - 1
-                                If CUMA.Rows(saatsatir).Cells(0).Value = derslik_olcak And CUMA.Rows(saatsatir).Cells(1).Value = saat_olcak Then
+                                If CUMA.Rows(saatsatir).Cells(0).Value = derslik_olcak And CUMA.Rows(saatsatir).Cells(1).Value = saat_olcak And CUMA.Rows(saatsatir).Cells(2).Value <> "dolu" Then
+                                    PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                                     CUMA.Rows(saatsatir).Cells(2).Value = "dolu"
                                 End If
                             Next
@@ -273,10 +274,10 @@ Public Class Form27
                     For biti = satir + 1 To PROGRAM.Rows.Count - 1
                         Application.DoEvents()
                         If PROGRAM.Rows(biti).Cells(9).Value = gun And PROGRAM.Rows(biti).Cells(3).Value = ogretmen And (PROGRAM.Rows(biti).Cells(7).Value = "-" Or Len(Trim(PROGRAM.Rows(biti).Cells(7).Value)) = 0) Then
-                            PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                             saat_olcak = PROGRAM.Rows(biti).Cells(10).Value
                             For saatsatir = 0 To CUMARTESI.Rows.Count - 1
-                                If CUMARTESI.Rows(saatsatir).Cells(0).Value = derslik_olcak And CUMARTESI.Rows(saatsatir).Cells(1).Value = saat_olcak Then
+                                If CUMARTESI.Rows(saatsatir).Cells(0).Value = derslik_olcak And CUMARTESI.Rows(saatsatir).Cells(1).Value = saat_olcak And CUMARTESI.Rows(saatsatir).Cells(2).Value <> "dolu" Then
+                                    PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                                     CUMARTESI.Rows(saatsatir).Cells(2).Value = "dolu"
                                 End If
                             Next
@@ -299,10 +300,10 @@ Public Class Form27
                     For biti = satir + 1 To PROGRAM.Rows.Count - 1
                         Application.DoEvents()
                         If PROGRAM.Rows(biti).Cells(9).Value = gun And PROGRAM.Rows(biti).Cells(3).Value = ogretmen And (PROGRAM.Rows(biti).Cells(7).Value = "-" Or Len(Trim(PROGRAM.Rows(biti).Cells(7).Value)) = 0) Then
-                            PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                             saat_olcak = PROGRAM.Rows(biti).Cells(10).Value
                             For saatsatir = 0 To PAZAR.Rows.Count - 1
-                                If PAZAR.Rows(saatsatir).Cells(0).Value = derslik_olcak And PAZAR.Rows(saatsatir).Cells(1).Value = saat_olcak Then
+                                If PAZAR.Rows(saatsatir).Cells(0).Value = derslik_olcak And PAZAR.Rows(saatsatir).Cells(1).Value = saat_olcak And PAZAR.Rows(saatsatir).Cells(2).Value <> "dolu" Then
+                                    PROGRAM.Rows(biti).Cells(7).Value = derslik_olcak
                                     PAZAR.Rows(saatsatir).Cells(2).Value = "dolu"
                                 End If
                             Next
@@ -370,7 +371,7 @@ Public Class Form27
         ExcelBekle.Refresh()
 
         musait = False
-        If PROGRAM.Rows.Count > 0 Then
+        If PROGRAM.CurrentRow IsNot Nothing Then
             PROGRAM.CurrentRow.Selected = False
         End If
 
@@ -402,10 +403,20 @@ Public Class Form27
         End If
 
 
-        ' Resets every slot to "bos". Rows that already hold a room are skipped below and their
-        ' rooms are not marked in the day grids, so the grids only track rooms given during this
-        ' run.
+        ' Resets every slot to "bos", then marks "dolu" the slot of each row that already holds a
+        ' room. Those rows are skipped below, and their rooms are not given again at their hours.
         derslik_doldur()
+        Dim gun_tablolari() As DataGridView = {PAZARTESI, SALI, CARSAMBA, PERSEMBE, CUMA, CUMARTESI, PAZAR}
+        For i = 0 To PROGRAM.Rows.Count - 1
+            If Not (PROGRAM.Rows(i).Cells(7).Value = "-" Or Len(Trim(PROGRAM.Rows(i).Cells(7).Value)) = 0) Then
+                Dim gun_tablosu As DataGridView = gun_tablolari(PROGRAM.Rows(i).Cells(9).Value)
+                For j = 0 To gun_tablosu.Rows.Count - 1
+                    If gun_tablosu.Rows(j).Cells(0).Value = PROGRAM.Rows(i).Cells(7).Value And gun_tablosu.Rows(j).Cells(1).Value = PROGRAM.Rows(i).Cells(10).Value Then
+                        gun_tablosu.Rows(j).Cells(2).Value = "dolu"
+                    End If
+                Next
+            End If
+        Next
 
         For i = 0 To PROGRAM.Rows.Count - 1
             ' Only unassigned rows are processed. derslik_ata may fill later rows itself, and

@@ -34,6 +34,13 @@ Public Class Form27Tests
         Assert.Equal("P1=A101 P2=A101 P3=A102 P4=A102 P5=A102", Deger("SELECT group_concat(program_kodu || '=' || derslik, ' ') FROM (SELECT * FROM ders_programi ORDER BY program_kodu)"))
         Assert.Equal("0/0=A101 0/1=A101 0/0=A102", Deger("SELECT group_concat(gun || '/' || saat || '=' || derslik, ' ') FROM ders_programi_ogrenci"))
         Assert.True(form.IsDisposed)
+        ' Can Er's new Monday lessons at hours 1 and 2: the saved rooms stay taken, so hour 1 gets
+        ' A102, and hour 2, where A102 is Ayse Kaya's, gets a room of its own.
+        Calistir("INSERT INTO ders_programi VALUES ('P6','10','KIMYA','KIM','T3','Can Er','GRUP 1',0,1,'-'),('P7','10','KIMYA','KIM','T3','Can Er','GRUP 1',0,2,'-')")
+        form = Formlar.Form27
+        form.Show()
+        Yanitla(Sub() form.Button2.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
+        Assert.Equal("P1=A101 P2=A101 P3=A102 P4=A102 P5=A102 P6=A102 P7=A101", Odalar(form))
     End Sub
 
     <Fact>
