@@ -73,6 +73,8 @@ Public Class Form2
         OpenFD.InitialDirectory = 16
         OpenFD.Title = "Excel Dosyanizi Seciniz"
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
+        ' The database is looked up in the current directory, so picking a file must not move it.
+        OpenFD.RestoreDirectory = True
         Dim gelen_deger As New DialogResult
         gelen_deger = OpenFD.ShowDialog
         If gelen_deger = Windows.Forms.DialogResult.OK And OpenFD.CheckFileExists = True And OpenFD.CheckPathExists = True Then
@@ -156,6 +158,10 @@ Public Class Form2
         DataGridView2.Rows.Clear()
         DataGridView3.Rows.Clear()
         DataGridView4.Rows.Clear()
+        Label12.Text = "0"
+        Label13.Text = "0"
+        Label14.Text = "0"
+        Label16.Text = "0"
         Dim gelen_deger, gelen_deger2, gelen_deger3, gelen_deger4, gelen_deger5, gelen_deger6 As String
         Dim i, t, son_sayi As Integer
         Dim excelApp, excelSheetName As Object
@@ -345,7 +351,8 @@ Public Class Form2
         End If
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' The labels hold "0" from Form2_Load until Button4 sets them; Label6 sets them back.
+        ' The labels hold "0" from Form2_Load until Button4 sets them; reading a file (Button2) and
+        ' Label6 set them back.
         If Trim(Label12.Text) = "0" And Trim(Label13.Text) = "0" And Trim(Label14.Text) = "0" And Trim(Label16.Text) = "0" Then
             MsgBox("          Tablolarinizda Veritabanina Aktarilmak Uzere Hicbir Bilgi Bulunamadi.", MsgBoxStyle.OkOnly, "Veri Yok")
         Else

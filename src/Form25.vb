@@ -64,11 +64,12 @@ Public Class Form25
     End Function
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
-        ' Picking a file changes the current directory, so the next browse opens in the last
-        ' folder used.
+        ' The browse opens in the current directory, where the database is looked up, and picking a
+        ' file leaves that directory as it was.
         OpenFD.InitialDirectory = Environment.CurrentDirectory
         OpenFD.Title = "Excel Dosyanizi Seciniz"
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
+        OpenFD.RestoreDirectory = True
         Dim para As DialogResult
         para = OpenFD.ShowDialog()
 
@@ -598,9 +599,8 @@ Public Class Form25
 
 
     Private Sub Label6_Click(sender As System.Object, e As System.EventArgs) Handles Label6.Click
-        ' RestoreDirectory is left False, so after a file is picked with Button1 the current
-        ' directory can be the Excel file's folder, and the help file is looked for there. Any
-        ' failure to open it is ignored.
+        ' The help file is looked for in the current directory, which Button1's browse leaves as it
+        ' was. Any failure to open it is ignored.
         Dim nereye As String = My.Computer.FileSystem.CurrentDirectory & "\EkursAciklama.docx"
         Try
             System.Diagnostics.Process.Start(nereye)

@@ -39,6 +39,11 @@ Public Class Form2Tests
         Assert.Equal(5L, Deger("SELECT COUNT(*) FROM secimler WHERE grup = '-'"))
         Assert.Equal("201 10-B Kimya MEHMET OZ 2 1", Deger("SELECT numarasi || ' ' || sinif_adi || ' ' || dersin_adi || ' ' || ogretmen || ' ' || sectigi_ders_say || ' ' || secen_ogr_say FROM secimler WHERE dersin_adi = 'Kimya'"))
         Assert.Equal(0L, Deger("SELECT (SELECT COUNT(*) FROM ders_programi) + (SELECT COUNT(*) FROM cakisanlar)"))
+        ' A file read after the summary empties it, so a save before the next summary has nothing.
+        Sec(form, dosya2)
+        Yanitla(Sub() form.Button3.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
+        Assert.Contains("Hicbir Bilgi Bulunamadi", Mesajlar.Last())
+        Assert.Equal(3L, Deger("SELECT COUNT(*) FROM ogrenciler"))
         Yanitla(Sub() Tikla(form.Label6), Cevap(DialogResult.Yes))
         Yanitla(Sub() form.Button3.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
         Assert.Contains("Hicbir Bilgi Bulunamadi", Mesajlar.Last())
