@@ -315,7 +315,6 @@ Public Class Form6
                 ogretmen_adi = DataGridView5.Rows(i).Cells(3).Value
                 dersin_adi = DataGridView5.Rows(i).Cells(2).Value
                 kisa_adi = DataGridView5.Rows(i).Cells(7).Value
-                OgretmenlerTableAdapter.Ogretmen_Sil(ogretmen_adi, dersin_adi)
                 Ders_programiTableAdapter.Ogretmen_Sil(ogretmen_adi, kisa_adi)
                 Ders_programi_ogrenciTableAdapter.Ogretmen_Sil(ogretmen_adi, kisa_adi)
                 Yerlesmeyen_derslerTableAdapter.Ogretmen_Sil(ogretmen_adi, kisa_adi)
@@ -324,6 +323,7 @@ Public Class Form6
                     ogretmen_kodu = OgretmenlerDataGridView.Rows(0).Cells(0).Value
                     Ogretmen_kapatmaTableAdapter.Ogretmen_Sil(ogretmen_kodu)
                 End If
+                OgretmenlerTableAdapter.Ogretmen_Sil(ogretmen_adi, dersin_adi)
                 DerslerTableAdapter.Ogretmene_Gore_Sil(dersin_adi, ogretmen_adi)
                 SecimlerTableAdapter.Ogretmene_Gore_Bul(Veriler_belnodorDataSet.secimler, dersin_adi, ogretmen_adi)
                 If (SecimlerDataGridView.Rows.Count > 0) Then

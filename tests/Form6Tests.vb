@@ -113,7 +113,8 @@ Public Class Form6Tests
     Public Sub Isaretli_ogretmenin_dersleri_silinir_yeni_ve_yeniden_dizilen_satirlar_kisa_adla_eslesir()
         Dim form = Ac()
         ' The new row reuses the course name's short name; deleting its teacher clears that
-        ' teacher's timetable rows of the course.
+        ' teacher's timetable rows of the course and the teacher's closed hours.
+        Calistir("INSERT INTO ogretmen_kapatma VALUES ('o1'), ('o2')")
         Kaydet(form, "10", "Satranc", "Mert Yol")
         HucreTikla(form.DataGridView5, form.DataGridView5.Rows.Count - 1)
         Yanitla(Sub() form.Button4.PerformClick(), Cevap(DialogResult.No))
@@ -121,6 +122,7 @@ Public Class Form6Tests
         Yanitla(Sub() form.Button4.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
         Assert.Equal("Resim Ece Su Resim 101:1;102:0", Deger("SELECT (SELECT group_concat(ders_adi) FROM dersler)||' '||(SELECT group_concat(adi_soyadi) FROM ogretmenler)||' '||(SELECT group_concat(dersin_adi) FROM secimler)||' '||(SELECT group_concat(numarasi||':'||sectigi_ders_say, ';') FROM ogrenciler)"))
         Assert.Equal(0L, Programda("Mert Yol"))
+        Assert.Equal("o2", Deger("SELECT group_concat(ogretmen_kodu) FROM ogretmen_kapatma"))
         ' The rebuilt list still deletes by short name.
         Assert.Equal(1, form.DataGridView5.Rows.Count)
         HucreTikla(form.DataGridView5, 0)
