@@ -521,9 +521,11 @@ Public Class Form26
             secilidersinkodu = ""
             hedefdersinkodu = ""
         Else
-            ' kontrol is cleared while row 0 is reselected, so the handlers stay quiet.
+            ' kontrol is cleared while row 0 is reselected, so the handlers stay quiet. The target
+            ' grid's current row moves to row 0 too, as the transfer writes the target count there.
             ' Ders_Ogrencilerini_Dagit then reads CurrentRow and sets secilidersinkodu again.
             kontrol = False
+            DataGridView1.CurrentCell = DataGridView1.Rows(0).Cells(0)
             DataGridView1.Rows(0).Selected = True
             DataGridView5.Rows(0).Selected = True
             Label5.Text = DataGridView1.Rows(0).Cells(2).Value

@@ -35,6 +35,14 @@ Public Class Form26Tests
         Assert.Equal("1|2", form.Label24.Text & "|" & form.Label27.Text)
         Assert.Equal(1, form.DataGridView2.Rows.Count)
         Assert.True(IO.File.Exists(IO.Path.Combine(Klasor, "Geciciyedek", "veriler_belnodor.mdb")))
+        ' A course delete puts the target back on the first course, where the next transfer counts.
+        form.DataGridView1.CurrentCell = form.DataGridView1.Rows(3).Cells(0)
+        form.DataGridView5.CurrentCell = form.DataGridView5.Rows(2).Cells(0)
+        Yanitla(Sub() form.Button11.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
+        form.DataGridView5.CurrentCell = form.DataGridView5.Rows(1).Cells(0)
+        form.Button3.PerformClick()
+        Yanitla(Sub() form.Button2.PerformClick(), Cevap(DialogResult.Yes), Cevap(DialogResult.OK))
+        Assert.Equal("MATEMATIK:3 FIZIK:0 RESIM:0", String.Join(" ", form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(1).Value & ":" & r.Cells(3).Value)))
     End Sub
 
     <Fact>
