@@ -362,11 +362,13 @@ Public Class Form12
             ' The timetable table is matched by short name, so the long name is converted first.
             kisa_ad = Kisa_Ad_Bul(dersadi)
             ' The lesson code is looked up by name, class and teacher. When no row matches, the
-            ' method exits before any database change.
+            ' method hides the wait label and drag panel and exits before any database change.
             DerslerTableAdapter.Ders_Bul(Veriler_belnodorDataSet.dersler, dersadi, secilenogrsnf, ogretmen)
             If DerslerDataGridView.Rows.Count > 0 Then
                 ders_kod = DerslerDataGridView.Rows(0).Cells(0).Value
             Else
+                ExcelBekle.Visible = False
+                Panel4.Visible = False
                 MsgBox("          Bu Ders, Ogrencinin Ait Oldugu Sinifa Ait Bir Ders Degildir Yada Dersler Tablosunda Bu Ders Bulunamiyor. Bu Sebeple Isleme Devam Edilemiyor.", MsgBoxStyle.OkOnly, "UYARI")
                 Exit Sub
             End If

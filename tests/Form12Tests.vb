@@ -46,6 +46,7 @@ Public Class Form12Tests
         Surukle(form, "sol", form.DataGridView1, 0)
         Yanitla(Sub() Surukle(form, "sol", form.DataGridView2, Satir(form.DataGridView1, 1, "Robotik")), Cevap(DialogResult.OK))
         Assert.Contains("Ogrencinin Ait Oldugu Sinifa Ait Bir Ders Degildir", Mesajlar.Single())
+        Assert.False(form.ExcelBekle.Visible Or form.Panel4.Visible)
         Assert.Equal(2L, Deger("SELECT COUNT(*) FROM secimler WHERE numarasi='101'"))
         Assert.Equal("1,9 1,9,0 2", Sayilar())
         Assert.Equal(2, form.DataGridView1.Rows.Count)
