@@ -192,10 +192,6 @@ Partial Public Class Form3
         dway_giris(4) = "cuma"
         dway_giris(5) = "cumartesi"
         dway_giris(6) = "pazar"
-        ' All rows are removed before any new one is written. An exception during the DAO writes
-        ' below leaves only the rows added so far.
-        Giris_cikis_saatleriTableAdapter.Tumunu_Sil()
-
         '########################## DAO'ya aktarma ################################################
 
         Dim dbPath As String
@@ -222,6 +218,10 @@ Partial Public Class Form3
         fields(1) = rs.Fields("giris")
         fields(2) = rs.Fields("cikis")
         fields(3) = rs.Fields("gun_adi")
+
+        ' All rows are removed once the database and its table are open, before any new one is
+        ' written. An exception during the DAO writes below leaves only the rows added so far.
+        Giris_cikis_saatleriTableAdapter.Tumunu_Sil()
 
         ' Steps over the start rows only. With 32 rows, ders_no runs 0, 2, ..., 30.
         For ders_no = 0 To DataGridView1.Rows.Count - 2 Step 2
