@@ -370,13 +370,6 @@ Public Class Form2
                 DataGridView2.Sort(DataGridView2.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
                 DataGridView3.Sort(DataGridView3.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
                 DataGridView4.Sort(DataGridView4.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
-                ' These tables are emptied along with the ones rewritten below; nothing in this
-                ' method refills them.
-                Ders_programiTableAdapter.Tumunu_Sil()
-                Ogretmen_kapatmaTableAdapter.Tumunu_Sil()
-                Yerlesmeyen_derslerTableAdapter.Tumunu_Sil()
-                Ders_programi_ogrenciTableAdapter.Tumunu_Sil()
-                CakisanlarTableAdapter.Tumunu_Sil()
                 Dim veritabani_adi As String
                 ' The database is looked up in the process's current directory, not the program
                 ' folder.
@@ -384,6 +377,13 @@ Public Class Form2
                 Dim dbeng As New DAO.DBEngine
                 Dim dbase As DAO.Database
                 dbase = dbeng.OpenDatabase(veritabani_adi)
+                ' Once the database is open, these tables are emptied along with the ones rewritten
+                ' below; nothing in this method refills them.
+                Ders_programiTableAdapter.Tumunu_Sil()
+                Ogretmen_kapatmaTableAdapter.Tumunu_Sil()
+                Yerlesmeyen_derslerTableAdapter.Tumunu_Sil()
+                Ders_programi_ogrenciTableAdapter.Tumunu_Sil()
+                CakisanlarTableAdapter.Tumunu_Sil()
                 Dim dField(20) As DAO.Field
                 Dim rset As DAO.Recordset
                 Dim siradaki_kod As String
